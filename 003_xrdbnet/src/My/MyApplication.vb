@@ -1,0 +1,11 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
+            xrdbnet.Module1.GetLicenseInfo()
+        End Sub
+
+    End Class
+
+End Namespace

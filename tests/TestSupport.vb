@@ -1,0 +1,57 @@
+Imports System.Reflection
+
+' Windows Forms under Mono wants one thread at a time: the tests run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>What the part tests share: the built parts' folders, a fresh copy of a part's
+''' database, and the closing of modal boxes that a job opens.</summary>
+Friend Module TestSupport
+
+    ''' <summary>The output folder of a built part, e.g. PartFolder("002_WRDBNet").</summary>
+    Function PartFolder(ByVal part As String) As String
+        Return Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", part, "src", "bin", "Debug"))
+    End Function
+
+    ''' <summary>Copies the part's database into a new folder and makes that folder the
+    ''' DataDirectory the part's connection strings name; returns the copy's path.</summary>
+    Function UseCopyOf(ByVal part As String, ByVal db As String) As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "suitetests-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim copy As String = Path.Combine(folder, db & ".accdb")
+        File.Copy(Path.Combine(PartFolder(part), db & ".accdb"), copy)
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        Return copy
+    End Function
+
+    ''' <summary>Runs a job; every modal window it opens (message boxes, dialogs) is closed
+    ''' from a timer. Returns what each box said: its message, or else its title.</summary>
+    Function CloseBoxesDuring(ByVal job As Action) As List(Of String)
+        Dim said As New List(Of String)
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If f.Modal Then
+                                           Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                           said.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                                           f.Close()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            job()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return said
+    End Function
+
+    ''' <summary>Lets pending window messages run.</summary>
+    Sub Pump()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+
+End Module
