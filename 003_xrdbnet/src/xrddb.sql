@@ -25,9 +25,9 @@ CREATE TABLE [Minerals] (
     [Crystal System] TEXT COLLATE NOCASE,
     [Reference] TEXT COLLATE NOCASE
 );
-INSERT INTO [Minerals] VALUES ('Quartz', 'SiO2', 'Trigonal', 'https://rruff.info/Quartz');
-INSERT INTO [Minerals] VALUES ('Calcite', 'CaCO3', 'Trigonal', 'https://rruff.info/Calcite');
-INSERT INTO [Minerals] VALUES ('Halite', 'NaCl', 'Isometric', 'https://rruff.info/Halite');
-INSERT INTO [Minerals] VALUES ('Galena', 'PbS', 'Isometric', 'https://rruff.info/Galena');
-INSERT INTO [Minerals] VALUES ('Pyrite', 'FeS2', 'Isometric', 'https://rruff.info/Pyrite');
-INSERT INTO [Minerals] VALUES ('Hematite', 'Fe2O3', 'Trigonal', 'https://rruff.info/Hematite');
+INSERT INTO [Minerals] VALUES ('Quartz', 'SiO2', 'Trigonal', 'https://rruff.info/Quartz-info (RRUFF)');
+INSERT INTO [Minerals] VALUES ('Calcite', 'CaCO3', 'Trigonal', 'https://rruff.info/Calcite-info (RRUFF)');
+INSERT INTO [Minerals] VALUES ('Halite', 'NaCl', 'Isometric', 'https://rruff.info/Halite-info (RRUFF)');
+INSERT INTO [Minerals] VALUES ('Galena', 'PbS', 'Isometric', 'https://rruff.info/Galena-info (RRUFF)');
+INSERT INTO [Minerals] VALUES ('Pyrite', 'FeS2', 'Isometric', 'https://rruff.info/Pyrite-info (RRUFF)');
+INSERT INTO [Minerals] VALUES ('Hematite', 'Fe2O3', 'Trigonal', 'https://rruff.info/Hematite-info (RRUFF)');
