@@ -267,7 +267,7 @@ Module Module1
         Next i
         Minerals.Grid1.Column(1).Visible = True
 
-        Minerals.BindingSource1.Sort = "Mineral Name"
+        CType(Minerals.BindingSource1.List, DataView).Sort = "[Mineral Name]"
         Minerals.Grid1.Refresh()
 
         MyCommand.Connection.Close()
@@ -292,7 +292,6 @@ Module Module1
 
         dataad.SelectCommand = MyCommand
 
-        GetData(strQuery)
 
         ' After the update the grid always shows the full table, so the count reads "Records".
         strQuery = "SELECT * FROM [RFMinerals]" & "Order By [Mineral Name] ASC"
@@ -315,7 +314,7 @@ Module Module1
 
         Next i
         Minerals.Grid1.Column(1).Visible = True
-        Minerals.BindingSource1.Sort = "Mineral Name"
+        CType(Minerals.BindingSource1.List, DataView).Sort = "[Mineral Name]"
         Minerals.Grid1.Refresh()
         Minerals.TextBox20.Text = CStr(Minerals.BindingSource1.Count) & " Records"
         Minerals.Grid1.Refresh()
@@ -368,7 +367,7 @@ Module Module1
         Next i
         Minerals.Grid2.Column(1).Visible = True
 
-        Minerals.BindingSource2.Sort = "Mineral Name"
+        CType(Minerals.BindingSource2.List, DataView).Sort = "[Mineral Name]"
         Minerals.Grid2.Refresh()
 
         MyCommand.Connection.Close()
@@ -399,7 +398,7 @@ Module Module1
         dataadapter1.Fill(table)
         Minerals.BindingSource1.DataSource = table
 
-        Minerals.BindingSource1.Sort = "Mineral Name"
+        CType(Minerals.BindingSource1.List, DataView).Sort = "[Mineral Name]"
 
 
         Minerals.Grid1.Refresh()
@@ -432,7 +431,7 @@ GetDataError:
         dataadapter1.Fill(table)
         Minerals.BindingSource2.DataSource = table
 
-        Minerals.BindingSource2.Sort = "Mineral Name"
+        CType(Minerals.BindingSource2.List, DataView).Sort = "[Mineral Name]"
 
 
         Minerals.Grid2.Refresh()
