@@ -4,7 +4,7 @@
 # printed pages land as PDF files in ~/PDF. Running it again does no harm.
 set -euo pipefail
 export DEBIAN_FRONTEND=noninteractive
-packages="mono-complete libmono-sqlite4.0-cil xvfb xauth xdotool xclip sqlite3 cups printer-driver-cups-pdf poppler-utils"
+packages="mono-complete libmono-sqlite4.0-cil xvfb xauth xdotool xclip xdg-utils sqlite3 cups printer-driver-cups-pdf poppler-utils"
 if ! dpkg -s $packages >/dev/null 2>&1; then
     apt-get update
     apt-get install -y --no-install-recommends $packages

@@ -4,13 +4,16 @@
 ''' </summary>
 Public NotInheritable Class AboutBox1
 
+    ' The assembly information of the program this window is compiled into.
+    Private ReadOnly Info As New Microsoft.VisualBasic.ApplicationServices.AssemblyInfo(GetType(AboutBox1).Assembly)
+
     Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Text = "About " & My.Application.Info.Title
-        Me.LabelTitle.Text = My.Application.Info.Title
-        Me.LabelVersion.Text = "Version " & My.Application.Info.Version.ToString
-        Me.LabelCopyright.Text = My.Application.Info.Copyright
-        Me.LabelCompanyName.Text = My.Application.Info.CompanyName
-        Me.TextBoxDescription.Text = My.Application.Info.Description
+        Me.Text = "About " & Info.Title
+        Me.LabelTitle.Text = Info.Title
+        Me.LabelVersion.Text = "Version " & Info.Version.ToString
+        Me.LabelCopyright.Text = Info.Copyright
+        Me.LabelCompanyName.Text = Info.CompanyName
+        Me.TextBoxDescription.Text = Info.Description
     End Sub
 
     ' The box is opened with Show, not ShowDialog, so OK closes it itself.

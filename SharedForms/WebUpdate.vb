@@ -4,12 +4,15 @@
 ''' </summary>
 Public Class WebUpdate
 
+    ' The assembly information of the program this window is compiled into.
+    Private ReadOnly Info As New Microsoft.VisualBasic.ApplicationServices.AssemblyInfo(GetType(WebUpdate).Assembly)
+
     ''' <summary>
     ''' The page each part's own code names, picked by the part's assembly name. 003 (xrdbnet)
     ''' names no vendor page, so it gets no link.
     ''' </summary>
     Private Function VendorPage() As String
-        Select Case My.Application.Info.AssemblyName
+        Select Case Info.AssemblyName
             Case "econminnet" : Return "https://www.mineral-home.example"
             Case "WRDBNet" : Return "https://www.rockdb-home.example"
             Case "Minnet" : Return "https://www.mineral-homepage.example"
@@ -18,8 +21,8 @@ Public Class WebUpdate
     End Function
 
     Private Sub WebUpdate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Label1.Text = My.Application.Info.Title
-        Label2.Text = "Installed version: " & My.Application.Info.Version.ToString
+        Label1.Text = Info.Title
+        Label2.Text = "Installed version: " & Info.Version.ToString
         LinkLabel1.Text = VendorPage()
         Label3.Visible = (LinkLabel1.Text <> "")
     End Sub
