@@ -59,7 +59,7 @@ Public Class Xrddb
 
         ' This sort sets the order shown in the grid, so the Order By clauses in the search
         ' queries do not reach the screen.
-        BindingSource1.Sort = "Mineral Name"
+        CType(BindingSource1.List, DataView).Sort = "[Mineral Name]"
         Grid1.Column(1).Mask = FlexCell.MaskEnum.Numeric
         Grid1.Column(2).Mask = FlexCell.MaskEnum.Numeric
         Grid1.Column(3).Mask = FlexCell.MaskEnum.Numeric
@@ -223,10 +223,8 @@ errhand: MsgBox(Err.Description, _
         ElseIf ComboBox2.Text = "d1,d2" Then
             selct = "SELECT * FROM [XRAY]" & "Where [D1] >= " & d & " And [D1] <= " & b & " Or [D2] >= " & d & " And [D2] <= " & b & " Order By [D1] ASC"
         ElseIf ComboBox2.Text = "d2" Then
-            BindingSource1.Filter = " " & "[D2] >= " & "'" & d & "'" & " And " & "[D2] <= " & "'" & b & "'"
             selct = "SELECT * FROM [XRAY]" & "Where [D2] >= " & d & " And [D2] <= " & b & " Order By [D2] ASC"
         ElseIf ComboBox2.Text = "d3" Then
-            BindingSource1.Filter = " " & "[D3] >= " & "'" & d & "'" & " And " & "[D3] <= " & "'" & b & "'"
             selct = "SELECT * FROM [XRAY]" & "Where [D3] >= " & d & " And [D3] <= " & b & " Order By [D3] ASC"
         ElseIf ComboBox2.Text = "Mineral Name" Then
             ' Single quotes are doubled so the text stays inside the SQL literal. The % signs
@@ -272,7 +270,7 @@ errhand: MsgBox(Err.Description, _
         Grid1.Column(6).Width = 50
         Grid1.Column(7).Width = 160
 
-        BindingSource1.Sort = "Mineral Name"
+        CType(BindingSource1.List, DataView).Sort = "[Mineral Name]"
         Grid1.Column(1).Mask = FlexCell.MaskEnum.Numeric
         Grid1.Column(2).Mask = FlexCell.MaskEnum.Numeric
         Grid1.Column(3).Mask = FlexCell.MaskEnum.Numeric
@@ -348,8 +346,7 @@ errhand:
 
     ''' <summary>
     ''' Rebinds to the typed dataset's table, so results held only in the table from connectDbA are
-    ''' dropped. The Like '*' filter replaces any D2 or D3 filter left by Find, and it hides rows
-    ''' whose Mineral Name is null.
+    ''' dropped. The Like '*' filter hides rows whose Mineral Name is null.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
@@ -368,7 +365,7 @@ errhand:
         Grid1.Column(6).Width = 50
         Grid1.Column(7).Width = 160
 
-        BindingSource1.Sort = "Mineral Name"
+        CType(BindingSource1.List, DataView).Sort = "[Mineral Name]"
         Grid1.Column(1).Mask = FlexCell.MaskEnum.Numeric
         Grid1.Column(2).Mask = FlexCell.MaskEnum.Numeric
         Grid1.Column(3).Mask = FlexCell.MaskEnum.Numeric
