@@ -16,7 +16,7 @@ Public Class Minerals
         AccessCommand.Connection = AccessConnection
         AccessCommand.Connection.Open()
         'SQL statement
-        strSQL = "SELECT * FROM [EconMin32]Order By [Mineral Name] ASC"
+        strSQL = "SELECT * FROM [EconMin2]Order By [Mineral Name] ASC"
         AccessCommand.CommandText = strSQL 'CommandTextenre is set to the SQL string
         'Fill EconMin2 Grid
         dataad = New System.Data.OleDb.OleDbDataAdapter(strSQL, AccessConnection) 'creates a  DataAdapter
@@ -42,7 +42,7 @@ Public Class Minerals
         Grid1.Column(3).Visible = True
         ' The query already orders by name. Setting Sort keeps that order on the bound view after
         ' filters and edits.
-        BindingSource1.Sort = "Mineral Name" 'mineralname
+        CType(BindingSource1.List, DataView).Sort = "[Mineral Name]" 'mineralname
 
         Grid1.Refresh()
 
@@ -72,7 +72,7 @@ Public Class Minerals
             Grid2.Column(X).Visible = False : Grid2.Cell(0, X).Alignment = FlexCell.AlignmentEnum.LeftMiddle
         Next
         Grid2.Column(2).Visible = True
-        BindingSource2.Sort = "Mineral Name" 'mineralname
+        CType(BindingSource2.List, DataView).Sort = "[Mineral Name]" 'mineralname
 
         Grid2.Refresh()
         ' Record count
@@ -358,7 +358,7 @@ Err:
             Grid1.Column(X).Visible = False : Grid1.Cell(0, X).Alignment = FlexCell.AlignmentEnum.LeftMiddle
         Next
         Grid1.Column(3).Visible = True
-        BindingSource1.Sort = "Mineral Name" 'mineralname
+        CType(BindingSource1.List, DataView).Sort = "[Mineral Name]" 'mineralname
         Grid1.Refresh()
         ' The count is taken after the filter, so it shows the rows now listed.
         TextBox20.Text = CType(BindingSource1.Count, String) & " Records"
@@ -403,7 +403,7 @@ Err:
             Grid2.Column(X).Visible = False : Grid2.Cell(0, X).Alignment = FlexCell.AlignmentEnum.LeftMiddle
         Next
         Grid2.Column(2).Visible = True
-        BindingSource2.Sort = "Mineral Name" 'mineralname
+        CType(BindingSource2.List, DataView).Sort = "[Mineral Name]" 'mineralname
         Grid2.Refresh()
         TextBox21.Text = CType(BindingSource2.Count, String) & " Records"
         Grid2.Refresh()

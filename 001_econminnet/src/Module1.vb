@@ -135,15 +135,10 @@ Module Module1
                     Loop
                     printThis = currentText.Text.Substring(printCounter, charCount)
                     objWriter.Write(printThis + vbCrLf)
-                    If charCount >= maxCount Then
-                        ' When the 86th character was itself the space, the extra step skips one
-                        ' more character. Otherwise the chunk already holds its trailing space.
-                        ' Example: a last space at offset 79 gives an 80-character chunk, and the
-                        ' next start moves 80 further on.
-                        printCounter += charCount + 1
-                    Else
-                        printCounter += charCount
-                    End If
+                    ' The chunk holds its trailing space, so the next start moves on by its length.
+                    ' Example: a last space at offset 79 gives an 80-character chunk, and the
+                    ' next start moves 80 further on.
+                    printCounter += charCount
                     charCount = maxCount
                 Loop
                 printThis = currentText.Text.Substring(printCounter, lnBrk - printCounter)
@@ -223,7 +218,7 @@ Module Module1
             Dim SQLAll As String
 
             'Setup Recordset
-            SQLAll = "SELECT * FROM [EconMin32]" &
+            SQLAll = "SELECT * FROM [EconMin2]" &
            "Order By [Mineral Name] ASC"
 
             cmd.CommandText = SQLAll
@@ -254,7 +249,7 @@ Module Module1
 
         Next i
         Minerals.Grid1.Column(3).Visible = True
-        Minerals.BindingSource1.Sort = "Mineral Name"
+        CType(Minerals.BindingSource1.List, DataView).Sort = "[Mineral Name]"
 
         Minerals.Grid1.Refresh()
 
@@ -340,7 +335,7 @@ Module Module1
             Minerals.Grid2.Cell(0, i).Alignment = CType(6, FlexCell.AlignmentEnum)
         Next i
         Minerals.Grid2.Column(2).Visible = True
-        Minerals.BindingSource2.Sort = "Mineral Name"
+        CType(Minerals.BindingSource2.List, DataView).Sort = "[Mineral Name]"
         Minerals.Grid2.Refresh()
 
         'Close connection
@@ -381,7 +376,7 @@ Module Module1
             .Column(3).Width = 100
             .Column(4).Width = 50
 
-            Minerals.BindingSource1.Sort = ("Mineral Name")
+            CType(Minerals.BindingSource1.List, DataView).Sort = "[Mineral Name]"
             .Column(1).Mask = 3
             .Column(2).Mask = 3
             .Column(3).Mask = 3
@@ -391,7 +386,7 @@ Module Module1
             .Column(3).Width = 100
             .Column(4).Width = 50
 
-            Minerals.BindingSource1.Sort = ("Mineral Name")
+            CType(Minerals.BindingSource1.List, DataView).Sort = "[Mineral Name]"
             .Column(1).Mask = 3
             .Column(2).Mask = 3
             .Column(3).Mask = 3
