@@ -476,6 +476,8 @@ Public Class Grid
     ''' <summary>Prints the grid's pages on the default printer.</summary>
     Public Sub Print()
         ApplyPageSetup()
+        ' Mono's preview leaves its own controller on the document, which prints nothing.
+        PrintDocument().PrintController = New StandardPrintController()
         PrintDocument().Print()
     End Sub
 
