@@ -1,0 +1,201 @@
+Imports System.Reflection
+
+''' <summary>001's Minerals window behind the licence check: one test a job, then the rules
+''' they rest on. Each test loads the window again first, so their order does not matter.</summary>
+Public Class P001_MineralsTests
+
+    Private Shared dbCopy As String
+
+    ''' <summary>The part's own default instance, shown once on a copy of the database, then
+    ''' loaded again (its Load handler) so each test starts from every record.</summary>
+    Private Shared Function Loaded() As econminnet.Minerals
+        Dim f As econminnet.Minerals = econminnet.My.MyProject.Forms.Minerals
+        If dbCopy Is Nothing Then
+            dbCopy = UseCopyOf("001_econminnet", "econmin")
+            f.Show()
+            Pump()
+        End If
+        GetType(Form).GetMethod("OnLoad", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {EventArgs.Empty})
+        Return f
+    End Function
+
+    ''' <summary>Opens a query window as the user does: its tab, then Query...</summary>
+    Private Shared Sub Opened(ByVal f As econminnet.Minerals, ByVal tab As Integer, ByVal query As Button)
+        f.TabControl1.SelectedIndex = tab
+        Pump()
+        query.PerformClick()
+        Pump()
+    End Sub
+
+    Private Shared Function Names(ByVal bs As BindingSource) As List(Of String)
+        Return bs.List.Cast(Of DataRowView)().Select(Function(r) CStr(r("Mineral Name"))).ToList()
+    End Function
+
+    Private Shared Function Count(ByVal table As DataTable, ByVal column As String, ByVal part As String) As Integer
+        Return table.Rows.Cast(Of DataRow)().Count(Function(r) CStr(r(column)).IndexOf(part, StringComparison.OrdinalIgnoreCase) >= 0)
+    End Function
+
+    <Fact>
+    Public Sub BrowseFillsBothGridsSortedAndTheDetailsFollowTheRow()
+        Dim f = Loaded()
+        Assert.Equal(f.EconminDataSet.EconMin2.Rows.Count & " Records", f.TextBox20.Text)
+        Assert.Equal(f.EconminDataSet.Optical.Rows.Count & " Records", f.TextBox21.Text)
+        Dim physical = Names(f.BindingSource1)
+        Assert.True(physical.Count > 2)
+        Assert.Equal(physical.OrderBy(Function(n) n, StringComparer.OrdinalIgnoreCase), physical)
+        Assert.True(f.Grid1.Column(3).Visible)
+        Assert.False(f.Grid1.Column(1).Visible)
+        Assert.True(f.Grid2.Column(2).Visible)
+        Assert.Equal(FlexCell.AlignmentEnum.LeftMiddle, f.Grid1.Cell(0, 3).Alignment)
+        Assert.Equal(physical(0), f.TextBox1.Text)
+        Assert.Equal(f.Grid1.Cell(1, 20).Text, f.TextBox19.Text)
+        Assert.Equal(f.Grid2.Cell(1, 2).Text, f.TextBox40.Text)
+        f.Grid1.Cell(2, 3).SetFocus()
+        Assert.Equal(physical(1), f.TextBox1.Text)
+        Assert.Equal(f.Grid1.Cell(2, 1).Text, f.TextBox2.Text)
+        f.Grid2.Cell(2, 2).SetFocus()
+        Assert.Equal(f.Grid2.Cell(2, 2).Text, f.TextBox40.Text)
+        Assert.Equal(f.Grid2.Cell(2, 18).Text, f.TextBox22.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PhysicalSearchShowsTheMatches()
+        Dim f = Loaded()
+        Dim q = econminnet.My.MyProject.Forms.QueryPhysical
+        Opened(f, 0, f.Button3)
+        q.Button2.PerformClick()
+        q.TextBox4.Text = "S"
+        Assert.Empty(CloseBoxesDuring(Sub() q.Button1.PerformClick()))
+        Dim expected As Integer = Count(f.EconminDataSet.EconMin2, "Formula", "S")
+        Assert.InRange(expected, 1, f.EconminDataSet.EconMin2.Rows.Count - 1)
+        Assert.Equal(expected & " Matches", f.TextBox20.Text)
+        Assert.All(f.BindingSource1.List.Cast(Of DataRowView)(), Sub(r) Assert.Contains("s", CStr(r("Formula")).ToLower()))
+    End Sub
+
+    <Fact>
+    Public Sub PhysicalSearchWithoutMatchesSaysSoAndListsEveryRecord()
+        Dim f = Loaded()
+        Dim q = econminnet.My.MyProject.Forms.QueryPhysical
+        Opened(f, 0, f.Button3)
+        q.Button2.PerformClick()
+        q.TextBox4.Text = "zzz"
+        Assert.Equal({"No Matches, Try Entering Different Search Terms"}, CloseBoxesDuring(Sub() q.Button1.PerformClick()))
+        Assert.Equal(f.EconminDataSet.EconMin2.Rows.Count & " Records", f.TextBox20.Text)
+        Assert.Equal(f.EconminDataSet.EconMin2.Rows.Count, f.BindingSource1.Count)
+    End Sub
+
+    <Fact>
+    Public Sub OpticalSearchShowsTheMatches()
+        Dim f = Loaded()
+        Dim q = econminnet.My.MyProject.Forms.QueryOptical
+        Opened(f, 1, f.Button8)
+        q.Button2.PerformClick()
+        q.TextBox3.Text = "Fe"
+        Assert.Empty(CloseBoxesDuring(Sub() q.Button1.PerformClick()))
+        Dim expected As Integer = Count(f.EconminDataSet.Optical, "Formula", "Fe")
+        Assert.InRange(expected, 1, f.EconminDataSet.Optical.Rows.Count - 1)
+        Assert.Equal(expected & " Matches", f.TextBox21.Text)
+        Assert.Equal(Names(f.BindingSource2).OrderBy(Function(n) n, StringComparer.OrdinalIgnoreCase), Names(f.BindingSource2))
+    End Sub
+
+    <Fact>
+    Public Sub OpticalSearchWithoutMatchesSaysSoAndListsEveryRecord()
+        Dim f = Loaded()
+        Dim q = econminnet.My.MyProject.Forms.QueryOptical
+        Opened(f, 1, f.Button8)
+        q.Button2.PerformClick()
+        q.TextBox2.Text = "zzz"
+        Assert.Equal({"No Matches, Try Entering Different Search Terms"}, CloseBoxesDuring(Sub() q.Button1.PerformClick()))
+        Assert.Equal(f.EconminDataSet.Optical.Rows.Count & " Records", f.TextBox21.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RefreshShowsEveryRecordAgain()
+        Dim f = Loaded()
+        Dim q = econminnet.My.MyProject.Forms.QueryPhysical
+        Opened(f, 0, f.Button3)
+        q.Button2.PerformClick()
+        q.TextBox3.Text = f.TextBox1.Text
+        q.Button1.PerformClick()
+        Dim o = econminnet.My.MyProject.Forms.QueryOptical
+        Opened(f, 1, f.Button8)
+        o.Button2.PerformClick()
+        o.TextBox2.Text = f.TextBox40.Text
+        o.Button1.PerformClick()
+        Assert.Equal("1 Matches", f.TextBox20.Text)
+        f.TabControl1.SelectedIndex = 0
+        f.Button4.PerformClick()
+        f.TabControl1.SelectedIndex = 1
+        f.Button7.PerformClick()
+        Assert.Equal(f.EconminDataSet.EconMin2.Rows.Count & " Records", f.TextBox20.Text)
+        Assert.Equal(f.EconminDataSet.Optical.Rows.Count & " Records", f.TextBox21.Text)
+        Assert.Equal(f.EconminDataSet.Optical.Rows.Count, f.BindingSource2.Count)
+    End Sub
+
+    <Fact>
+    Public Sub PrintedRecordKeepsEveryLetterWhereTheWrapFallsOnASpace()
+        Dim f = Loaded()
+        f.TabControl1.SelectedIndex = 0
+        ' The Uses line is drawn after a line feed: with "Uses: " its 86th character is the
+        ' space after these 78 letters.
+        f.TextBox17.Text = New String("a"c, 78) & " Zinc for galvanizing"
+        f.PrintDocument1.PrintController = New System.Drawing.Printing.PreviewPrintController()
+        f.PrintDocument1.Print()
+        Dim printed As String = File.ReadAllText("TextWrap1")
+        Assert.Contains("Name: " & f.TextBox1.Text, printed)
+        Assert.Contains(New String("a"c, 78) & " " & vbCrLf & "Zinc for galvanizing", printed)
+    End Sub
+
+    <Fact>
+    Public Sub CopyRecordPutsTheCurrentTabsRecordOnTheClipboard()
+        Dim f = Loaded()
+        f.TabControl1.SelectedIndex = 0
+        f.CopyRecordToolStripMenuItem.PerformClick()
+        Assert.StartsWith("Name: " & f.TextBox1.Text & vbCrLf, Clipboard.GetText())
+        Assert.Contains("Link: " & f.TextBox46.Text, Clipboard.GetText())
+        f.TabControl1.SelectedIndex = 1
+        f.CopyRecordToolStripMenuItem.PerformClick()
+        Assert.StartsWith("Mineral Name: " & f.TextBox40.Text, Clipboard.GetText())
+        f.TabControl1.SelectedIndex = 0
+    End Sub
+
+    ' Rules the searches rest on.
+
+    <Fact>
+    Public Sub FindSetsEverySearchVariableBlankToAnyAndTextToContains()
+        Dim f = Loaded()
+        Dim q = econminnet.My.MyProject.Forms.QueryPhysical
+        Opened(f, 0, f.Button3)
+        For Each box In q.Controls.OfType(Of TextBox)()
+            box.Text = "x"
+        Next
+        CloseBoxesDuring(Sub() q.Button1.PerformClick())
+        Dim read = {"SearchComm", "SearchUse", "SearchMineral", "SearchFormula", "SearchSystem", "SearchColor", "SearchOpacity", "SearchLustre", "SearchCleavage", "SearchFracture", "SearchStreak", "SearchHabit", "SearchModel", "SearchSGLow", "SearchSGHigh", "SearchHLow", "SearchHHigh", "SearchID"}
+        Dim m As Type = GetType(econminnet.Module1)
+        Assert.All(read, Sub(v) Assert.Equal("%x%", m.GetField(v).GetValue(Nothing)))
+        q.Button2.PerformClick()
+        Assert.All(q.Controls.OfType(Of TextBox)(), Sub(b) Assert.Equal("", b.Text))
+        Dim o = econminnet.My.MyProject.Forms.QueryOptical
+        Opened(f, 1, f.Button8)
+        o.Button2.PerformClick()
+        CloseBoxesDuring(Sub() o.Button1.PerformClick())
+        Dim readOptical = {"SearchComm", "SearchMineral", "SearchFormula", "SearchColor", "SearchPleo", "SearchAnis", "SearchIR", "SearchRf1", "SearchRf2", "SearchColInd", "SearchVHN", "SearchPolH", "SearchForm", "SearchCleav", "SearchFeat", "SearchModel", "SearchID", "SearchAlt", "SearchAss"}
+        Assert.All(readOptical, Sub(v) Assert.Equal("%", m.GetField(v).GetValue(Nothing)))
+        Assert.Equal(f.EconminDataSet.Optical.Rows.Count & " Matches", f.TextBox21.Text)
+        o.Button3.PerformClick()
+        Assert.False(o.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub WrapCutsEachLongLineAtItsLastSpaceAndLosesNothing()
+        Dim text As String = New String("a"c, 85) & " Zinc ore" & vbCrLf & "b " & New String("c"c, 40) & " " & New String("d"c, 50) & vbCrLf
+        Using box As New RichTextBox()
+            box.Text = text
+            Dim file As String = Path.GetTempFileName()
+            econminnet.Module1.SetupForPrint(box, file)
+            Dim lines = IO.File.ReadAllText(file).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+            Assert.Equal({New String("a"c, 85) & " ", "Zinc ore", "b " & New String("c"c, 40) & " ", New String("d"c, 50), ""}, lines)
+        End Using
+    End Sub
+
+End Class
