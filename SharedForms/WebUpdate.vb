@@ -33,7 +33,7 @@ Public Class WebUpdate
         Dim newProc As New System.Diagnostics.Process()
         newProc.StartInfo.UseShellExecute = True
         newProc.StartInfo.FileName = LinkLabel1.Text
-        newProc.Start()
+        Process.Start("xdg-open", """" & newProc.StartInfo.FileName & """")
         Exit Sub
 Err:
         Cursor.Current = Cursors.Default
