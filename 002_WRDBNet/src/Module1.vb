@@ -112,7 +112,7 @@ Module Module1
             ' Bind the table so it appears on the form
             Rocks.BindingSource1.DataSource = ds
             ' The query result must include a "Rock Name" column for this sort to work.
-            Rocks.BindingSource1.Sort = "Rock Name"
+            CType(Rocks.BindingSource1.List, DataView).Sort = "[Rock Name]"
             Rocks.Grid1.Refresh()
 
         Catch ex As Exception
@@ -257,7 +257,7 @@ Module Module1
         Next z
 
         Rocks.Grid1.Column(1).Visible = True
-        Rocks.BindingSource1.Sort = "Rock Name"
+        CType(Rocks.BindingSource1.List, DataView).Sort = "[Rock Name]"
         Rocks.Grid1.Refresh()
         thisCommand.Connection.Close()
         Rocks.Grid1.LeftCol = 1
@@ -301,7 +301,7 @@ Module Module1
             If newline < splitat Then
                 pos += newline
             Else
-                pos += newline + 1
+                pos += newline
             End If
             newline = splitat
             ' Once the rest of the paragraph fits before the next line break, it is written

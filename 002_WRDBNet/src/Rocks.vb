@@ -36,7 +36,7 @@ Public Class Rocks
             Me.Grid1.Cell(0, x).Alignment = FlexCell.AlignmentEnum.CenterCenter
         Next
         Me.Grid1.Column(1).Visible = True
-        Me.BindingSource1.Sort = "Rock Name"
+        CType(Me.BindingSource1.List, DataView).Sort = "[Rock Name]"
         Me.Grid1.Refresh()
         FalseToolStripMenuItem.Checked = True
         TrueToolStripMenuItem.Checked = False
@@ -67,11 +67,13 @@ HandleErr:
 
     Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
         Me.PrintPreviewDialog1.Document = Me.PrintDocument1
+        Me.PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' Mono's print dialog and preview keep the controller they wrap
         Me.PrintPreviewDialog1.ShowDialog()
     End Sub
 
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         Me.PrintDialog1.Document = Me.PrintDocument1
+        Me.PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' Mono's print dialog and preview keep the controller they wrap
         If (Me.PrintDialog1.ShowDialog() = DialogResult.OK) Then
             ' Cancel leaves the printer settings unchanged and prints nothing.
             Me.PrintDocument1.PrinterSettings = Me.PrintDialog1.PrinterSettings
@@ -213,6 +215,7 @@ HandleError:
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Me.PrintDialog1.Document = Me.PrintDocument1
+        Me.PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' Mono's print dialog and preview keep the controller they wrap
         If (Me.PrintDialog1.ShowDialog() = DialogResult.OK) Then
             Me.PrintDocument1.PrinterSettings = Me.PrintDialog1.PrinterSettings
             Me.PrintDocument1.Print()
@@ -234,7 +237,7 @@ HandleError:
             Me.Grid1.Cell(0, x).Alignment = FlexCell.AlignmentEnum.CenterCenter
         Next
         Me.Grid1.Column(1).Visible = True
-        Me.BindingSource1.Sort = "Rock Name"
+        CType(Me.BindingSource1.List, DataView).Sort = "[Rock Name]"
         Me.Grid1.Refresh()
         ' The count is taken from the binding source, so it reflects the current filter.
         Me.TextBox20.Text = Me.BindingSource1.Count & " Records"

@@ -38,7 +38,7 @@ Public Class mineralsdb
         Grid1.Column(5).Width = 350
         ' Sort names the column as the DataTable spells it, so renaming the column in the database
         ' breaks this line and the matching ones below.
-        BindingSource1.Sort = "Mineral Name"
+        CType(BindingSource1.List, DataView).Sort = "[Mineral Name]"
         Grid1.Column(4).Width = 50
         Grid1.Column(1).Mask = FlexCell.MaskEnum.None
         Grid1.Column(2).Mask = FlexCell.MaskEnum.None
@@ -239,7 +239,7 @@ err_I:
         Grid1.Column(2).Width = 350
         Grid1.Column(3).Width = 100
         Grid1.Column(4).Width = 50
-        BindingSource1.Sort = "Mineral Name"
+        CType(BindingSource1.List, DataView).Sort = "[Mineral Name]"
         Grid1.Column(1).Mask = FlexCell.MaskEnum.None
         Grid1.Column(2).Mask = FlexCell.MaskEnum.None
         Grid1.Column(3).Mask = FlexCell.MaskEnum.None
@@ -263,7 +263,7 @@ err_I:
         Grid1.Column(2).Width = 350
         Grid1.Column(3).Width = 100
         Grid1.Column(4).Width = 50
-        BindingSource1.Sort = "Mineral Name"
+        CType(BindingSource1.List, DataView).Sort = "[Mineral Name]"
         Grid1.Column(1).Mask = FlexCell.MaskEnum.None
         Grid1.Column(2).Mask = FlexCell.MaskEnum.None
         Grid1.Column(3).Mask = FlexCell.MaskEnum.None
