@@ -1,0 +1,99 @@
+Imports Minnet
+
+''' <summary>004's minerals window behind the licence check, as a user works it: the list,
+''' Find on each field, Refresh, the navigator, then the rules Find rests on. Each test opens a
+''' new window on its own copy of minerals.accdb.</summary>
+Public Class P004_MineralsdbTests
+    Implements IDisposable
+
+    Private ReadOnly Db As String = UseCopyOf("004_Minnet", "minerals")
+    Private Const NoMatches As String = "No Matches, Try Entering Different Search Terms"
+    Private Shared ReadOnly All As String() = {"Calcite", "Galena", "Halite", "Orthoclase", "Pyrite", "Quartz"}
+
+    Private Function Window() As mineralsdb
+        Dim w As mineralsdb = Minnet.My.MyProject.Forms.mineralsdb
+        w.Show()
+        Pump()
+        Return w
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Minnet.My.MyProject.Forms.mineralsdb = Nothing
+        Pump()
+    End Sub
+
+    Private Shared Function Listed(ByVal w As mineralsdb) As String()
+        Return Enumerable.Range(1, w.BindingSource1.Count).Select(Function(r) w.Grid1.Cell(r, 1).Text).ToArray()
+    End Function
+
+    ''' <summary>Fills Search For and In, clicks Find; returns the boxes shown.</summary>
+    Private Shared Function Find(ByVal w As mineralsdb, ByVal inWhat As String, ByVal text As String) As List(Of String)
+        w.ComboBox1.Text = inWhat
+        w.TextBox1.Text = text
+        Return CloseBoxesDuring(Sub() w.Button1.PerformClick())
+    End Function
+
+    <Fact>
+    Public Sub BrowseListsEveryMineralByNameWithTheCodesColumnWidths()
+        Dim w As mineralsdb = Window()
+        Assert.Equal("6 Records", w.Label3.Text)
+        Assert.Equal(All, Listed(w))
+        Assert.Equal({200, 350, 100, 50, 350}, Enumerable.Range(1, 5).Select(Function(c) w.Grid1.Column(c).Width).ToArray())
+        Assert.Equal("Mineral Name", w.ComboBox1.Text)
+    End Sub
+
+    <Theory>
+    <InlineData("Mineral Name", "ite", "Calcite,Halite,Pyrite")>
+    <InlineData("Formula", "Fe", "Pyrite")>
+    <InlineData("Crystal System", "Isometric", "Galena,Halite,Pyrite")>
+    <InlineData("ID", "6", "Orthoclase")>
+    Public Sub FindListsTheMineralsWhoseFieldHoldsTheTerm(ByVal inWhat As String, ByVal term As String, ByVal names As String)
+        Dim w As mineralsdb = Window()
+        Assert.Empty(Find(w, inWhat, term))
+        Assert.Equal(names.Split(","c), Listed(w))
+        Assert.Equal(names.Split(","c).Length & " Matches", w.Label3.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FindWithoutMatchesSaysSoAndListsEveryMineral()
+        Dim w As mineralsdb = Window()
+        Assert.Equal({NoMatches}, Find(w, "Formula", "Xe"))
+        Assert.Equal("6 Records", w.Label3.Text)
+        Assert.Equal(All, Listed(w))
+    End Sub
+
+    <Fact>
+    Public Sub RefreshListsEveryMineralAgain()
+        Dim w As mineralsdb = Window()
+        Find(w, "Formula", "Fe")
+        w.Button2.PerformClick()
+        Assert.Equal("6 Records", w.Label3.Text)
+        Assert.Equal(All, Listed(w))
+    End Sub
+
+    <Fact>
+    Public Sub NavigatorMovesThroughTheMinerals()
+        Dim w As mineralsdb = Window()
+        w.BindingNavigatorMoveLastItem.PerformClick()
+        Assert.Equal("Quartz", w.Grid1.Cell(w.Grid1.ActiveCell.Row, 1).Text)
+        w.BindingNavigatorMoveFirstItem.PerformClick()
+        w.BindingNavigatorMoveNextItem.PerformClick()
+        Assert.Equal("Galena", w.Grid1.Cell(w.Grid1.ActiveCell.Row, 1).Text)
+        Assert.Equal("2", w.BindingNavigatorPositionItem.Text)
+    End Sub
+
+    ''' <summary>Find matches part of the field in any case, keeps a quote inside its literal,
+    ''' and with a field it does not know reports the error and keeps the list.</summary>
+    <Fact>
+    Public Sub FindRules()
+        Dim w As mineralsdb = Window()
+        Assert.Empty(Find(w, "Mineral Name", "QUAR"))
+        Assert.Equal({"Quartz"}, Listed(w))
+        Assert.Equal({NoMatches}, Find(w, "Mineral Name", "Quartz's"))
+        Dim said As List(Of String) = Find(w, "Colour", "Red")
+        Assert.Equal(1, said.Count)
+        Assert.NotEqual(NoMatches, said(0))
+        Assert.Equal(All, Listed(w))
+    End Sub
+
+End Class
