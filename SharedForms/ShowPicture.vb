@@ -19,7 +19,7 @@ Public Class ShowPicture
 
     ' An empty name or a missing or unreadable file leaves the window empty, with no message.
     Private Sub LoadPicture()
-        Dim fileName As String = System.IO.Path.Combine(My.Application.Info.DirectoryPath, MinPict1)
+        Dim fileName As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, MinPict1)
         PictureBox1.ImageLocation = Nothing
         PictureBox1.Image = Nothing
         If MinPict1 = "" OrElse Not System.IO.File.Exists(fileName) Then Exit Sub

@@ -24,8 +24,9 @@ Friend Module TestSupport
     End Function
 
     ''' <summary>Runs a job; every modal window it opens (message boxes, dialogs) is closed
-    ''' from a timer. Returns what each box said: its message, or else its title.</summary>
-    Function CloseBoxesDuring(ByVal job As Action) As List(Of String)
+    ''' from a timer, or answered OK when accept is set. Returns what each box said: its
+    ''' message, or else its title.</summary>
+    Function CloseBoxesDuring(ByVal job As Action, Optional ByVal accept As Boolean = False) As List(Of String)
         Dim said As New List(Of String)
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
@@ -33,7 +34,7 @@ Friend Module TestSupport
                                        If f.Modal Then
                                            Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                                            said.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
-                                           f.Close()
+                                           If accept Then f.DialogResult = DialogResult.OK Else f.Close()
                                        End If
                                    Next
                                End Sub
@@ -45,6 +46,25 @@ Friend Module TestSupport
             timer.Dispose()
         End Try
         Return said
+    End Function
+
+    ''' <summary>The text of the first PDF that the printer stand-in writes to ~/PDF during a
+    ''' job, waited for; "" when none comes.</summary>
+    Function PrintedDuring(ByVal job As Action) As String
+        Dim folder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Directory.CreateDirectory(folder)
+        Dim before As New HashSet(Of String)(Directory.GetFiles(folder))
+        job()
+        Dim until As Date = Now.AddSeconds(60)
+        Do
+            Dim printed As String = Directory.GetFiles(folder, "*.pdf").FirstOrDefault(Function(f) Not before.Contains(f))
+            If printed IsNot Nothing Then
+                Threading.Thread.Sleep(1000)
+                Return StartSupport.Run("pdftotext", """" & printed & """ -")
+            End If
+            Threading.Thread.Sleep(250)
+        Loop While Now < until
+        Return ""
     End Function
 
     ''' <summary>Lets pending window messages run.</summary>

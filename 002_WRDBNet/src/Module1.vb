@@ -298,11 +298,7 @@ Module Module1
             Loop
             line = currentText.Text.Substring(pos, newline)
             [out].Write(line & vbCrLf)
-            If newline < splitat Then
-                pos += newline
-            Else
-                pos += newline
-            End If
+            pos += newline
             newline = splitat
             ' Once the rest of the paragraph fits before the next line break, it is written
             ' without further wrapping.
