@@ -751,40 +751,11 @@ Namespace econminDataSetTableAdapters
     ''' replace; by default it selects the whole table.
     ''' </summary>
     Public Class EconMin2TableAdapter
-        Inherits System.ComponentModel.Component
-
-        Private Const TableSelect As String = "SELECT * FROM [EconMin2]"
-        Private Const ConnectionString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\econmin.accdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-
-        Private _adapter As OleDb.OleDbDataAdapter
+        Inherits TableAdapterBase
 
         Public Sub New()
-            ClearBeforeFill = True
+            MyBase.New("EconMin2", "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\econmin.accdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
         End Sub
-
-        Friend ReadOnly Property Adapter() As OleDb.OleDbDataAdapter
-            Get
-                If _adapter Is Nothing Then
-                    _adapter = New OleDb.OleDbDataAdapter(TableSelect, ConnectionString)
-                End If
-                Return _adapter
-            End Get
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean
-
-        Public Function Fill(ByVal dataTable As econminDataSet.EconMin2DataTable) As Integer
-            If ClearBeforeFill Then dataTable.Clear()
-            Return Adapter.Fill(dataTable)
-        End Function
-
-        ' The command builder derives the insert, update and delete commands from a select of the
-        ' whole table, not from Adapter's, which the callers may have pointed at another table.
-        Public Function Update(ByVal dataTable As econminDataSet.EconMin2DataTable) As Integer
-            Using writer As New OleDb.OleDbDataAdapter(TableSelect, ConnectionString), builder As New OleDb.OleDbCommandBuilder(writer)
-                Return writer.Update(dataTable)
-            End Using
-        End Function
     End Class
 
     ''' <summary>
@@ -792,40 +763,11 @@ Namespace econminDataSetTableAdapters
     ''' replace; by default it selects the whole table.
     ''' </summary>
     Public Class OpticalTableAdapter
-        Inherits System.ComponentModel.Component
-
-        Private Const TableSelect As String = "SELECT * FROM [Optical]"
-        Private Const ConnectionString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\econmin.accdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-
-        Private _adapter As OleDb.OleDbDataAdapter
+        Inherits TableAdapterBase
 
         Public Sub New()
-            ClearBeforeFill = True
+            MyBase.New("Optical", "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\econmin.accdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
         End Sub
-
-        Friend ReadOnly Property Adapter() As OleDb.OleDbDataAdapter
-            Get
-                If _adapter Is Nothing Then
-                    _adapter = New OleDb.OleDbDataAdapter(TableSelect, ConnectionString)
-                End If
-                Return _adapter
-            End Get
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean
-
-        Public Function Fill(ByVal dataTable As econminDataSet.OpticalDataTable) As Integer
-            If ClearBeforeFill Then dataTable.Clear()
-            Return Adapter.Fill(dataTable)
-        End Function
-
-        ' The command builder derives the insert, update and delete commands from a select of the
-        ' whole table, not from Adapter's, which the callers may have pointed at another table.
-        Public Function Update(ByVal dataTable As econminDataSet.OpticalDataTable) As Integer
-            Using writer As New OleDb.OleDbDataAdapter(TableSelect, ConnectionString), builder As New OleDb.OleDbCommandBuilder(writer)
-                Return writer.Update(dataTable)
-            End Using
-        End Function
     End Class
 
 End Namespace

@@ -40,40 +40,11 @@ Namespace petrographicDataSetTableAdapters
     ''' callers may replace; by default it selects the whole table.
     ''' </summary>
     Public Class Igneous_RocksTableAdapter
-        Inherits System.ComponentModel.Component
-
-        Private Const TableSelect As String = "SELECT * FROM [Igneous Rocks]"
-        Private Const ConnectionString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\petrographic.accdb;Persist Security Info=True;Jet OLEDB:Database Password=<<database password>>"
-
-        Private _adapter As OleDb.OleDbDataAdapter
+        Inherits TableAdapterBase
 
         Public Sub New()
-            ClearBeforeFill = True
+            MyBase.New("Igneous Rocks", "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\petrographic.accdb;Persist Security Info=True;Jet OLEDB:Database Password=<<database password>>")
         End Sub
-
-        Friend ReadOnly Property Adapter() As OleDb.OleDbDataAdapter
-            Get
-                If _adapter Is Nothing Then
-                    _adapter = New OleDb.OleDbDataAdapter(TableSelect, ConnectionString)
-                End If
-                Return _adapter
-            End Get
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean
-
-        Public Function Fill(ByVal dataTable As petrographicDataSet.Igneous_RocksDataTable) As Integer
-            If ClearBeforeFill Then dataTable.Clear()
-            Return Adapter.Fill(dataTable)
-        End Function
-
-        ' The command builder derives the insert, update and delete commands from a select of the
-        ' whole table, not from Adapter's, which the callers may have pointed at another table.
-        Public Function Update(ByVal dataTable As petrographicDataSet.Igneous_RocksDataTable) As Integer
-            Using writer As New OleDb.OleDbDataAdapter(TableSelect, ConnectionString), builder As New OleDb.OleDbCommandBuilder(writer)
-                Return writer.Update(dataTable)
-            End Using
-        End Function
     End Class
 
 End Namespace

@@ -66,40 +66,11 @@ Namespace xrddbDataSetTableAdapters
     ''' it selects the whole XRAY table.
     ''' </summary>
     Public Class xrayTableAdapter
-        Inherits System.ComponentModel.Component
-
-        Private Const TableSelect As String = "SELECT * FROM [XRAY]"
-        Private Const ConnectionString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\xrddb.accdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD"
-
-        Private _adapter As OleDb.OleDbDataAdapter
+        Inherits TableAdapterBase
 
         Public Sub New()
-            ClearBeforeFill = True
+            MyBase.New("XRAY", "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\xrddb.accdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD")
         End Sub
-
-        Friend ReadOnly Property Adapter() As OleDb.OleDbDataAdapter
-            Get
-                If _adapter Is Nothing Then
-                    _adapter = New OleDb.OleDbDataAdapter(TableSelect, ConnectionString)
-                End If
-                Return _adapter
-            End Get
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean
-
-        Public Function Fill(ByVal dataTable As xrddbDataSet.xrayDataTable) As Integer
-            If ClearBeforeFill Then dataTable.Clear()
-            Return Adapter.Fill(dataTable)
-        End Function
-
-        ' The command builder derives the insert, update and delete commands from a select of the
-        ' whole table, not from Adapter's, which the callers may have pointed at another table.
-        Public Function Update(ByVal dataTable As xrddbDataSet.xrayDataTable) As Integer
-            Using writer As New OleDb.OleDbDataAdapter(TableSelect, ConnectionString), builder As New OleDb.OleDbCommandBuilder(writer)
-                Return writer.Update(dataTable)
-            End Using
-        End Function
     End Class
 
     ''' <summary>
@@ -107,43 +78,14 @@ Namespace xrddbDataSetTableAdapters
     ''' Minerals table.
     ''' </summary>
     Public Class MineralsTableAdapter
-        Inherits System.ComponentModel.Component
-
-        Private Const TableSelect As String = "SELECT * FROM [Minerals]"
-        Private Const ConnectionString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\xrddb.accdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD"
-
-        Private _adapter As OleDb.OleDbDataAdapter
+        Inherits TableAdapterBase
 
         Public Sub New()
-            ClearBeforeFill = True
+            MyBase.New("Minerals", "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\xrddb.accdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD")
         End Sub
 
-        Friend ReadOnly Property Adapter() As OleDb.OleDbDataAdapter
-            Get
-                If _adapter Is Nothing Then
-                    _adapter = New OleDb.OleDbDataAdapter(TableSelect, ConnectionString)
-                End If
-                Return _adapter
-            End Get
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean
-
-        Public Function Fill(ByVal dataTable As xrddbDataSet.MineralsDataTable) As Integer
-            If ClearBeforeFill Then dataTable.Clear()
-            Return Adapter.Fill(dataTable)
-        End Function
-
-        ' The command builder derives the insert, update and delete commands from a select of the
-        ' whole table, not from Adapter's, which the callers may have pointed at another table.
-        Public Function Update(ByVal dataTable As xrddbDataSet.MineralsDataTable) As Integer
-            Using writer As New OleDb.OleDbDataAdapter(TableSelect, ConnectionString), builder As New OleDb.OleDbCommandBuilder(writer)
-                Return writer.Update(dataTable)
-            End Using
-        End Function
-
         ' Saves the data set's Minerals table.
-        Public Function Update(ByVal dataSet As xrddbDataSet) As Integer
+        Public Overloads Function Update(ByVal dataSet As xrddbDataSet) As Integer
             Return Update(dataSet.Minerals)
         End Function
     End Class
