@@ -1,23 +1,24 @@
-Imports System.Reflection
-
 ''' <summary>001's Minerals window behind the licence check: one test a job, then the rules
-''' they rest on. Each test loads the window again first, so their order does not matter.</summary>
+''' they rest on. Each test opens a new window on its own copy of econmin.accdb.</summary>
 Public Class P001_MineralsTests
+    Implements IDisposable
 
-    Private Shared dbCopy As String
+    Private ReadOnly Db As String = UseCopyOf("001_econminnet", "econmin")
 
-    ''' <summary>The part's own default instance, shown once on a copy of the database, then
-    ''' loaded again (its Load handler) so each test starts from every record.</summary>
+    ''' <summary>The part's own default instance, shown, so its Load has run.</summary>
     Private Shared Function Loaded() As econminnet.Minerals
         Dim f As econminnet.Minerals = econminnet.My.MyProject.Forms.Minerals
-        If dbCopy Is Nothing Then
-            dbCopy = UseCopyOf("001_econminnet", "econmin")
-            f.Show()
-            Pump()
-        End If
-        GetType(Form).GetMethod("OnLoad", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {EventArgs.Empty})
+        f.Show()
+        Pump()
         Return f
     End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        econminnet.My.MyProject.Forms.QueryPhysical = Nothing
+        econminnet.My.MyProject.Forms.QueryOptical = Nothing
+        econminnet.My.MyProject.Forms.Minerals = Nothing
+        Pump()
+    End Sub
 
     ''' <summary>Opens a query window as the user does: its tab, then Query...</summary>
     Private Shared Sub Opened(ByVal f As econminnet.Minerals, ByVal tab As Integer, ByVal query As Button)
