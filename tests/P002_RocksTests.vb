@@ -2,7 +2,8 @@ Imports WRDBNet
 
 ''' <summary>002's Rocks window and its QueryPetro search window behind the licence check, as a
 ''' user works them: browse, search, Refresh, Print Record and Copy Record, then the rules the
-''' search rests on. Each test opens new windows on its own copy of petrographic.accdb.</summary>
+''' search rests on, and the picture and About windows it opens. Each test opens new windows
+''' on its own copy of petrographic.accdb.</summary>
 Public Class P002_RocksTests
     Implements IDisposable
 
@@ -26,6 +27,8 @@ Public Class P002_RocksTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         WRDBNet.My.MyProject.Forms.QueryPetro = Nothing
+        WRDBNet.My.MyProject.Forms.ShowPicture = Nothing
+        WRDBNet.My.MyProject.Forms.AboutBox1 = Nothing
         WRDBNet.My.MyProject.Forms.Rocks = Nothing
         Pump()
     End Sub
@@ -145,6 +148,38 @@ Public Class P002_RocksTests
         q.Button2.PerformClick()
         q.TextBox1.Text = "Granite's"
         Assert.Equal({NoMatches}, CloseBoxesDuring(Sub() q.Button1.PerformClick()))
+    End Sub
+
+    ' The shared windows as this window opens them.
+
+    <Fact>
+    Public Sub ImageButtonsShowTheRecordsPictureAndTheNextRecordReplacesIt()
+        Dim w As Rocks = Window()
+        w.Grid1.Cell(1, 1).SetFocus()
+        w.Button1.PerformClick()
+        Pump()
+        Dim picture As ShowPicture = WRDBNet.My.MyProject.Forms.ShowPicture
+        Assert.True(picture.Visible)
+        Assert.NotNull(picture.PictureBox1.Image)
+        Assert.Equal(w.TextBox9.Text, Path.GetFileName(picture.PictureBox1.ImageLocation))
+        Dim first As Image = picture.PictureBox1.Image
+
+        w.Grid1.Cell(2, 1).SetFocus()
+        w.Button2.PerformClick()
+        Pump()
+        Assert.Equal(w.TextBox10.Text, Path.GetFileName(picture.PictureBox1.ImageLocation))
+        Assert.NotSame(first, picture.PictureBox1.Image)
+        Assert.False(LoadImage1 Or LoadImage2)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsThisProgramsTitleAndVersion()
+        Dim w As Rocks = Window()
+        w.AboutToolStripMenuItem.PerformClick()
+        Pump()
+        Dim about As AboutBox1 = WRDBNet.My.MyProject.Forms.AboutBox1
+        Assert.Equal("Petrographic Rocks", about.LabelTitle.Text)
+        Assert.Equal("Version 2.0.0.0", about.LabelVersion.Text)
     End Sub
 
 End Class

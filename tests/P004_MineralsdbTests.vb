@@ -1,8 +1,9 @@
+Imports Mono.Data.Sqlite
 Imports Minnet
 
 ''' <summary>004's minerals window behind the licence check, as a user works it: the list,
-''' Find on each field, Refresh, the navigator, then the rules Find rests on. Each test opens a
-''' new window on its own copy of minerals.accdb.</summary>
+''' Find on each field, Refresh, the navigator, the rules Find rests on, File > Print and Save
+''' Changes. Each test opens a new window on its own copy of minerals.accdb.</summary>
 Public Class P004_MineralsdbTests
     Implements IDisposable
 
@@ -94,6 +95,36 @@ Public Class P004_MineralsdbTests
         Assert.Equal(1, said.Count)
         Assert.NotEqual(NoMatches, said(0))
         Assert.Equal(All, Listed(w))
+    End Sub
+
+    ' What the window hands on to the grid's printing and the data layer.
+
+    <Fact>
+    Public Sub PrintAfterPageSetupPutsTheShownCellsOnThePage()
+        Dim w As mineralsdb = Window()
+        Dim printed As String = PrintedDuring(Sub() CloseBoxesDuring(Sub() w.PrintToolStripMenuItem.PerformClick(), accept:=True))
+        For Each shown As String In {"Mineral Name", "Crystal System", "Calcite", "Galena", "Halite", "Orthoclase", "Pyrite", "Quartz", "FeS2", "Isometric"}
+            Assert.Contains(shown, printed)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SaveChangesWritesTheEditedRowBack()
+        Dim w As mineralsdb = Window()
+        w.TrueToolStripMenuItem.PerformClick()
+        Assert.False(w.Grid1.Locked)
+        Dim pyrite As DataRow = w.MineralsDataSet.Minerals.Select("[Mineral Name] = 'Pyrite'")(0)
+        pyrite("Formula") = "FeS2 (cubic)"
+        w.SaveChangesToolStripMenuItem.PerformClick()
+        Using c As New SqliteConnection("Data Source=" & Db)
+            c.Open()
+            Using read As New SqliteCommand("SELECT [Formula] FROM [Minerals] WHERE [Mineral Name] = @name", c)
+                read.Parameters.AddWithValue("@name", "Pyrite")
+                Assert.Equal("FeS2 (cubic)", CStr(read.ExecuteScalar()))
+                read.Parameters("@name").Value = "Galena"
+                Assert.Equal("PbS", CStr(read.ExecuteScalar()))
+            End Using
+        End Using
     End Sub
 
 End Class
