@@ -12,9 +12,11 @@ fi
 command -v dotnet >/dev/null || { echo "setup.sh: the .NET SDK (dotnet) is needed" >&2; exit 1; }
 
 # The printer stand-in.
-if ! lpstat -r >/dev/null 2>&1; then
+# (lpstat -r ends with 0 also when it says "scheduler is not running").
+running() { lpstat -r 2>/dev/null | grep -qx "scheduler is running"; }
+if ! running; then
     (service cups start || /usr/sbin/cupsd) >/dev/null 2>&1 || true
-    for i in $(seq 1 30); do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
+    for i in $(seq 1 30); do running && break; sleep 1; done
 fi
 if ! lpstat -p PDF >/dev/null 2>&1; then
     lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd
