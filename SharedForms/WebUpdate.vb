@@ -30,10 +30,7 @@ Public Class WebUpdate
     ' Opens the page through the shell, as the web menu items do. A failure only resets the cursor.
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         On Error GoTo Err
-        Dim newProc As New System.Diagnostics.Process()
-        newProc.StartInfo.UseShellExecute = True
-        newProc.StartInfo.FileName = LinkLabel1.Text
-        Process.Start("xdg-open", """" & newProc.StartInfo.FileName & """")
+        OpenWithShell(LinkLabel1.Text)
         Exit Sub
 Err:
         Cursor.Current = Cursors.Default

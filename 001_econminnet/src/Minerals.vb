@@ -424,7 +424,7 @@ Err:
         ' of running it as an executable.
         newProc.StartInfo.UseShellExecute = True
         newProc.StartInfo.FileName = "https://www.mineral-home.example"
-        Process.Start("xdg-open", """" & newProc.StartInfo.FileName & """")
+        OpenWithShell(newProc.StartInfo.FileName)
         Exit Sub
 Err:
         Cursor.Current = Cursors.Default
@@ -623,7 +623,7 @@ Err:
         ' Opens the database file with whatever program is registered for it, from the application
         ' folder.
         newProc.StartInfo.FileName = System.IO.Path.Combine(strStartupPath, "econmin.accdb")
-        Process.Start("xdg-open", """" & newProc.StartInfo.FileName & """")
+        OpenWithShell(newProc.StartInfo.FileName)
         Exit Sub
 Err:
         Cursor.Current = Cursors.Default
@@ -643,7 +643,7 @@ Err:
         Dim newProc As New System.Diagnostics.Process()
         newProc.StartInfo.UseShellExecute = True
         newProc.StartInfo.FileName = "http://www.mindat.org"
-        Process.Start("xdg-open", """" & newProc.StartInfo.FileName & """")
+        OpenWithShell(newProc.StartInfo.FileName)
         Exit Sub
 Err:
         Cursor.Current = Cursors.Default
@@ -655,7 +655,7 @@ Err:
         Dim newProc As New System.Diagnostics.Process()
         newProc.StartInfo.UseShellExecute = True
         newProc.StartInfo.FileName = "http://www.rruff.info"
-        Process.Start("xdg-open", """" & newProc.StartInfo.FileName & """")
+        OpenWithShell(newProc.StartInfo.FileName)
         Exit Sub
 Err:
         Cursor.Current = Cursors.Default
@@ -667,7 +667,7 @@ Err:
         Dim newProc As New System.Diagnostics.Process()
         newProc.StartInfo.UseShellExecute = True
         newProc.StartInfo.FileName = "http://www.webmineral.com"
-        Process.Start("xdg-open", """" & newProc.StartInfo.FileName & """")
+        OpenWithShell(newProc.StartInfo.FileName)
         Exit Sub
 Err:
         Cursor.Current = Cursors.Default
@@ -680,7 +680,7 @@ Err:
         ' A bare file name is resolved against the current directory, not the application folder
         ' as with the help file.
         newProc.StartInfo.FileName = "IMA_Master_List.pdf"
-        Process.Start("xdg-open", """" & newProc.StartInfo.FileName & """")
+        OpenWithShell(newProc.StartInfo.FileName)
         Exit Sub
 Err:
         Cursor.Current = Cursors.Default
@@ -697,7 +697,7 @@ Err:
         ' Opens whatever the Link field holds, whether a URL or a path. An empty field makes Start
         ' fail, which the handler ignores.
         newProc.StartInfo.FileName = TextBox46.Text
-        Process.Start("xdg-open", """" & newProc.StartInfo.FileName & """")
+        OpenWithShell(newProc.StartInfo.FileName)
         Exit Sub
 Err:
         Cursor.Current = Cursors.Default

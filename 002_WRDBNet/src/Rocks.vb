@@ -173,7 +173,7 @@ HandleErr:
         Dim MyProcess2 As New System.Diagnostics.Process
         MyProcess2.StartInfo.UseShellExecute = True
         MyProcess2.StartInfo.FileName = "https://www.rockdb-home.example"
-        Process.Start("xdg-open", """" & MyProcess2.StartInfo.FileName & """")
+        OpenWithShell(MyProcess2.StartInfo.FileName)
         Exit Sub
 HandleErr:
         Cursor.Current = Cursors.Default
@@ -329,7 +329,7 @@ HandleError:
         MyProcess2.StartInfo.UseShellExecute = True
         ' The database file is opened with whatever application is associated with .accdb.
         MyProcess2.StartInfo.FileName = System.IO.Path.Combine(strPath, "petrographic.accdb")
-        Process.Start("xdg-open", """" & MyProcess2.StartInfo.FileName & """")
+        OpenWithShell(MyProcess2.StartInfo.FileName)
         Exit Sub
 HandleErr:
         Cursor.Current = Cursors.Default
@@ -345,7 +345,7 @@ HandleErr:
         Dim MyProcess2 As New System.Diagnostics.Process
         MyProcess2.StartInfo.UseShellExecute = True
         MyProcess2.StartInfo.FileName = "http://www.mindat.org"
-        Process.Start("xdg-open", """" & MyProcess2.StartInfo.FileName & """")
+        OpenWithShell(MyProcess2.StartInfo.FileName)
         Exit Sub
 HandleErr:
         Cursor.Current = Cursors.Default
@@ -356,7 +356,7 @@ HandleErr:
         Dim MyProcess2 As New System.Diagnostics.Process
         MyProcess2.StartInfo.UseShellExecute = True
         MyProcess2.StartInfo.FileName = "http://www.rruff.info"
-        Process.Start("xdg-open", """" & MyProcess2.StartInfo.FileName & """")
+        OpenWithShell(MyProcess2.StartInfo.FileName)
         Exit Sub
 HandleErr:
         Cursor.Current = Cursors.Default
@@ -367,7 +367,7 @@ HandleErr:
         Dim MyProcess2 As New System.Diagnostics.Process
         MyProcess2.StartInfo.UseShellExecute = True
         MyProcess2.StartInfo.FileName = "http://www.webmineral.com"
-        Process.Start("xdg-open", """" & MyProcess2.StartInfo.FileName & """")
+        OpenWithShell(MyProcess2.StartInfo.FileName)
         Exit Sub
 HandleErr:
         Cursor.Current = Cursors.Default
@@ -384,7 +384,7 @@ HandleErr:
         ' A bare file name is resolved against the current working directory, not the executable's
         ' folder.
         MyProcess2.StartInfo.FileName = "IMA_Master_List.pdf"
-        Process.Start("xdg-open", """" & MyProcess2.StartInfo.FileName & """")
+        OpenWithShell(MyProcess2.StartInfo.FileName)
         Exit Sub
 HandleErr:
         Cursor.Current = Cursors.Default
@@ -402,7 +402,7 @@ HandleErr:
         ' Because TextBox11 is editable, this launches whatever it currently holds. An empty value
         ' makes Start raise an error, which is caught below.
         MyProcess2.StartInfo.FileName = TextBox11.Text
-        Process.Start("xdg-open", """" & MyProcess2.StartInfo.FileName & """")
+        OpenWithShell(MyProcess2.StartInfo.FileName)
         Exit Sub
 HandleErr:
         Cursor.Current = Cursors.Default

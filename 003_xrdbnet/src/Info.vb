@@ -126,7 +126,7 @@ Public Class Info
         proc.StartInfo.UseShellExecute = True
         ' The database file is looked for in the application folder.
         proc.StartInfo.FileName = System.IO.Path.Combine(datafile, "xrddb.accdb")
-        Process.Start("xdg-open", """" & proc.StartInfo.FileName & """")
+        OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 1:
         Cursor.Current = Cursors.Default
@@ -150,7 +150,7 @@ Public Class Info
         articlelink = articlelink(0).Split("-")
         proc.StartInfo.UseShellExecute = True
         proc.StartInfo.FileName = LCase(articlelink(0))
-        Process.Start("xdg-open", """" & proc.StartInfo.FileName & """")
+        OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 1:
         Cursor.Current = Cursors.Default

@@ -484,7 +484,7 @@ errhand:
             .UseShellExecute = True
             .FileName = System.IO.Path.Combine(executablePath, "xrddb.accdb")
         End With
-        Process.Start("xdg-open", """" & MyProcess.StartInfo.FileName & """")
+        OpenWithShell(MyProcess.StartInfo.FileName)
 
         Exit Sub
 errhand:
@@ -510,7 +510,7 @@ errhand:
 
         MyProcess.StartInfo.UseShellExecute = True
         MyProcess.StartInfo.FileName = "http://www.mindat.org"
-        Process.Start("xdg-open", """" & MyProcess.StartInfo.FileName & """")
+        OpenWithShell(MyProcess.StartInfo.FileName)
 
         Exit Sub
 errhand:
@@ -524,7 +524,7 @@ errhand:
 
         MyProcess.StartInfo.UseShellExecute = True
         MyProcess.StartInfo.FileName = "http://www.rruff.info"
-        Process.Start("xdg-open", """" & MyProcess.StartInfo.FileName & """")
+        OpenWithShell(MyProcess.StartInfo.FileName)
 
         Exit Sub
 errhand:
@@ -538,7 +538,7 @@ errhand:
 
         MyProcess.StartInfo.UseShellExecute = True
         MyProcess.StartInfo.FileName = "http://www.webmineral.com"
-        Process.Start("xdg-open", """" & MyProcess.StartInfo.FileName & """")
+        OpenWithShell(MyProcess.StartInfo.FileName)
 
         Exit Sub
 errhand:
@@ -554,7 +554,7 @@ errhand:
         ' This name has no folder, so it is looked up from the current working directory, not from
         ' the executable's folder used for help and the database.
         MyProcess.StartInfo.FileName = "IMA_Master_List.pdf"
-        Process.Start("xdg-open", """" & MyProcess.StartInfo.FileName & """")
+        OpenWithShell(MyProcess.StartInfo.FileName)
 
         Exit Sub
 errhand:

@@ -307,7 +307,7 @@ err_I:
         ' associated, the error goes to err_B1.
         proc.StartInfo.UseShellExecute = True
         proc.StartInfo.FileName = "https://www.mineral-homepage.example"
-        Process.Start("xdg-open", """" & proc.StartInfo.FileName & """")
+        OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 err_B1:
         Cursor.Current = Cursors.Default
@@ -319,7 +319,7 @@ err_B1:
         proc.StartInfo.UseShellExecute = True
         ' The shell opens the database file with whatever program is associated with .accdb.
         proc.StartInfo.FileName = System.IO.Path.Combine(dDir, "minerals.accdb")
-        Process.Start("xdg-open", """" & proc.StartInfo.FileName & """")
+        OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 
 err_B2:
@@ -335,7 +335,7 @@ err_B2:
         Dim proc As New System.Diagnostics.Process()
         proc.StartInfo.UseShellExecute = True
         proc.StartInfo.FileName = "http://www.mindat.org"
-        Process.Start("xdg-open", """" & proc.StartInfo.FileName & """")
+        OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 
 err_010:
@@ -347,7 +347,7 @@ err_010:
         Dim proc As New System.Diagnostics.Process()
         proc.StartInfo.UseShellExecute = True
         proc.StartInfo.FileName = "http://www.rruff.info"
-        Process.Start("xdg-open", """" & proc.StartInfo.FileName & """")
+        OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 err_B1:
         Cursor.Current = Cursors.Default
@@ -358,7 +358,7 @@ err_B1:
         Dim proc As New System.Diagnostics.Process()
         proc.StartInfo.UseShellExecute = True
         proc.StartInfo.FileName = "http://www.webmineral.com"
-        Process.Start("xdg-open", """" & proc.StartInfo.FileName & """")
+        OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 err_B1:
         Cursor.Current = Cursors.Default
@@ -370,7 +370,7 @@ err_B1:
         ' A bare file name resolves against the current working directory, not
         ' My.Application.Info.DirectoryPath as the help file and database do.
         proc.StartInfo.FileName = "IMA_Master_List.pdf"
-        Process.Start("xdg-open", """" & proc.StartInfo.FileName & """")
+        OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 err_B1:
         Cursor.Current = Cursors.Default
@@ -400,7 +400,7 @@ err_B1:
         'incase there are many lower is needed
         proc.StartInfo.FileName = LCase(strVilles(0))
 
-        Process.Start("xdg-open", """" & proc.StartInfo.FileName & """")
+        OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 ' An empty cell or a failed launch lands here; the error is dropped and only the cursor is reset.
 err_02:
