@@ -65,12 +65,17 @@ Public Class P001_MineralsTests
         Dim q = econminnet.My.MyProject.Forms.QueryPhysical
         Opened(f, 0, f.Button3)
         q.Button2.PerformClick()
-        q.TextBox4.Text = "S"
+        Dim before As String = f.TextBox1.Text
+        q.TextBox4.Text = "Fe"
         Assert.Empty(CloseBoxesDuring(Sub() q.Button1.PerformClick()))
-        Dim expected As Integer = Count(f.EconminDataSet.EconMin2, "Formula", "S")
+        Dim expected As Integer = Count(f.EconminDataSet.EconMin2, "Formula", "Fe")
         Assert.InRange(expected, 1, f.EconminDataSet.EconMin2.Rows.Count - 1)
         Assert.Equal(expected & " Matches", f.TextBox20.Text)
-        Assert.All(f.BindingSource1.List.Cast(Of DataRowView)(), Sub(r) Assert.Contains("s", CStr(r("Formula")).ToLower()))
+        Assert.All(f.BindingSource1.List.Cast(Of DataRowView)(), Sub(r) Assert.Contains("fe", CStr(r("Formula")).ToLower()))
+        ' Row 1 stays active with another record under it: the fields follow.
+        Assert.NotEqual(before, Names(f.BindingSource1)(0))
+        Assert.Equal(Names(f.BindingSource1)(0), f.TextBox1.Text)
+        Assert.Equal(f.Grid1.Cell(1, 20).Text, f.TextBox19.Text)
     End Sub
 
     <Fact>

@@ -63,6 +63,8 @@ Public Class P002_RocksTests
         Assert.Empty(CloseBoxesDuring(Sub() q.Button1.PerformClick()))
         Assert.Equal("1 Matches", w.TextBox20.Text)
         Assert.Equal({"Granite"}, Listed(w))
+        ' Row 1 stays active with Granite under it instead of Basalt: the record follows.
+        Assert.Equal({"Granite", "1"}, {w.TextBox1.Text, w.TextBox19.Text})
         q.Button2.PerformClick()
         Assert.Equal("", q.ComboBox1.Text & q.ComboBox4.Text)
         q.Button3.PerformClick()

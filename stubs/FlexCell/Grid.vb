@@ -193,6 +193,11 @@ Public Class Grid
             View.InvalidateRow(e.NewIndex)
         Else
             SyncView()
+            ' A reset list (a new Fill, DataSource, Filter or Sort) may put another record under
+            ' the active cell, which the grid then shows as the active cell again.
+            If e.ListChangedType = ListChangedType.Reset AndAlso Not mQuiet AndAlso mRow >= 1 Then
+                RaiseEvent RowColChange(Me, New RowColChangeEventArgs(mRow, mCol))
+            End If
         End If
     End Sub
 
