@@ -32,9 +32,10 @@ Public Class ShowPicture
     ' Prints the picture centred in the page margins, shrunk to fit them when it is larger.
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim img As Image = PictureBox1.Image
-        ' The page unit is a hundredth of an inch.
-        Dim w As Single = img.Width * 100.0F / img.HorizontalResolution
-        Dim h As Single = img.Height * 100.0F / img.VerticalResolution
+        ' The page unit is a hundredth of an inch. A picture stored without a resolution reads
+        ' 0 dpi; it is taken as 96 dpi, as Windows does.
+        Dim w As Single = img.Width * 100.0F / If(img.HorizontalResolution > 0, img.HorizontalResolution, 96)
+        Dim h As Single = img.Height * 100.0F / If(img.VerticalResolution > 0, img.VerticalResolution, 96)
         Dim scale As Single = Math.Min(1.0F, Math.Min(e.MarginBounds.Width / w, e.MarginBounds.Height / h))
         Dim picture_bounds As New RectangleF(0, 0, w * scale, h * scale)
         CenterPictureInMargins(e.Graphics, picture_bounds, e.MarginBounds)

@@ -174,6 +174,20 @@ Public Class P002_RocksTests
         Assert.False(LoadImage1 Or LoadImage2)
     End Sub
 
+    ''' <summary>The placeholder pictures are stored without a resolution (Mono reads 0 dpi);
+    ''' Print still puts the picture on the page.</summary>
+    <Fact>
+    Public Sub PicturePrintPutsThePictureOnThePage()
+        Dim w As Rocks = Window()
+        w.Button1.PerformClick()
+        Pump()
+        Dim picture As ShowPicture = WRDBNet.My.MyProject.Forms.ShowPicture
+        Assert.Equal(0.0F, picture.PictureBox1.Image.HorizontalResolution)
+        Dim images As String() = PrintedDuring(Sub() picture.Button1.PerformClick(), listImages:=True).Split(ControlChars.Lf)
+        ' Two heading lines, then a line an image.
+        Assert.Equal(3, images.Length)
+    End Sub
+
     <Fact>
     Public Sub AboutShowsThisProgramsTitleAndVersion()
         Dim w As Rocks = Window()

@@ -49,8 +49,8 @@ Friend Module TestSupport
     End Function
 
     ''' <summary>The text of the first PDF that the printer stand-in writes to ~/PDF during a
-    ''' job, waited for; "" when none comes.</summary>
-    Function PrintedDuring(ByVal job As Action) As String
+    ''' job, or with listImages the list of its images, waited for; "" when none comes.</summary>
+    Function PrintedDuring(ByVal job As Action, Optional ByVal listImages As Boolean = False) As String
         Dim folder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Directory.CreateDirectory(folder)
         Dim before As New HashSet(Of String)(Directory.GetFiles(folder))
@@ -60,6 +60,7 @@ Friend Module TestSupport
             Dim printed As String = Directory.GetFiles(folder, "*.pdf").FirstOrDefault(Function(f) Not before.Contains(f))
             If printed IsNot Nothing Then
                 Threading.Thread.Sleep(1000)
+                If listImages Then Return StartSupport.Run("pdfimages", "-list """ & printed & """")
                 Return StartSupport.Run("pdftotext", """" & printed & """ -")
             End If
             Threading.Thread.Sleep(250)
