@@ -102,7 +102,7 @@ Public Class P003_XrddbTests
     End Sub
 
     <Fact>
-    Public Sub MoreInfoShowsTheMineralAndAfterCloseTheNextOne()
+    Public Sub MoreInfoShowsTheMineralAndThenTheNextOneWithInfoClosedOrOpen()
         Dim w As Xrddb = Window()
         Assert.Empty(MoreInfo(w, "Halite"))
         Dim i As Info = xrdbnet.My.MyProject.Forms.Info
@@ -115,6 +115,11 @@ Public Class P003_XrddbTests
         i = xrdbnet.My.MyProject.Forms.Info
         Assert.Equal("1 Matches", i.Label4.Text)
         Assert.Equal("Pyrite", i.Grid1.Cell(1, 1).Text)
+        ' Again while Info is open: it shows the mineral selected now.
+        Assert.Empty(MoreInfo(w, "Halite"))
+        i = xrdbnet.My.MyProject.Forms.Info
+        Assert.Equal("1 Matches", i.Label4.Text)
+        Assert.Equal("Halite", i.Grid1.Cell(1, 1).Text)
     End Sub
 
     <Fact>

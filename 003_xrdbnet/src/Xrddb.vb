@@ -393,6 +393,8 @@ errhand:
         ' is shown.
         Searchterm4 = Grid1.Cell(Grid1.ActiveCell.Row, 7).Text
         Searchterm4 = Mid(Searchterm4, 1, 6)
+        ' An open Info is closed, so a fresh one loads for the new term.
+        Info.Close()
         Info.Show()
     End Sub
 
