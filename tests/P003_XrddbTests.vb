@@ -20,6 +20,7 @@ Public Class P003_XrddbTests
     Public Sub Dispose() Implements IDisposable.Dispose
         xrdbnet.My.MyProject.Forms.Info = Nothing
         xrdbnet.My.MyProject.Forms.Xrddb = Nothing
+        Pump()
     End Sub
 
     ''' <summary>The names the grid lists in its column col, rows 1 to count.</summary>

@@ -33,6 +33,7 @@ Public Class P005_MineralsTests
         Rfminnet.My.MyProject.Forms.QueryPhysical = Nothing
         Rfminnet.My.MyProject.Forms.QueryOptical = Nothing
         Rfminnet.My.MyProject.Forms.Minerals = Nothing
+        Pump()
     End Sub
 
     ''' <summary>Each row of the query, its fields joined by "|", read through a new connection.</summary>
