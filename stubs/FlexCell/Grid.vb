@@ -51,7 +51,8 @@ Public Class Grid
         End Property
     End Class
 
-    ''' <summary>Raised when the active cell changes by mouse, keyboard or SetFocus.</summary>
+    ''' <summary>Raised when the active cell changes by mouse, keyboard or SetFocus, and when the
+    ''' bound list is reset with rows under it.</summary>
     Public Event RowColChange(ByVal sender As Object, ByVal e As RowColChangeEventArgs)
 
     ' Mask and DecimalLength of one data column, kept in the DataGridView column's Tag.
