@@ -115,9 +115,10 @@ Module Module1
         'This routine averages text lines to around the specified length
 
         While (startIndex < currentText.Text.Length)
-            ' This holds the absolute index of the next CRLF, not a length. It is -1 when none is
-            ' left, which makes the test below negative and so always true.
+            ' This holds the absolute index of the next CRLF, not a length. When none is left, the
+            ' text's end stands for it, so a long last paragraph is wrapped too.
             currentLineSize = currentText.Text.IndexOf(vbCrLf, startIndex)
+            If currentLineSize = -1 Then currentLineSize = currentText.Text.Length
 
             ' When the rest of this line is under 86 characters, it is written unchanged and not
             ' wrapped. This happens at the ends of paragraphs and for the final text.
@@ -126,7 +127,7 @@ Module Module1
                 'This can occur at the end of paragraphs
                 Dim aLine As String
 
-                If (currentLineSize = -1) Then
+                If (currentLineSize = currentText.Text.Length) Then
                     'read remainder of text
                     aLine = currentText.Text.Substring(startIndex, currentText.Text.Length - startIndex)
                     tStream.Write(aLine)
@@ -143,34 +144,31 @@ Module Module1
             End If
 
             ' Full 86-character windows are cut while a whole window still ends at or before the
-            ' CRLF. Whatever is shorter is written by the code after this loop.
+            ' CRLF or the text's end. Whatever is shorter is written by the code after this loop.
             While ((actualLineSize + startIndex) <= currentLineSize)
 
                 ' The width shrinks until the window ends on a space, so the space is kept as the
                 ' last character of the written line. For example, with a space at offset 79, an
-                ' 80-character line is written.
+                ' 80-character line is written. A window without a space is cut at the full width.
                 While (currentText.Text.Substring(startIndex + actualLineSize - 1, 1) <> " ")
                     ' decrease the actualLineSize Until at the end of a word
                     actualLineSize -= 1
+                    If actualLineSize = 0 Then actualLineSize = WantedLineSize : Exit While
                 End While
 
                 Dim aLine As String = currentText.Text.Substring(startIndex, actualLineSize)
                 tStream.Write(aLine & vbCrLf)
 
-                If (actualLineSize < WantedLineSize) Then
-                    ' The trailing space is already part of the written line, so the next line
-                    ' starts right after it. For example, 0 becomes 80.
-                    startIndex += actualLineSize
-                Else
-                    startIndex += (actualLineSize + 1) 'add one to skip the CRLF
-                End If
+                ' The trailing space (or the full-width cut) is already part of the written line,
+                ' so the next line starts right after it. For example, 0 becomes 80.
+                startIndex += actualLineSize
 
                 ' Each new window starts again at the full width.
                 actualLineSize = WantedLineSize 'reset the actualLineSize
             End While
 
             ' This is the tail of the line, shorter than a full window. It gets no added break
-            ' because its own CR/LF follows.
+            ' because its own CR/LF follows, or the text ends.
             Dim bLine As String = currentText.Text.Substring(startIndex, currentLineSize - startIndex)
             tStream.Write(bLine)
             startIndex = currentLineSize + 1
