@@ -285,8 +285,11 @@ Module Module1
         ' The UPDATE runs here on its own open and close of the connection, before the grid is
         ' reloaded.
         MyCommand.Connection.Open()
-        MyCommand.ExecuteNonQuery()
-        MyCommand.Connection.Close()
+        Try
+            MyCommand.ExecuteNonQuery()
+        Finally
+            MyCommand.Connection.Close()
+        End Try
 
         dataad.SelectCommand = MyCommand
 
