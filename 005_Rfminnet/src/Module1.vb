@@ -230,7 +230,11 @@ Module Module1
         MyCommand.CommandText = strQuery
         dataad.SelectCommand = MyCommand
 
+        ' A failing GetData shows its error and leaves the old list bound. That list is no search
+        ' result, so the search stops here.
+        Dim oldSource As Object = Minerals.BindingSource1.DataSource
         GetData(strQuery)
+        If Minerals.BindingSource1.DataSource Is oldSource Then Exit Sub
 
         ' With no matches, the grid falls back to the whole table through the typed table adapter,
         ' and the count reads "Records" instead of "Matches".
@@ -340,7 +344,11 @@ Module Module1
         MyCommand.CommandText = strQuery
         dataad3.SelectCommand = MyCommand
 
+        ' A failing GetData2 shows its error and leaves the old list bound. That list is no search
+        ' result, so the search stops here.
+        Dim oldSource As Object = Minerals.BindingSource2.DataSource
         GetData2(strQuery)
+        If Minerals.BindingSource2.DataSource Is oldSource Then Exit Sub
 
         If Minerals.BindingSource2.Count = 0 Then
             MsgBox("No Matches, Try Entering Different Search Terms", MsgBoxStyle.Information, "No Matches")
