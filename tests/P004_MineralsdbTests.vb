@@ -127,4 +127,18 @@ Public Class P004_MineralsdbTests
         End Using
     End Sub
 
+    ''' <summary>Types a value into a cell of the grid (data row and column from 0).</summary>
+    Private Shared Sub Edit(ByVal w As mineralsdb, ByVal row As Integer, ByVal col As Integer, ByVal value As String)
+        w.Grid1.Controls.OfType(Of DataGridView)().First().Rows(row).Cells(col).Value = value
+    End Sub
+
+    <Fact>
+    Public Sub SaveChangesThatFailsSaysWhy()
+        Dim w As mineralsdb = Window()
+        w.TrueToolStripMenuItem.PerformClick()
+        Edit(w, 1, 3, "1") ' Galena gets Quartz's ID, a key already taken
+        Dim said As List(Of String) = CloseBoxesDuring(Sub() w.SaveChangesToolStripMenuItem.PerformClick())
+        Assert.Contains("constraint", Assert.Single(said))
+    End Sub
+
 End Class

@@ -168,13 +168,13 @@ err_B1:
         On Error GoTo err_I
         'I73 Save Changes
         If TrueToolStripMenuItem.Checked Then
-            ' Updates are written only while editing is switched on. Any error is dropped silently
-            ' by the handler below.
+            ' Updates are written only while editing is switched on. Any error is shown by the
+            ' handler below.
             MineralsTableAdapter.Update(MineralsDataSet.Minerals)
         End If
         Exit Sub
 err_I:
-
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error updating data")
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
