@@ -133,6 +133,21 @@ Public Class P004_MineralsdbTests
     End Sub
 
     <Fact>
+    Public Sub SaveChangesWritesAnEditOfTheFoundRowsAndRefreshShowsIt()
+        Dim w As mineralsdb = Window()
+        Find(w, "Mineral Name", "ite")
+        w.TrueToolStripMenuItem.PerformClick()
+        Edit(w, 2, 1, "FeS2 (cubic)") ' Pyrite's formula
+        Assert.Empty(CloseBoxesDuring(Sub() w.SaveChangesToolStripMenuItem.PerformClick()))
+        Using c As New SqliteConnection("Data Source=" & Db)
+            c.Open()
+            Assert.Equal("FeS2 (cubic)", CStr(New SqliteCommand("SELECT [Formula] FROM [Minerals] WHERE [ID] = '5'", c).ExecuteScalar()))
+        End Using
+        w.Button2.PerformClick()
+        Assert.Equal("FeS2 (cubic)", w.Grid1.Cell(5, 2).Text)
+    End Sub
+
+    <Fact>
     Public Sub SaveChangesThatFailsSaysWhy()
         Dim w As mineralsdb = Window()
         w.TrueToolStripMenuItem.PerformClick()

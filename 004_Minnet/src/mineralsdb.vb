@@ -171,6 +171,9 @@ err_B1:
             ' Updates are written only while editing is switched on. Any error is shown by the
             ' handler below.
             MineralsTableAdapter.Update(MineralsDataSet.Minerals)
+            ' A search shows its own table (see populateDataGrid); its edits are written too, and
+            ' the dataset's table is filled again so that Refresh shows what was saved.
+            If BindingSource1.DataSource IsNot MineralsDataSet.Minerals Then MineralsTableAdapter.Update(CType(BindingSource1.DataSource, DataTable)) : MineralsTableAdapter.Fill(MineralsDataSet.Minerals)
         End If
         Exit Sub
 err_I:
