@@ -370,9 +370,8 @@ err_B1:
         On Error GoTo err_B1
         Dim proc As New System.Diagnostics.Process()
         proc.StartInfo.UseShellExecute = True
-        ' A bare file name resolves against the current working directory, not
-        ' My.Application.Info.DirectoryPath as the help file and database do.
-        proc.StartInfo.FileName = "IMA_Master_List.pdf"
+        ' The list is opened from the application's folder, as the help file and database are.
+        proc.StartInfo.FileName = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "IMA_Master_List.pdf")
         OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 err_B1:
