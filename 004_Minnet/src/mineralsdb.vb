@@ -168,13 +168,16 @@ err_B1:
         On Error GoTo err_I
         'I73 Save Changes
         If TrueToolStripMenuItem.Checked Then
-            ' Updates are written only while editing is switched on. Any error is dropped silently
-            ' by the handler below.
+            ' Updates are written only while editing is switched on. Any error is shown by the
+            ' handler below.
             MineralsTableAdapter.Update(MineralsDataSet.Minerals)
+            ' A search shows its own table (see populateDataGrid); its edits are written too, and
+            ' the dataset's table is filled again so that Refresh shows what was saved.
+            If BindingSource1.DataSource IsNot MineralsDataSet.Minerals Then MineralsTableAdapter.Update(CType(BindingSource1.DataSource, DataTable)) : MineralsTableAdapter.Fill(MineralsDataSet.Minerals)
         End If
         Exit Sub
 err_I:
-
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error updating data")
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -367,9 +370,8 @@ err_B1:
         On Error GoTo err_B1
         Dim proc As New System.Diagnostics.Process()
         proc.StartInfo.UseShellExecute = True
-        ' A bare file name resolves against the current working directory, not
-        ' My.Application.Info.DirectoryPath as the help file and database do.
-        proc.StartInfo.FileName = "IMA_Master_List.pdf"
+        ' The list is opened from the application's folder, as the help file and database are.
+        proc.StartInfo.FileName = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "IMA_Master_List.pdf")
         OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 err_B1:
