@@ -114,6 +114,19 @@ Public Class P002_RocksTests
         End Try
     End Sub
 
+    ''' <summary>A word longer than a line is cut at the full width, and a last paragraph with
+    ''' no line break after it is wrapped too.</summary>
+    <Fact>
+    Public Sub WrapCutsAWordLongerThanALineAndTheLastParagraph()
+        Using box As New RichTextBox()
+            box.Text = New String("x"c, 90) & " Zebra" & vbCrLf & String.Join(" ", Enumerable.Repeat("basalt", 20))
+            Dim file As String = Path.GetTempFileName()
+            SetupForPrint(box, file)
+            Dim lines As String() = IO.File.ReadAllText(file).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+            Assert.Equal({New String("x"c, 86), "xxxx Zebra", String.Concat(Enumerable.Repeat("basalt ", 12)), String.Join(" ", Enumerable.Repeat("basalt", 8))}, lines)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CopyRecordPutsTheRecordOnTheClipboard()
         Dim w As Rocks = Window()

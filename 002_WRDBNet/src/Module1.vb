@@ -281,8 +281,9 @@ Module Module1
         pos = 0
         Do While pos < currentText.Text.Length()
             nextnewline = currentText.Text.IndexOf(vbCrLf, pos)
+            If nextnewline = -1 Then nextnewline = currentText.Text.Length
             If nextnewline - pos < splitat Then
-                If nextnewline = -1 Then
+                If nextnewline = currentText.Text.Length Then
                     line = currentText.Text.Substring(pos, currentText.Text.Length() - pos)
                     [out].Write(line)
                     Exit Do
@@ -292,9 +293,11 @@ Module Module1
                 [out].Write(line)
                 Continue Do
             End If
-            ' The line is cut at the last space, which stays at the end of the written line.
+            ' The line is cut at the last space, which stays at the end of the written line. A
+            ' line with no space is cut at the full width.
             Do Until currentText.Text.Substring(pos + newline - 1, 1) = " "
                 newline -= 1
+                If newline = 0 Then newline = splitat : Exit Do
             Loop
             line = currentText.Text.Substring(pos, newline)
             [out].Write(line & vbCrLf)
