@@ -1,3 +1,4 @@
+Imports Mono.Data.Sqlite
 Imports WRDBNet
 
 ''' <summary>002's Rocks window and its QueryPetro search window behind the licence check, as a
@@ -125,6 +126,35 @@ Public Class P002_RocksTests
             Dim lines As String() = IO.File.ReadAllText(file).Split({vbCrLf, vbLf}, StringSplitOptions.None)
             Assert.Equal({New String("x"c, 86), "xxxx Zebra", String.Concat(Enumerable.Repeat("basalt ", 12)), String.Join(" ", Enumerable.Repeat("basalt", 8))}, lines)
         End Using
+    End Sub
+
+    ''' <summary>Save Changes writes an edit made in a search's results, and says so when the
+    ''' database refuses an update.</summary>
+    <Fact>
+    Public Sub SaveChangesWritesEditedSearchResultsAndShowsARefusedUpdate()
+        Dim w As Rocks = Window()
+        Dim q As QueryPetro = Query(w)
+        q.ComboBox1.Text = "Igneous"
+        q.Button1.PerformClick()
+        w.TrueToolStripMenuItem.PerformClick()
+        Dim view As DataGridView = CType(w.Grid1.Controls(0), DataGridView)
+        view.CurrentCell = view(0, 0)
+        view.BeginEdit(True)
+        view.EditingControl.Text = "Basalt (olivine)"
+        view.EndEdit()
+        Assert.Empty(CloseBoxesDuring(Sub() w.SaveChangesToolStripMenuItem.PerformClick()))
+        Using c As New SqliteConnection("Data Source=" & Db)
+            c.Open()
+            Using read As New SqliteCommand("SELECT [Rock Name] FROM [Igneous Rocks] WHERE [ID] = '2'", c)
+                Assert.Equal("Basalt (olivine)", CStr(read.ExecuteScalar()))
+            End Using
+        End Using
+        w.Button4.PerformClick()
+        Assert.Equal("Basalt (olivine)", w.Grid1.Cell(1, 1).Text)
+        ' Granite takes Basalt's ID, the table's key.
+        w.PetrographicDataSet.Igneous_Rocks.Select("[Rock Name] = 'Granite'")(0)("ID") = "2"
+        Dim said As List(Of String) = CloseBoxesDuring(Sub() w.SaveChangesToolStripMenuItem.PerformClick())
+        Assert.Contains("UNIQUE", Assert.Single(said))
     End Sub
 
     <Fact>

@@ -209,8 +209,12 @@ HandleErr:
         ' nothing.
         If TrueToolStripMenuItem.Checked = True Then
             Me.Igneous_RocksTableAdapter.Update(PetrographicDataSet.Igneous_Rocks)
+            ' After a search the grid shows the search's own table, whose edits are saved too.
+            If BindingSource1.DataSource IsNot PetrographicDataSet.Igneous_Rocks Then Me.Igneous_RocksTableAdapter.Update(CType(BindingSource1.DataSource, DataTable)) : Me.Igneous_RocksTableAdapter.Fill(PetrographicDataSet.Igneous_Rocks)
         End If
+        Exit Sub
 HandleError:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error updating data")
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -318,8 +322,12 @@ HandleError:
         ' nothing.
         If TrueToolStripMenuItem.Checked = True Then
             Me.Igneous_RocksTableAdapter.Update(PetrographicDataSet.Igneous_Rocks)
+            ' After a search the grid shows the search's own table, whose edits are saved too.
+            If BindingSource1.DataSource IsNot PetrographicDataSet.Igneous_Rocks Then Me.Igneous_RocksTableAdapter.Update(CType(BindingSource1.DataSource, DataTable)) : Me.Igneous_RocksTableAdapter.Fill(PetrographicDataSet.Igneous_Rocks)
         End If
+        Exit Sub
 HandleError:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error updating data")
     End Sub
 
     Private Sub EditDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditDatabaseToolStripMenuItem.Click
