@@ -1,8 +1,7 @@
 Public Class QueryPetro
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Any error here or inside Query1 jumps straight to the end with no message, so a failed
-        ' search looks like nothing happened and the shared Search fields may be left partly
-        ' updated.
+        ' Any error here or inside Query1 jumps to the end, which shows its message. The shared
+        ' Search fields may then be left partly updated.
         On Error GoTo L0
 
         ' The Search fields are shared state read by Query1, so all of them must be set before the
@@ -44,7 +43,9 @@ Public Class QueryPetro
 
         ' Query1 takes no arguments and reads the Search fields set above.
         Call Query1()
+        Exit Sub
 L0:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error getting data")
     End Sub
 
     ''' <summary>
