@@ -389,9 +389,8 @@ HandleErr:
         On Error GoTo HandleErr
         Dim MyProcess2 As New System.Diagnostics.Process
         MyProcess2.StartInfo.UseShellExecute = True
-        ' A bare file name is resolved against the current working directory, not the executable's
-        ' folder.
-        MyProcess2.StartInfo.FileName = "IMA_Master_List.pdf"
+        ' The list is looked up next to the executable, not in the current directory.
+        MyProcess2.StartInfo.FileName = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "IMA_Master_List.pdf")
         OpenWithShell(MyProcess2.StartInfo.FileName)
         Exit Sub
 HandleErr:
