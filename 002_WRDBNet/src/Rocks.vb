@@ -209,8 +209,12 @@ HandleErr:
         ' nothing.
         If TrueToolStripMenuItem.Checked = True Then
             Me.Igneous_RocksTableAdapter.Update(PetrographicDataSet.Igneous_Rocks)
+            ' After a search the grid shows the search's own table, whose edits are saved too.
+            If BindingSource1.DataSource IsNot PetrographicDataSet.Igneous_Rocks Then Me.Igneous_RocksTableAdapter.Update(CType(BindingSource1.DataSource, DataTable)) : Me.Igneous_RocksTableAdapter.Fill(PetrographicDataSet.Igneous_Rocks)
         End If
+        Exit Sub
 HandleError:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error updating data")
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -318,8 +322,12 @@ HandleError:
         ' nothing.
         If TrueToolStripMenuItem.Checked = True Then
             Me.Igneous_RocksTableAdapter.Update(PetrographicDataSet.Igneous_Rocks)
+            ' After a search the grid shows the search's own table, whose edits are saved too.
+            If BindingSource1.DataSource IsNot PetrographicDataSet.Igneous_Rocks Then Me.Igneous_RocksTableAdapter.Update(CType(BindingSource1.DataSource, DataTable)) : Me.Igneous_RocksTableAdapter.Fill(PetrographicDataSet.Igneous_Rocks)
         End If
+        Exit Sub
 HandleError:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error updating data")
     End Sub
 
     Private Sub EditDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditDatabaseToolStripMenuItem.Click
@@ -381,9 +389,8 @@ HandleErr:
         On Error GoTo HandleErr
         Dim MyProcess2 As New System.Diagnostics.Process
         MyProcess2.StartInfo.UseShellExecute = True
-        ' A bare file name is resolved against the current working directory, not the executable's
-        ' folder.
-        MyProcess2.StartInfo.FileName = "IMA_Master_List.pdf"
+        ' The list is looked up next to the executable, not in the current directory.
+        MyProcess2.StartInfo.FileName = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "IMA_Master_List.pdf")
         OpenWithShell(MyProcess2.StartInfo.FileName)
         Exit Sub
 HandleErr:
