@@ -120,22 +120,25 @@ Module Module1
         charCount = maxCount
 
         Do While printCounter < currentText.Text.Length
-            ' A result of -1 means there is no further break, and the short-line branch then
-            ' writes the rest and stops.
+            ' With no further break the text's end is taken as the break, so a long last
+            ' paragraph is wrapped too, and the short-line branch then writes the rest and stops.
             lnBrk = currentText.Text.IndexOf(vbCrLf, printCounter)
+            If lnBrk = -1 Then lnBrk = currentText.Text.Length
             If (lnBrk - printCounter) >= maxCount Then
                 ' Keeps cutting while a full 86-character window still fits before the line break.
                 ' The shorter tail is written after this loop.
                 Do While (charCount + printCounter) <= lnBrk
                     ' Backs off from the 86th character to the last space in the window, so every
-                    ' written chunk ends on a space. Each 86-character window before a break must
-                    ' contain one.
+                    ' written chunk ends on a space. A window with no space is cut at the full
+                    ' width.
                     Do Until (currentText.Text.Substring(printCounter + charCount - 1, 1) = " ")
                         charCount -= 1
+                        If charCount = 0 Then charCount = maxCount : Exit Do
                     Loop
                     printThis = currentText.Text.Substring(printCounter, charCount)
                     objWriter.Write(printThis + vbCrLf)
-                    ' The chunk holds its trailing space, so the next start moves on by its length.
+                    ' The chunk holds its trailing space (or is a full-width cut), so the next start
+                    ' moves on by its length.
                     ' Example: a last space at offset 79 gives an 80-character chunk, and the
                     ' next start moves 80 further on.
                     printCounter += charCount
@@ -148,7 +151,7 @@ Module Module1
                 printCounter = lnBrk + 1
 
             Else
-                If lnBrk = -1 Then
+                If lnBrk = currentText.Text.Length Then
                     printThis = currentText.Text.Substring(printCounter, currentText.Text.Length - printCounter)
                     objWriter.Write(printThis)
                     Exit Do
