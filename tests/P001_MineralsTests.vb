@@ -1,3 +1,5 @@
+Imports Mono.Data.Sqlite
+
 ''' <summary>001's Minerals window behind the licence check: one test a job, then the rules
 ''' they rest on. Each test opens a new window on its own copy of econmin.accdb.</summary>
 Public Class P001_MineralsTests
@@ -30,6 +32,17 @@ Public Class P001_MineralsTests
 
     Private Shared Function Names(ByVal bs As BindingSource) As List(Of String)
         Return bs.List.Cast(Of DataRowView)().Select(Function(r) CStr(r("Mineral Name"))).ToList()
+    End Function
+
+    ''' <summary>What the database copy holds in a column of the row with this ID.</summary>
+    Private Function Stored(ByVal table As String, ByVal column As String, ByVal id As Object) As String
+        Using c As New SqliteConnection("Data Source=" & Db)
+            c.Open()
+            Using read As New SqliteCommand("SELECT [" & column & "] FROM [" & table & "] WHERE [ID] = @id", c)
+                read.Parameters.AddWithValue("@id", id)
+                Return CStr(read.ExecuteScalar())
+            End Using
+        End Using
     End Function
 
     Private Shared Function Count(ByVal table As DataTable, ByVal column As String, ByVal part As String) As Integer
@@ -136,6 +149,27 @@ Public Class P001_MineralsTests
         Assert.Equal(f.EconminDataSet.EconMin2.Rows.Count & " Records", f.TextBox20.Text)
         Assert.Equal(f.EconminDataSet.Optical.Rows.Count & " Records", f.TextBox21.Text)
         Assert.Equal(f.EconminDataSet.Optical.Rows.Count, f.BindingSource2.Count)
+    End Sub
+
+    <Fact>
+    Public Sub PhysicalSaveFollowsThePhysicalEditToggleAndEachSaveSaysWhenTheDatabaseRefuses()
+        Dim f = Loaded()
+        f.TrueToolStripMenuItem1.PerformClick()
+        f.FalseToolStripMenuItem.PerformClick()
+        Assert.True(f.TrueToolStripMenuItem1.Checked)
+        Assert.False(f.FalseToolStripMenuItem1.Checked)
+        Dim physical As DataRowCollection = f.EconminDataSet.EconMin2.Rows
+        physical(0)("Formula") = "Edited formula"
+        Assert.Empty(CloseBoxesDuring(Sub() f.SaveChangesToolStripMenuItem1.PerformClick()))
+        Assert.Equal("Edited formula", Stored("EconMin2", "Formula", physical(0)("ID")))
+        ' Another row's ID breaks the primary key.
+        physical(0)("ID") = physical(1)("ID")
+        Dim refused As List(Of String) = CloseBoxesDuring(Sub() f.SaveChangesToolStripMenuItem1.PerformClick())
+        f.TrueToolStripMenuItem.PerformClick()
+        Dim optical As DataRowCollection = f.EconminDataSet.Optical.Rows
+        optical(0)("ID") = optical(1)("ID")
+        refused.AddRange(CloseBoxesDuring(Sub() f.SaveChangesToolStripMenuItem.PerformClick()))
+        Assert.Collection(refused, Sub(m) Assert.EndsWith("constraint failed: EconMin2.ID", m), Sub(m) Assert.EndsWith("constraint failed: Optical.ID", m))
     End Sub
 
     <Fact>

@@ -442,7 +442,7 @@ Err:
     'save physical changes
     Private Sub SaveChangesToolStripMenuItem1_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error GoTo Err
-        If TrueToolStripMenuItem.Checked = True Then
+        If TrueToolStripMenuItem1.Checked = True Then
             EconMin2TableAdapter.Update(EconminDataSet.EconMin2)
         End If
 Err:
@@ -556,18 +556,18 @@ Error1:
 
     'edit physical
     Private Sub TrueToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrueToolStripMenuItem1.Click
-        ' The Physical True item sets TrueToolStripMenuItem and FalseToolStripMenuItem, the same
-        ' check items used by the Optical toggles and by both Save handlers.
-        FalseToolStripMenuItem.Checked = False
-        TrueToolStripMenuItem.Checked = True
+        ' The Physical True item sets the Physical check items, TrueToolStripMenuItem1 and
+        ' FalseToolStripMenuItem1, which the Physical Save handler reads.
+        FalseToolStripMenuItem1.Checked = False
+        TrueToolStripMenuItem1.Checked = True
         Grid1.DisplayFocusRect = True
         Grid1.Locked = False
     End Sub
 
     'view only physicals
     Private Sub FalseToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FalseToolStripMenuItem1.Click
-        FalseToolStripMenuItem.Checked = True
-        TrueToolStripMenuItem.Checked = False
+        FalseToolStripMenuItem1.Checked = True
+        TrueToolStripMenuItem1.Checked = False
         Grid1.DisplayFocusRect = False
         Grid1.Locked = True
     End Sub
@@ -593,25 +593,29 @@ Error1:
     'save changes physical
     Private Sub SaveChangesToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveChangesToolStripMenuItem1.Click
         On Error GoTo Err
-        ' Saves only while TrueToolStripMenuItem is checked. The Physical edit toggles set this
-        ' same item.
-        If TrueToolStripMenuItem.Checked = True Then
-            ' If Update fails, no message is shown and the rows keep their pending changes in the
+        ' Saves only while TrueToolStripMenuItem1 is checked. The Physical edit toggles set this
+        ' item.
+        If TrueToolStripMenuItem1.Checked = True Then
+            ' If Update fails, the error is shown and the rows keep their pending changes in the
             ' DataSet.
             EconMin2TableAdapter.Update(EconminDataSet.EconMin2)
         End If
+        Exit Sub
 Err:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error updating data")
     End Sub
 
     'save changes optical
     Private Sub SaveChangesToolStripMenuItem_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveChangesToolStripMenuItem.Click
         On Error GoTo Err
-        ' Saves only while Optical edit is checked. Errors are dropped and the edits stay pending
+        ' Saves only while Optical edit is checked. Errors are shown and the edits stay pending
         ' in the DataSet.
         If TrueToolStripMenuItem.Checked = True Then
             OpticalTableAdapter.Update(EconminDataSet.Optical)
         End If
+        Exit Sub
 Err:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error updating data")
     End Sub
 
     'edit econmin.accdb database
