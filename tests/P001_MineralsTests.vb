@@ -173,6 +173,25 @@ Public Class P001_MineralsTests
     End Sub
 
     <Fact>
+    Public Sub PhysicalSaveWritesWhatWasEditedInTheSearchResults()
+        Dim f = Loaded()
+        Dim all As List(Of String) = Names(f.BindingSource1)
+        Dim q = econminnet.My.MyProject.Forms.QueryPhysical
+        Opened(f, 0, f.Button3)
+        q.Button2.PerformClick()
+        q.TextBox4.Text = "Fe"
+        q.Button1.PerformClick()
+        f.TrueToolStripMenuItem1.PerformClick()
+        Dim found As DataRow = CType(f.BindingSource1.List(0), DataRowView).Row
+        found("Formula") = "Edited formula"
+        Assert.Empty(CloseBoxesDuring(Sub() f.SaveChangesToolStripMenuItem1.PerformClick()))
+        Assert.Equal("Edited formula", Stored("EconMin2", "Formula", found("ID")))
+        f.Button4.PerformClick()
+        Assert.Equal(all, Names(f.BindingSource1))
+        Assert.Contains("Edited formula", f.BindingSource1.List.Cast(Of DataRowView)().Select(Function(r) CStr(r("Formula"))))
+    End Sub
+
+    <Fact>
     Public Sub PrintedRecordKeepsEveryLetterWhereTheWrapFallsOnASpace()
         Dim f = Loaded()
         f.TabControl1.SelectedIndex = 0

@@ -599,6 +599,15 @@ Error1:
             ' If Update fails, the error is shown and the rows keep their pending changes in the
             ' DataSet.
             EconMin2TableAdapter.Update(EconminDataSet.EconMin2)
+            ' After a search the grid shows the search's own table: its edits are saved too, and
+            ' EconMin2 is refilled so that Refresh shows them. Load left this adapter's select on
+            ' the Optical query (both adapters share its command), so the refill selects EconMin2
+            ' first, as Query1 does when nothing matches.
+            If BindingSource1.DataSource IsNot EconminDataSet.EconMin2 Then
+                EconMin2TableAdapter.Update(CType(BindingSource1.DataSource, DataTable))
+                EconMin2TableAdapter.Adapter.SelectCommand = New System.Data.OleDb.OleDbCommand("SELECT * FROM [EconMin2]Order By [Mineral Name] ASC", EconMin2TableAdapter.Adapter.SelectCommand.Connection)
+                EconMin2TableAdapter.Fill(EconminDataSet.EconMin2)
+            End If
         End If
         Exit Sub
 Err:
@@ -612,6 +621,9 @@ Err:
         ' in the DataSet.
         If TrueToolStripMenuItem.Checked = True Then
             OpticalTableAdapter.Update(EconminDataSet.Optical)
+            ' After a search the grid shows the search's own table: its edits are saved too, and
+            ' Optical is refilled so that Refresh shows them.
+            If BindingSource2.DataSource IsNot EconminDataSet.Optical Then OpticalTableAdapter.Update(CType(BindingSource2.DataSource, DataTable)) : OpticalTableAdapter.Fill(EconminDataSet.Optical)
         End If
         Exit Sub
 Err:
