@@ -372,7 +372,7 @@ Module Module1
 
         Minerals.BindingSource1.DataSource = table
 
-        With Minerals.Grid2
+        With Minerals.Grid1
 
             .Column(1).Width = 200
             .Column(2).Width = 350
@@ -395,7 +395,7 @@ Module Module1
             .Column(3).Mask = 3
             .Column(4).Mask = 3
         End With
-        Minerals.Grid2.Refresh()
+        Minerals.Grid1.Refresh()
 
         Exit Sub
 Err_GetData:
