@@ -693,9 +693,8 @@ Err:
         On Error GoTo Err
         Dim newProc As New System.Diagnostics.Process()
         newProc.StartInfo.UseShellExecute = True
-        ' A bare file name is resolved against the current directory, not the application folder
-        ' as with the help file.
-        newProc.StartInfo.FileName = "IMA_Master_List.pdf"
+        ' The list is opened from the application folder, as the help file and the database are.
+        newProc.StartInfo.FileName = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "IMA_Master_List.pdf")
         OpenWithShell(newProc.StartInfo.FileName)
         Exit Sub
 Err:
