@@ -1,3 +1,5 @@
+Imports Mono.Data.Sqlite
+
 ''' <summary>001's Minerals window behind the licence check: one test a job, then the rules
 ''' they rest on. Each test opens a new window on its own copy of econmin.accdb.</summary>
 Public Class P001_MineralsTests
@@ -30,6 +32,17 @@ Public Class P001_MineralsTests
 
     Private Shared Function Names(ByVal bs As BindingSource) As List(Of String)
         Return bs.List.Cast(Of DataRowView)().Select(Function(r) CStr(r("Mineral Name"))).ToList()
+    End Function
+
+    ''' <summary>What the database copy holds in a column of the row with this ID.</summary>
+    Private Function Stored(ByVal table As String, ByVal column As String, ByVal id As Object) As String
+        Using c As New SqliteConnection("Data Source=" & Db)
+            c.Open()
+            Using read As New SqliteCommand("SELECT [" & column & "] FROM [" & table & "] WHERE [ID] = @id", c)
+                read.Parameters.AddWithValue("@id", id)
+                Return CStr(read.ExecuteScalar())
+            End Using
+        End Using
     End Function
 
     Private Shared Function Count(ByVal table As DataTable, ByVal column As String, ByVal part As String) As Integer
@@ -139,6 +152,46 @@ Public Class P001_MineralsTests
     End Sub
 
     <Fact>
+    Public Sub PhysicalSaveFollowsThePhysicalEditToggleAndEachSaveSaysWhenTheDatabaseRefuses()
+        Dim f = Loaded()
+        f.TrueToolStripMenuItem1.PerformClick()
+        f.FalseToolStripMenuItem.PerformClick()
+        Assert.True(f.TrueToolStripMenuItem1.Checked)
+        Assert.False(f.FalseToolStripMenuItem1.Checked)
+        Dim physical As DataRowCollection = f.EconminDataSet.EconMin2.Rows
+        physical(0)("Formula") = "Edited formula"
+        Assert.Empty(CloseBoxesDuring(Sub() f.SaveChangesToolStripMenuItem1.PerformClick()))
+        Assert.Equal("Edited formula", Stored("EconMin2", "Formula", physical(0)("ID")))
+        ' Another row's ID breaks the primary key.
+        physical(0)("ID") = physical(1)("ID")
+        Dim refused As List(Of String) = CloseBoxesDuring(Sub() f.SaveChangesToolStripMenuItem1.PerformClick())
+        f.TrueToolStripMenuItem.PerformClick()
+        Dim optical As DataRowCollection = f.EconminDataSet.Optical.Rows
+        optical(0)("ID") = optical(1)("ID")
+        refused.AddRange(CloseBoxesDuring(Sub() f.SaveChangesToolStripMenuItem.PerformClick()))
+        Assert.Collection(refused, Sub(m) Assert.EndsWith("constraint failed: EconMin2.ID", m), Sub(m) Assert.EndsWith("constraint failed: Optical.ID", m))
+    End Sub
+
+    <Fact>
+    Public Sub PhysicalSaveWritesWhatWasEditedInTheSearchResults()
+        Dim f = Loaded()
+        Dim all As List(Of String) = Names(f.BindingSource1)
+        Dim q = econminnet.My.MyProject.Forms.QueryPhysical
+        Opened(f, 0, f.Button3)
+        q.Button2.PerformClick()
+        q.TextBox4.Text = "Fe"
+        q.Button1.PerformClick()
+        f.TrueToolStripMenuItem1.PerformClick()
+        Dim found As DataRow = CType(f.BindingSource1.List(0), DataRowView).Row
+        found("Formula") = "Edited formula"
+        Assert.Empty(CloseBoxesDuring(Sub() f.SaveChangesToolStripMenuItem1.PerformClick()))
+        Assert.Equal("Edited formula", Stored("EconMin2", "Formula", found("ID")))
+        f.Button4.PerformClick()
+        Assert.Equal(all, Names(f.BindingSource1))
+        Assert.Contains("Edited formula", f.BindingSource1.List.Cast(Of DataRowView)().Select(Function(r) CStr(r("Formula"))))
+    End Sub
+
+    <Fact>
     Public Sub PrintedRecordKeepsEveryLetterWhereTheWrapFallsOnASpace()
         Dim f = Loaded()
         f.TabControl1.SelectedIndex = 0
@@ -201,6 +254,18 @@ Public Class P001_MineralsTests
             econminnet.Module1.SetupForPrint(box, file)
             Dim lines = IO.File.ReadAllText(file).Split({vbCrLf, vbLf}, StringSplitOptions.None)
             Assert.Equal({New String("a"c, 85) & " ", "Zinc ore", "b " & New String("c"c, 40) & " ", New String("d"c, 50), ""}, lines)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WrapCutsAWordWiderThanTheLineAndWrapsTheLastParagraph()
+        Dim text As String = New String("x"c, 90) & vbCrLf & "Uses: " & New String("y"c, 90) & vbCrLf & "b " & New String("c"c, 40) & " " & New String("d"c, 50)
+        Using box As New RichTextBox()
+            box.Text = text
+            Dim file As String = Path.GetTempFileName()
+            econminnet.Module1.SetupForPrint(box, file)
+            Dim lines = IO.File.ReadAllText(file).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+            Assert.Equal({New String("x"c, 86), "xxxx", "Uses: ", New String("y"c, 86), "yyyy", "b " & New String("c"c, 40) & " ", New String("d"c, 50)}, lines)
         End Using
     End Sub
 
