@@ -1,4 +1,5 @@
 Imports xrdbnet
+Imports Mono.Data.Sqlite
 
 ''' <summary>003's XRD Minerals window and its Info window behind the licence check, as a user
 ''' works them: the list, the d-spacing and name searches, Refresh, the navigator, More Info and
@@ -44,6 +45,23 @@ Public Class P003_XrddbTests
                                                            Pump()
                                                        End Sub)
         Return said
+    End Function
+
+    ''' <summary>Types text into the grid's cell (row, col) and leaves the cell, as a user edits it.</summary>
+    Private Shared Sub Edit(ByVal grid As FlexCell.Grid, ByVal row As Integer, ByVal col As Integer, ByVal text As String)
+        Dim view As DataGridView = CType(grid.Controls(0), DataGridView)
+        view.CurrentCell = view.Rows(row - 1).Cells(col - 1)
+        view.BeginEdit(True)
+        view.EditingControl.Text = text
+        view.EndEdit()
+    End Sub
+
+    ''' <summary>The database copy's answer to a query of one value.</summary>
+    Private Function Stored(ByVal sql As String) As String
+        Using c As New SqliteConnection("Data Source=" & Db), read As New SqliteCommand(sql, c)
+            c.Open()
+            Return Convert.ToString(read.ExecuteScalar())
+        End Using
     End Function
 
     <Fact>
@@ -121,6 +139,17 @@ Public Class P003_XrddbTests
         i = xrdbnet.My.MyProject.Forms.Info
         Assert.Equal("1 Matches", i.Label4.Text)
         Assert.Equal("Halite", i.Grid1.Cell(1, 1).Text)
+    End Sub
+
+    <Fact>
+    Public Sub MoreInfoSaveChangesWritesTheEditedCellBack()
+        Dim w As Xrddb = Window()
+        MoreInfo(w, "Halite")
+        Dim i As Info = xrdbnet.My.MyProject.Forms.Info
+        i.TrueToolStripMenuItem.PerformClick()
+        Edit(i.Grid1, 1, 2, "NaCl (rock salt)")
+        Assert.Empty(CloseBoxesDuring(Sub() i.SaveChangesToolStripMenuItem.PerformClick()))
+        Assert.Equal("NaCl (rock salt)", Stored("SELECT [Formula] FROM [Minerals] WHERE [Mineral Name] = 'Halite'"))
     End Sub
 
     <Fact>

@@ -2,8 +2,8 @@ Public Class Info
     Private Sub Info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Fill the dataset
         Me.MineralsTableAdapter.Fill(Me.XrayDataSet.Minerals)
-        ' The grid shows XrayDataSet through BindingSource1; XrddbDataSet is filled separately and
-        ' is what Save Changes writes.
+        ' The grid shows XrayDataSet through BindingSource1, and Save Changes writes it back;
+        ' XrddbDataSet is filled separately.
         xrayTableAdapter.Fill(XrddbDataSet.xray)
         MineralsTableAdapter1.Fill(XrddbDataSet.Minerals)
 
@@ -114,7 +114,7 @@ Public Class Info
         ' checked.
         On Error GoTo 1
         If TrueToolStripMenuItem.Checked = True Then
-            Me.MineralsTableAdapter1.Update(XrddbDataSet)
+            Me.MineralsTableAdapter.Update(XrayDataSet)
         End If
 1:
     End Sub
