@@ -142,7 +142,7 @@ Public Class P003_XrddbTests
     End Sub
 
     <Fact>
-    Public Sub MoreInfoSaveChangesWritesTheEditedCellBack()
+    Public Sub MoreInfoSaveChangesWritesTheEditedCellBackOrSaysWhyNot()
         Dim w As Xrddb = Window()
         MoreInfo(w, "Halite")
         Dim i As Info = xrdbnet.My.MyProject.Forms.Info
@@ -150,6 +150,10 @@ Public Class P003_XrddbTests
         Edit(i.Grid1, 1, 2, "NaCl (rock salt)")
         Assert.Empty(CloseBoxesDuring(Sub() i.SaveChangesToolStripMenuItem.PerformClick()))
         Assert.Equal("NaCl (rock salt)", Stored("SELECT [Formula] FROM [Minerals] WHERE [Mineral Name] = 'Halite'"))
+        ' A failed update says so: Halite's name, the table's key, made that of another mineral.
+        i.ToolStripMenuItem3.PerformClick()
+        Edit(i.Grid1, Array.IndexOf(Listed(i.Grid1, 1, 6), "Halite") + 1, 1, "Quartz")
+        Assert.Contains("UNIQUE constraint failed", Assert.Single(CloseBoxesDuring(Sub() i.SaveChangesToolStripMenuItem.PerformClick())))
     End Sub
 
     <Fact>

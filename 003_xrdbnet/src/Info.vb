@@ -110,13 +110,15 @@ Public Class Info
     End Sub
 
     Private Sub SaveChangesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveChangesToolStripMenuItem.Click
-        ' Errors from the update are dropped without a message; nothing is saved unless True is
+        ' An error from the update is shown in a message; nothing is saved unless True is
         ' checked.
         On Error GoTo 1
         If TrueToolStripMenuItem.Checked = True Then
             Me.MineralsTableAdapter.Update(XrayDataSet)
         End If
+        Exit Sub
 1:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error updating data")
     End Sub
 
     Private Sub EditDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditDatabaseToolStripMenuItem.Click
