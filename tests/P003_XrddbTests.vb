@@ -182,6 +182,16 @@ Public Class P003_XrddbTests
         ' A quote in a name search stays inside the SQL text.
         Assert.Equal({NoMatches}, Find(w, "O'Brien", "Mineral Name"))
         Assert.Equal("6 Records", w.Label4.Text)
+        ' Under a locale with a decimal comma, the tolerance and the bounds are still read and
+        ' written with a point.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Assert.Empty(Find(w, "3.347", "d1"))
+            Assert.Equal({"Quartz"}, Listed(w.Grid1, 7, w.BindingSource1.Count))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>

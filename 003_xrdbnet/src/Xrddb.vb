@@ -188,17 +188,20 @@ errhand: MsgBox(Err.Description, _
         Dim rangeA As Single
         Dim rangeB As Single
         Dim rangeC As Single
-        rangeC = ComboBox3.Text()
+        ' The tolerance is read with a point as the decimal separator, as Val reads the search
+        ' text, whatever the locale.
+        rangeC = Single.Parse(ComboBox3.Text(), System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture)
         c = TextBox1.Text
 
         ' Val reads only the leading number and gives 0 when there is none. Example: text 2.000
-        ' with tolerance 0.005 gives the range 1.995 to 2.005, both ends included.
+        ' with tolerance 0.005 gives the range 1.995 to 2.005, both ends included. The bounds go
+        ' into the SQL with a point too.
         rangeA = CSng(Val(c)) - rangeC
         rangeB = CSng(Val(c)) + rangeC
         Dim d As String
         Dim b As String
-        d = CStr(rangeA)
-        b = CStr(rangeB)
+        d = rangeA.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        b = rangeB.ToString(System.Globalization.CultureInfo.InvariantCulture)
 
         Dim ConnectionString As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\xrddb.accdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD")
 
