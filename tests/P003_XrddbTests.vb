@@ -56,9 +56,9 @@ Public Class P003_XrddbTests
         view.EndEdit()
     End Sub
 
-    ''' <summary>The database copy's answer to a query of one value.</summary>
-    Private Function Stored(ByVal sql As String) As String
-        Using c As New SqliteConnection("Data Source=" & Db), read As New SqliteCommand(sql, c)
+    ''' <summary>Runs SQL on the database copy; returns the first value it answers.</summary>
+    Private Function Sql(ByVal text As String) As String
+        Using c As New SqliteConnection("Data Source=" & Db), read As New SqliteCommand(text, c)
             c.Open()
             Return Convert.ToString(read.ExecuteScalar())
         End Using
@@ -149,7 +149,7 @@ Public Class P003_XrddbTests
         i.TrueToolStripMenuItem.PerformClick()
         Edit(i.Grid1, 1, 2, "NaCl (rock salt)")
         Assert.Empty(CloseBoxesDuring(Sub() i.SaveChangesToolStripMenuItem.PerformClick()))
-        Assert.Equal("NaCl (rock salt)", Stored("SELECT [Formula] FROM [Minerals] WHERE [Mineral Name] = 'Halite'"))
+        Assert.Equal("NaCl (rock salt)", Sql("SELECT [Formula] FROM [Minerals] WHERE [Mineral Name] = 'Halite'"))
         ' A failed update says so: Halite's name, the table's key, made that of another mineral.
         i.ToolStripMenuItem3.PerformClick()
         Edit(i.Grid1, Array.IndexOf(Listed(i.Grid1, 1, 6), "Halite") + 1, 1, "Quartz")
@@ -210,6 +210,16 @@ Public Class P003_XrddbTests
                                                        End Sub)
         Assert.Equal({"No Matches"}, said)
         Assert.Equal("6 Records", xrdbnet.My.MyProject.Forms.Info.Label4.Text)
+        xrdbnet.My.MyProject.Forms.Info.Close()
+        ' A quote in the name is a plain letter to the filter.
+        Sql("INSERT INTO [Minerals] VALUES ('D''Ansite', 'Na21Mg(SO4)10Cl3', 'Isometric', 'https://rruff.info/D''Ansite-info (RRUFF)')")
+        Module1.Searchterm4 = "D'Ansi"
+        Assert.Empty(CloseBoxesDuring(Sub()
+                                          xrdbnet.My.MyProject.Forms.Info.Show()
+                                          Pump()
+                                      End Sub))
+        Assert.Equal("1 Matches", xrdbnet.My.MyProject.Forms.Info.Label4.Text)
+        Assert.Equal("D'Ansite", xrdbnet.My.MyProject.Forms.Info.Grid1.Cell(1, 1).Text)
     End Sub
 
 End Class

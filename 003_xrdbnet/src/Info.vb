@@ -15,8 +15,9 @@ Public Class Info
         Grid1.Column(3).Width = 100
         Grid1.Column(4).Width = 300
         ' Wraps the term in % so the filter matches it anywhere in the name; the result is written
-        ' back into Searchterm4.
-        Searchterm4 = "%" + Searchterm4 + "%"
+        ' back into Searchterm4. Inside, a quote is doubled and *, %, [ and ] are each put in
+        ' brackets, so the filter takes them as plain letters.
+        Searchterm4 = "%" + Replace(System.Text.RegularExpressions.Regex.Replace(Searchterm4, "[\[\]*%]", "[$0]"), "'", "''") + "%"
         ' Commits any pending edit before the filter changes the visible rows.
         BindingSource1.EndEdit()
         BindingSource1.Filter = "[Mineral Name] Like '" + Searchterm4 + "'"
