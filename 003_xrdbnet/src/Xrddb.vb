@@ -294,9 +294,9 @@ errhand: MsgBox(Err.Description, _
         cmd.Connection.Close()
         Exit Sub
 
-' Any error ends the search here without a message, including a tolerance that is not a number.
-errhand:
-
+' Any error ends the search here with its message, including a tolerance that is not a number.
+errhand: MsgBox(Err.Description, _
+           MsgBoxStyle.OkOnly, "Error")
 
     End Sub
 
