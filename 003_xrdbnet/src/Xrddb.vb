@@ -556,9 +556,8 @@ errhand:
         On Error GoTo errhand
 
         MyProcess.StartInfo.UseShellExecute = True
-        ' This name has no folder, so it is looked up from the current working directory, not from
-        ' the executable's folder used for help and the database.
-        MyProcess.StartInfo.FileName = "IMA_Master_List.pdf"
+        ' The list is looked for in the executable's folder, as help and the database are.
+        MyProcess.StartInfo.FileName = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "IMA_Master_List.pdf")
         OpenWithShell(MyProcess.StartInfo.FileName)
 
         Exit Sub
