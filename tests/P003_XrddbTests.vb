@@ -1,4 +1,5 @@
 Imports xrdbnet
+Imports Mono.Data.Sqlite
 
 ''' <summary>003's XRD Minerals window and its Info window behind the licence check, as a user
 ''' works them: the list, the d-spacing and name searches, Refresh, the navigator, More Info and
@@ -44,6 +45,23 @@ Public Class P003_XrddbTests
                                                            Pump()
                                                        End Sub)
         Return said
+    End Function
+
+    ''' <summary>Types text into the grid's cell (row, col) and leaves the cell, as a user edits it.</summary>
+    Private Shared Sub Edit(ByVal grid As FlexCell.Grid, ByVal row As Integer, ByVal col As Integer, ByVal text As String)
+        Dim view As DataGridView = CType(grid.Controls(0), DataGridView)
+        view.CurrentCell = view.Rows(row - 1).Cells(col - 1)
+        view.BeginEdit(True)
+        view.EditingControl.Text = text
+        view.EndEdit()
+    End Sub
+
+    ''' <summary>Runs SQL on the database copy; returns the first value it answers.</summary>
+    Private Function Sql(ByVal text As String) As String
+        Using c As New SqliteConnection("Data Source=" & Db), read As New SqliteCommand(text, c)
+            c.Open()
+            Return Convert.ToString(read.ExecuteScalar())
+        End Using
     End Function
 
     <Fact>
@@ -124,6 +142,21 @@ Public Class P003_XrddbTests
     End Sub
 
     <Fact>
+    Public Sub MoreInfoSaveChangesWritesTheEditedCellBackOrSaysWhyNot()
+        Dim w As Xrddb = Window()
+        MoreInfo(w, "Halite")
+        Dim i As Info = xrdbnet.My.MyProject.Forms.Info
+        i.TrueToolStripMenuItem.PerformClick()
+        Edit(i.Grid1, 1, 2, "NaCl (rock salt)")
+        Assert.Empty(CloseBoxesDuring(Sub() i.SaveChangesToolStripMenuItem.PerformClick()))
+        Assert.Equal("NaCl (rock salt)", Sql("SELECT [Formula] FROM [Minerals] WHERE [Mineral Name] = 'Halite'"))
+        ' A failed update says so: Halite's name, the table's key, made that of another mineral.
+        i.ToolStripMenuItem3.PerformClick()
+        Edit(i.Grid1, Array.IndexOf(Listed(i.Grid1, 1, 6), "Halite") + 1, 1, "Quartz")
+        Assert.Contains("UNIQUE constraint failed", Assert.Single(CloseBoxesDuring(Sub() i.SaveChangesToolStripMenuItem.PerformClick())))
+    End Sub
+
+    <Fact>
     Public Sub RegisterShowsTheDemoModeMessage()
         Dim w As Xrddb = Window()
         Dim said As List(Of String) = CloseBoxesDuring(Sub() w.ToolStripMenuItem5.PerformClick())
@@ -149,6 +182,16 @@ Public Class P003_XrddbTests
         ' A quote in a name search stays inside the SQL text.
         Assert.Equal({NoMatches}, Find(w, "O'Brien", "Mineral Name"))
         Assert.Equal("6 Records", w.Label4.Text)
+        ' Under a locale with a decimal comma, the tolerance and the bounds are still read and
+        ' written with a point.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Assert.Empty(Find(w, "3.347", "d1"))
+            Assert.Equal({"Quartz"}, Listed(w.Grid1, 7, w.BindingSource1.Count))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
@@ -167,6 +210,16 @@ Public Class P003_XrddbTests
                                                        End Sub)
         Assert.Equal({"No Matches"}, said)
         Assert.Equal("6 Records", xrdbnet.My.MyProject.Forms.Info.Label4.Text)
+        xrdbnet.My.MyProject.Forms.Info.Close()
+        ' A quote in the name is a plain letter to the filter.
+        Sql("INSERT INTO [Minerals] VALUES ('D''Ansite', 'Na21Mg(SO4)10Cl3', 'Isometric', 'https://rruff.info/D''Ansite-info (RRUFF)')")
+        Module1.Searchterm4 = "D'Ansi"
+        Assert.Empty(CloseBoxesDuring(Sub()
+                                          xrdbnet.My.MyProject.Forms.Info.Show()
+                                          Pump()
+                                      End Sub))
+        Assert.Equal("1 Matches", xrdbnet.My.MyProject.Forms.Info.Label4.Text)
+        Assert.Equal("D'Ansite", xrdbnet.My.MyProject.Forms.Info.Grid1.Cell(1, 1).Text)
     End Sub
 
 End Class

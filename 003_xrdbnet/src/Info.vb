@@ -2,8 +2,8 @@ Public Class Info
     Private Sub Info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Fill the dataset
         Me.MineralsTableAdapter.Fill(Me.XrayDataSet.Minerals)
-        ' The grid shows XrayDataSet through BindingSource1; XrddbDataSet is filled separately and
-        ' is what Save Changes writes.
+        ' The grid shows XrayDataSet through BindingSource1, and Save Changes writes it back;
+        ' XrddbDataSet is filled separately.
         xrayTableAdapter.Fill(XrddbDataSet.xray)
         MineralsTableAdapter1.Fill(XrddbDataSet.Minerals)
 
@@ -15,8 +15,9 @@ Public Class Info
         Grid1.Column(3).Width = 100
         Grid1.Column(4).Width = 300
         ' Wraps the term in % so the filter matches it anywhere in the name; the result is written
-        ' back into Searchterm4.
-        Searchterm4 = "%" + Searchterm4 + "%"
+        ' back into Searchterm4. Inside, a quote is doubled and *, %, [ and ] are each put in
+        ' brackets, so the filter takes them as plain letters.
+        Searchterm4 = "%" + Replace(System.Text.RegularExpressions.Regex.Replace(Searchterm4, "[\[\]*%]", "[$0]"), "'", "''") + "%"
         ' Commits any pending edit before the filter changes the visible rows.
         BindingSource1.EndEdit()
         BindingSource1.Filter = "[Mineral Name] Like '" + Searchterm4 + "'"
@@ -110,13 +111,15 @@ Public Class Info
     End Sub
 
     Private Sub SaveChangesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveChangesToolStripMenuItem.Click
-        ' Errors from the update are dropped without a message; nothing is saved unless True is
+        ' An error from the update is shown in a message; nothing is saved unless True is
         ' checked.
         On Error GoTo 1
         If TrueToolStripMenuItem.Checked = True Then
-            Me.MineralsTableAdapter1.Update(XrddbDataSet)
+            Me.MineralsTableAdapter.Update(XrayDataSet)
         End If
+        Exit Sub
 1:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error updating data")
     End Sub
 
     Private Sub EditDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditDatabaseToolStripMenuItem.Click

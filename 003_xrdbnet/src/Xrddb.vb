@@ -188,17 +188,20 @@ errhand: MsgBox(Err.Description, _
         Dim rangeA As Single
         Dim rangeB As Single
         Dim rangeC As Single
-        rangeC = ComboBox3.Text()
+        ' The tolerance is read with a point as the decimal separator, as Val reads the search
+        ' text, whatever the locale.
+        rangeC = Single.Parse(ComboBox3.Text(), System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture)
         c = TextBox1.Text
 
         ' Val reads only the leading number and gives 0 when there is none. Example: text 2.000
-        ' with tolerance 0.005 gives the range 1.995 to 2.005, both ends included.
+        ' with tolerance 0.005 gives the range 1.995 to 2.005, both ends included. The bounds go
+        ' into the SQL with a point too.
         rangeA = CSng(Val(c)) - rangeC
         rangeB = CSng(Val(c)) + rangeC
         Dim d As String
         Dim b As String
-        d = CStr(rangeA)
-        b = CStr(rangeB)
+        d = rangeA.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        b = rangeB.ToString(System.Globalization.CultureInfo.InvariantCulture)
 
         Dim ConnectionString As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\xrddb.accdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD")
 
@@ -291,9 +294,9 @@ errhand: MsgBox(Err.Description, _
         cmd.Connection.Close()
         Exit Sub
 
-' Any error ends the search here without a message, including a tolerance that is not a number.
-errhand:
-
+' Any error ends the search here with its message, including a tolerance that is not a number.
+errhand: MsgBox(Err.Description, _
+           MsgBoxStyle.OkOnly, "Error")
 
     End Sub
 
@@ -553,9 +556,8 @@ errhand:
         On Error GoTo errhand
 
         MyProcess.StartInfo.UseShellExecute = True
-        ' This name has no folder, so it is looked up from the current working directory, not from
-        ' the executable's folder used for help and the database.
-        MyProcess.StartInfo.FileName = "IMA_Master_List.pdf"
+        ' The list is looked for in the executable's folder, as help and the database are.
+        MyProcess.StartInfo.FileName = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "IMA_Master_List.pdf")
         OpenWithShell(MyProcess.StartInfo.FileName)
 
         Exit Sub
