@@ -1,5 +1,3 @@
-Imports Mono.Data.Sqlite
-
 ''' <summary>001's Minerals window behind the licence check: one test a job, then the rules
 ''' they rest on. Each test opens a new window on its own copy of econmin.accdb.</summary>
 Public Class P001_MineralsTests
@@ -32,17 +30,6 @@ Public Class P001_MineralsTests
 
     Private Shared Function Names(ByVal bs As BindingSource) As List(Of String)
         Return bs.List.Cast(Of DataRowView)().Select(Function(r) CStr(r("Mineral Name"))).ToList()
-    End Function
-
-    ''' <summary>What the database copy holds in a column of the row with this ID.</summary>
-    Private Function Stored(ByVal table As String, ByVal column As String, ByVal id As Object) As String
-        Using c As New SqliteConnection("Data Source=" & Db)
-            c.Open()
-            Using read As New SqliteCommand("SELECT [" & column & "] FROM [" & table & "] WHERE [ID] = @id", c)
-                read.Parameters.AddWithValue("@id", id)
-                Return CStr(read.ExecuteScalar())
-            End Using
-        End Using
     End Function
 
     Private Shared Function Count(ByVal table As DataTable, ByVal column As String, ByVal part As String) As Integer
@@ -161,7 +148,7 @@ Public Class P001_MineralsTests
         Dim physical As DataRowCollection = f.EconminDataSet.EconMin2.Rows
         physical(0)("Formula") = "Edited formula"
         Assert.Empty(CloseBoxesDuring(Sub() f.SaveChangesToolStripMenuItem1.PerformClick()))
-        Assert.Equal("Edited formula", Stored("EconMin2", "Formula", physical(0)("ID")))
+        Assert.Equal("Edited formula", Stored(Db, "SELECT [Formula] FROM [EconMin2] WHERE [ID] = @p0", physical(0)("ID")))
         ' Another row's ID breaks the primary key.
         physical(0)("ID") = physical(1)("ID")
         Dim refused As List(Of String) = CloseBoxesDuring(Sub() f.SaveChangesToolStripMenuItem1.PerformClick())
@@ -185,7 +172,7 @@ Public Class P001_MineralsTests
         Dim found As DataRow = CType(f.BindingSource1.List(0), DataRowView).Row
         found("Formula") = "Edited formula"
         Assert.Empty(CloseBoxesDuring(Sub() f.SaveChangesToolStripMenuItem1.PerformClick()))
-        Assert.Equal("Edited formula", Stored("EconMin2", "Formula", found("ID")))
+        Assert.Equal("Edited formula", Stored(Db, "SELECT [Formula] FROM [EconMin2] WHERE [ID] = @p0", found("ID")))
         f.Button4.PerformClick()
         Assert.Equal(all, Names(f.BindingSource1))
         Assert.Contains("Edited formula", f.BindingSource1.List.Cast(Of DataRowView)().Select(Function(r) CStr(r("Formula"))))

@@ -1,4 +1,3 @@
-Imports Mono.Data.Sqlite
 Imports WRDBNet
 
 ''' <summary>002's Rocks window and its QueryPetro search window behind the licence check, as a
@@ -137,18 +136,9 @@ Public Class P002_RocksTests
         q.ComboBox1.Text = "Igneous"
         q.Button1.PerformClick()
         w.TrueToolStripMenuItem.PerformClick()
-        Dim view As DataGridView = CType(w.Grid1.Controls(0), DataGridView)
-        view.CurrentCell = view(0, 0)
-        view.BeginEdit(True)
-        view.EditingControl.Text = "Basalt (olivine)"
-        view.EndEdit()
+        Edit(w.Grid1, 1, 1, "Basalt (olivine)")
         Assert.Empty(CloseBoxesDuring(Sub() w.SaveChangesToolStripMenuItem.PerformClick()))
-        Using c As New SqliteConnection("Data Source=" & Db)
-            c.Open()
-            Using read As New SqliteCommand("SELECT [Rock Name] FROM [Igneous Rocks] WHERE [ID] = '2'", c)
-                Assert.Equal("Basalt (olivine)", CStr(read.ExecuteScalar()))
-            End Using
-        End Using
+        Assert.Equal("Basalt (olivine)", Stored(Db, "SELECT [Rock Name] FROM [Igneous Rocks] WHERE [ID] = '2'"))
         w.Button4.PerformClick()
         Assert.Equal("Basalt (olivine)", w.Grid1.Cell(1, 1).Text)
         ' Granite takes Basalt's ID, the table's key.

@@ -1,5 +1,4 @@
 Imports xrdbnet
-Imports Mono.Data.Sqlite
 
 ''' <summary>003's XRD Minerals window and its Info window behind the licence check, as a user
 ''' works them: the list, the d-spacing and name searches, Refresh, the navigator, More Info and
@@ -45,23 +44,6 @@ Public Class P003_XrddbTests
                                                            Pump()
                                                        End Sub)
         Return said
-    End Function
-
-    ''' <summary>Types text into the grid's cell (row, col) and leaves the cell, as a user edits it.</summary>
-    Private Shared Sub Edit(ByVal grid As FlexCell.Grid, ByVal row As Integer, ByVal col As Integer, ByVal text As String)
-        Dim view As DataGridView = CType(grid.Controls(0), DataGridView)
-        view.CurrentCell = view.Rows(row - 1).Cells(col - 1)
-        view.BeginEdit(True)
-        view.EditingControl.Text = text
-        view.EndEdit()
-    End Sub
-
-    ''' <summary>Runs SQL on the database copy; returns the first value it answers.</summary>
-    Private Function Sql(ByVal text As String) As String
-        Using c As New SqliteConnection("Data Source=" & Db), read As New SqliteCommand(text, c)
-            c.Open()
-            Return Convert.ToString(read.ExecuteScalar())
-        End Using
     End Function
 
     <Fact>
@@ -149,7 +131,7 @@ Public Class P003_XrddbTests
         i.TrueToolStripMenuItem.PerformClick()
         Edit(i.Grid1, 1, 2, "NaCl (rock salt)")
         Assert.Empty(CloseBoxesDuring(Sub() i.SaveChangesToolStripMenuItem.PerformClick()))
-        Assert.Equal("NaCl (rock salt)", Sql("SELECT [Formula] FROM [Minerals] WHERE [Mineral Name] = 'Halite'"))
+        Assert.Equal("NaCl (rock salt)", Stored(Db, "SELECT [Formula] FROM [Minerals] WHERE [Mineral Name] = 'Halite'"))
         ' A failed update says so: Halite's name, the table's key, made that of another mineral.
         i.ToolStripMenuItem3.PerformClick()
         Edit(i.Grid1, Array.IndexOf(Listed(i.Grid1, 1, 6), "Halite") + 1, 1, "Quartz")
@@ -212,7 +194,7 @@ Public Class P003_XrddbTests
         Assert.Equal("6 Records", xrdbnet.My.MyProject.Forms.Info.Label4.Text)
         xrdbnet.My.MyProject.Forms.Info.Close()
         ' A quote in the name is a plain letter to the filter.
-        Sql("INSERT INTO [Minerals] VALUES ('D''Ansite', 'Na21Mg(SO4)10Cl3', 'Isometric', 'https://rruff.info/D''Ansite-info (RRUFF)')")
+        Stored(Db, "INSERT INTO [Minerals] VALUES ('D''Ansite', 'Na21Mg(SO4)10Cl3', 'Isometric', 'https://rruff.info/D''Ansite-info (RRUFF)')")
         Module1.Searchterm4 = "D'Ansi"
         Assert.Empty(CloseBoxesDuring(Sub()
                                           xrdbnet.My.MyProject.Forms.Info.Show()

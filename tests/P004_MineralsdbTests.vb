@@ -1,4 +1,3 @@
-Imports Mono.Data.Sqlite
 Imports Minnet
 
 ''' <summary>004's minerals window behind the licence check, as a user works it: the list,
@@ -116,20 +115,8 @@ Public Class P004_MineralsdbTests
         Dim pyrite As DataRow = w.MineralsDataSet.Minerals.Select("[Mineral Name] = 'Pyrite'")(0)
         pyrite("Formula") = "FeS2 (cubic)"
         w.SaveChangesToolStripMenuItem.PerformClick()
-        Using c As New SqliteConnection("Data Source=" & Db)
-            c.Open()
-            Using read As New SqliteCommand("SELECT [Formula] FROM [Minerals] WHERE [Mineral Name] = @name", c)
-                read.Parameters.AddWithValue("@name", "Pyrite")
-                Assert.Equal("FeS2 (cubic)", CStr(read.ExecuteScalar()))
-                read.Parameters("@name").Value = "Galena"
-                Assert.Equal("PbS", CStr(read.ExecuteScalar()))
-            End Using
-        End Using
-    End Sub
-
-    ''' <summary>Types a value into a cell of the grid (data row and column from 0).</summary>
-    Private Shared Sub Edit(ByVal w As mineralsdb, ByVal row As Integer, ByVal col As Integer, ByVal value As String)
-        w.Grid1.Controls.OfType(Of DataGridView)().First().Rows(row).Cells(col).Value = value
+        Assert.Equal("FeS2 (cubic)", Stored(Db, "SELECT [Formula] FROM [Minerals] WHERE [Mineral Name] = @p0", "Pyrite"))
+        Assert.Equal("PbS", Stored(Db, "SELECT [Formula] FROM [Minerals] WHERE [Mineral Name] = @p0", "Galena"))
     End Sub
 
     <Fact>
@@ -137,12 +124,9 @@ Public Class P004_MineralsdbTests
         Dim w As mineralsdb = Window()
         Find(w, "Mineral Name", "ite")
         w.TrueToolStripMenuItem.PerformClick()
-        Edit(w, 2, 1, "FeS2 (cubic)") ' Pyrite's formula
+        Edit(w.Grid1, 3, 2, "FeS2 (cubic)") ' Pyrite's formula
         Assert.Empty(CloseBoxesDuring(Sub() w.SaveChangesToolStripMenuItem.PerformClick()))
-        Using c As New SqliteConnection("Data Source=" & Db)
-            c.Open()
-            Assert.Equal("FeS2 (cubic)", CStr(New SqliteCommand("SELECT [Formula] FROM [Minerals] WHERE [ID] = '5'", c).ExecuteScalar()))
-        End Using
+        Assert.Equal("FeS2 (cubic)", Stored(Db, "SELECT [Formula] FROM [Minerals] WHERE [ID] = '5'"))
         w.Button2.PerformClick()
         Assert.Equal("FeS2 (cubic)", w.Grid1.Cell(5, 2).Text)
     End Sub
@@ -151,7 +135,7 @@ Public Class P004_MineralsdbTests
     Public Sub SaveChangesThatFailsSaysWhy()
         Dim w As mineralsdb = Window()
         w.TrueToolStripMenuItem.PerformClick()
-        Edit(w, 1, 3, "1") ' Galena gets Quartz's ID, a key already taken
+        Edit(w.Grid1, 2, 4, "1") ' Galena gets Quartz's ID, a key already taken
         Dim said As List(Of String) = CloseBoxesDuring(Sub() w.SaveChangesToolStripMenuItem.PerformClick())
         Assert.Contains("constraint", Assert.Single(said))
     End Sub

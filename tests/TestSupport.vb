@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports Mono.Data.Sqlite
 
 ' Windows Forms under Mono wants one thread at a time: the tests run one after another.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -67,6 +68,27 @@ Friend Module TestSupport
         Loop While Now < until
         Return ""
     End Function
+
+    ''' <summary>The first value a query answers on a database copy (values bound to @p0,
+    ''' @p1, ...); "" when it answers none.</summary>
+    Function Stored(ByVal db As String, ByVal sql As String, ByVal ParamArray values() As Object) As String
+        Using c As New SqliteConnection("Data Source=" & db), read As New SqliteCommand(sql, c)
+            For i As Integer = 0 To values.Length - 1
+                read.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            c.Open()
+            Return Convert.ToString(read.ExecuteScalar())
+        End Using
+    End Function
+
+    ''' <summary>Types text into the grid's cell (row, col) and leaves the cell, as a user edits it.</summary>
+    Sub Edit(ByVal grid As FlexCell.Grid, ByVal row As Integer, ByVal col As Integer, ByVal text As String)
+        Dim view As DataGridView = CType(grid.Controls(0), DataGridView)
+        view.CurrentCell = view.Rows(row - 1).Cells(col - 1)
+        view.BeginEdit(True)
+        view.EditingControl.Text = text
+        view.EndEdit()
+    End Sub
 
     ''' <summary>Lets pending window messages run.</summary>
     Sub Pump()
