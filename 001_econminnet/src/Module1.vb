@@ -248,7 +248,7 @@ Module Module1
         ' column 0 as it is.
         For i As Integer = 1 To (Minerals.Grid1.Cols - 1)
             Minerals.Grid1.Column(i).Visible = False
-            Minerals.Grid1.Cell(0, i).Alignment = CType(6, FlexCell.AlignmentEnum)
+            Minerals.Grid1.Cell(0, i).Alignment = FlexCell.AlignmentEnum.LeftMiddle
 
         Next i
         Minerals.Grid1.Column(3).Visible = True
@@ -335,7 +335,7 @@ Module Module1
         ' In this grid only column 2 stays visible.
         For i As Integer = 1 To (Minerals.Grid2.Cols - 1)
             Minerals.Grid2.Column(i).Visible = False
-            Minerals.Grid2.Cell(0, i).Alignment = CType(6, FlexCell.AlignmentEnum)
+            Minerals.Grid2.Cell(0, i).Alignment = FlexCell.AlignmentEnum.LeftMiddle
         Next i
         Minerals.Grid2.Column(2).Visible = True
         CType(Minerals.BindingSource2.List, DataView).Sort = "[Mineral Name]"
@@ -380,20 +380,20 @@ Module Module1
             .Column(4).Width = 50
 
             CType(Minerals.BindingSource1.List, DataView).Sort = "[Mineral Name]"
-            .Column(1).Mask = 3
-            .Column(2).Mask = 3
-            .Column(3).Mask = 3
-            .Column(4).Mask = 3
+            .Column(1).Mask = FlexCell.MaskEnum.TextMixedCase
+            .Column(2).Mask = FlexCell.MaskEnum.TextMixedCase
+            .Column(3).Mask = FlexCell.MaskEnum.TextMixedCase
+            .Column(4).Mask = FlexCell.MaskEnum.TextMixedCase
             .Column(1).Width = 200
             .Column(2).Width = 350
             .Column(3).Width = 100
             .Column(4).Width = 50
 
             CType(Minerals.BindingSource1.List, DataView).Sort = "[Mineral Name]"
-            .Column(1).Mask = 3
-            .Column(2).Mask = 3
-            .Column(3).Mask = 3
-            .Column(4).Mask = 3
+            .Column(1).Mask = FlexCell.MaskEnum.TextMixedCase
+            .Column(2).Mask = FlexCell.MaskEnum.TextMixedCase
+            .Column(3).Mask = FlexCell.MaskEnum.TextMixedCase
+            .Column(4).Mask = FlexCell.MaskEnum.TextMixedCase
         End With
         Minerals.Grid1.Refresh()
 
