@@ -47,7 +47,7 @@ Public Class Minerals
         Grid1.Refresh()
 
         ' Record count
-        TextBox20.Text = CType(BindingSource1.Count, String) & " Records"
+        TextBox20.Text = BindingSource1.Count & " Records"
 
         ' *****  Optical Minerals Grid *******  
         strSQL = "SELECT * FROM [Optical]Order By [Mineral Name] ASC"
@@ -76,7 +76,7 @@ Public Class Minerals
 
         Grid2.Refresh()
         ' Record count
-        TextBox21.Text = CType(BindingSource2.Count, String) & " Records"
+        TextBox21.Text = BindingSource2.Count & " Records"
 
         ' Set menu items
         FalseToolStripMenuItem.Checked = True
@@ -361,7 +361,7 @@ Err:
         CType(BindingSource1.List, DataView).Sort = "[Mineral Name]" 'mineralname
         Grid1.Refresh()
         ' The count is taken after the filter, so it shows the rows now listed.
-        TextBox20.Text = CType(BindingSource1.Count, String) & " Records"
+        TextBox20.Text = BindingSource1.Count & " Records"
         Grid1.Refresh()
     End Sub
 
@@ -405,7 +405,7 @@ Err:
         Grid2.Column(2).Visible = True
         CType(BindingSource2.List, DataView).Sort = "[Mineral Name]" 'mineralname
         Grid2.Refresh()
-        TextBox21.Text = CType(BindingSource2.Count, String) & " Records"
+        TextBox21.Text = BindingSource2.Count & " Records"
         Grid2.Refresh()
     End Sub
 

@@ -180,7 +180,7 @@ Module Module1
         System.Data.OleDb.OleDbConnection(
         "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\econmin.accdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
         Dim cmd As New System.Data.OleDb.OleDbCommand
-        Dim SQL As New String(CType("", Char()))
+        Dim SQL As New String("")
 
         'Open Connection
         cmd.CommandType = CommandType.Text
@@ -268,7 +268,7 @@ Module Module1
         System.Data.OleDb.OleDbConnection(
         "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\econmin.accdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
         Dim cmd As New System.Data.OleDb.OleDbCommand
-        Dim SQL As New String(CType("", Char()))
+        Dim SQL As New String("")
 
         'Open Connection
         cmd.CommandType = CommandType.Text
