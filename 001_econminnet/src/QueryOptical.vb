@@ -1,7 +1,7 @@
 Public Class QueryOptical
     'Find
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        On Error GoTo L0
+        On Error GoTo Err
 
         ' The Search fields are shared with the other query window, so every one that Query2 reads
         ' is set here on each Find.
@@ -47,7 +47,7 @@ Public Class QueryOptical
         If SearchAss = "" Then SearchAss = "%" Else SearchAss = "%" & SearchAss & "%"
 
         Call Query2()
-L0:
+Err:
     End Sub
 
     'New Query: clears the fields

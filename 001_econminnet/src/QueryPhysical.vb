@@ -1,7 +1,7 @@
 Public Class QueryPhysical
     'Find
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        On Error GoTo L0
+        On Error GoTo Err
 
         ' The Search fields are shared with the other query window, so every one that Query1 reads
         ' is set here on each Find.
@@ -45,7 +45,7 @@ Public Class QueryPhysical
         If SearchID = "" Then SearchID = "%" Else SearchID = "%" & SearchID & "%"
 
         Call Query1()
-L0:
+Err:
     End Sub
 
     'New Query: clears the fields
