@@ -225,7 +225,7 @@ Err1:
         Dim StringToPrint As String
         ' The branch is picked by the tab caption, so these cases must match the TabPage Text
         ' values "Physical" and "Optical".
-        Dim SelectedTab As String = TabControl1.SelectedTab.Text : Select Case SelectedTab
+        Select Case TabControl1.SelectedTab.Text
             Case "Physical"
                 Dim MineralName As String = "Name: " & TextBox1.Text
                 Dim MineralID As String = "ID: " & TextBox19.Text
@@ -464,7 +464,7 @@ Err:
         Dim StringToCopy As String
         ' The tab caption picks the layout, as in printing. The text matches the printed body
         ' except for the title line.
-        Dim SelectedTab As String = TabControl1.SelectedTab.Text : Select Case SelectedTab
+        Select Case TabControl1.SelectedTab.Text
             Case "Physical"
                 Dim MineralName As String = "Name: " & TextBox1.Text
                 Dim MineralID As String = "ID: " & TextBox19.Text
