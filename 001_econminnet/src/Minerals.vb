@@ -47,7 +47,7 @@ Public Class Minerals
         Grid1.Refresh()
 
         ' Record count
-        TextBox20.Text = CType(BindingSource1.Count, String) & " Records"
+        TextBox20.Text = BindingSource1.Count & " Records"
 
         ' *****  Optical Minerals Grid *******  
         strSQL = "SELECT * FROM [Optical]Order By [Mineral Name] ASC"
@@ -76,7 +76,7 @@ Public Class Minerals
 
         Grid2.Refresh()
         ' Record count
-        TextBox21.Text = CType(BindingSource2.Count, String) & " Records"
+        TextBox21.Text = BindingSource2.Count & " Records"
 
         ' Set menu items
         FalseToolStripMenuItem.Checked = True
@@ -225,7 +225,7 @@ Err1:
         Dim StringToPrint As String
         ' The branch is picked by the tab caption, so these cases must match the TabPage Text
         ' values "Physical" and "Optical".
-        Dim SelectedTab As String = TabControl1.SelectedTab.Text : Select Case SelectedTab
+        Select Case TabControl1.SelectedTab.Text
             Case "Physical"
                 Dim MineralName As String = "Name: " & TextBox1.Text
                 Dim MineralID As String = "ID: " & TextBox19.Text
@@ -361,7 +361,7 @@ Err:
         CType(BindingSource1.List, DataView).Sort = "[Mineral Name]" 'mineralname
         Grid1.Refresh()
         ' The count is taken after the filter, so it shows the rows now listed.
-        TextBox20.Text = CType(BindingSource1.Count, String) & " Records"
+        TextBox20.Text = BindingSource1.Count & " Records"
         Grid1.Refresh()
     End Sub
 
@@ -405,7 +405,7 @@ Err:
         Grid2.Column(2).Visible = True
         CType(BindingSource2.List, DataView).Sort = "[Mineral Name]" 'mineralname
         Grid2.Refresh()
-        TextBox21.Text = CType(BindingSource2.Count, String) & " Records"
+        TextBox21.Text = BindingSource2.Count & " Records"
         Grid2.Refresh()
     End Sub
 
@@ -464,7 +464,7 @@ Err:
         Dim StringToCopy As String
         ' The tab caption picks the layout, as in printing. The text matches the printed body
         ' except for the title line.
-        Dim SelectedTab As String = TabControl1.SelectedTab.Text : Select Case SelectedTab
+        Select Case TabControl1.SelectedTab.Text
             Case "Physical"
                 Dim MineralName As String = "Name: " & TextBox1.Text
                 Dim MineralID As String = "ID: " & TextBox19.Text
