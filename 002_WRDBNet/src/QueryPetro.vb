@@ -2,7 +2,7 @@ Public Class QueryPetro
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Any error here or inside Query1 jumps to the end, which shows its message. The shared
         ' Search fields may then be left partly updated.
-        On Error GoTo L0
+        On Error GoTo HandleErr
 
         ' The Search fields are shared state read by Query1, so all of them must be set before the
         ' call below.
@@ -44,7 +44,7 @@ Public Class QueryPetro
         ' Query1 takes no arguments and reads the Search fields set above.
         Call Query1()
         Exit Sub
-L0:
+HandleErr:
         MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error getting data")
     End Sub
 
