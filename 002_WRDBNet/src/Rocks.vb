@@ -95,10 +95,10 @@ HandleErr:
         Dim LinkText As String = "Link: " & TextBox11.Text & " "
         Dim Text1 As String
         Dim Font1 As New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Point)
-        Dim fontht As Single = e.Graphics.MeasureString("Petrographic Description", Font1).Width
+        Dim titleWidth As Single = e.Graphics.MeasureString("Petrographic Description", Font1).Width
         ' The title is centred as half the paper width minus half its measured width. For example,
         ' a paper width of 850 and a title width of 250 give x = 300.
-        e.Graphics.DrawString("Petrographic Description", Font1, Brushes.Black, Me.PrintDocument1.DefaultPageSettings.PaperSize.Width / 2 - fontht / 2, 100)
+        e.Graphics.DrawString("Petrographic Description", Font1, Brushes.Black, Me.PrintDocument1.DefaultPageSettings.PaperSize.Width / 2 - titleWidth / 2, 100)
 
         Dim Font2 As New Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Point)
 
