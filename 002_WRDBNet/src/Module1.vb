@@ -101,16 +101,16 @@ Module Module1
             da = New OleDb.OleDbDataAdapter(selectCommand, connectionString)
 
             Dim cb As New OleDbCommandBuilder(da)
-            Dim ds As DataTable = New DataTable()
+            Dim table As DataTable = New DataTable()
             ' The invariant culture keeps sorting and filtering of the table the same whatever the
             ' user's regional settings.
-            ds.Locale = System.Globalization.CultureInfo.InvariantCulture
+            table.Locale = System.Globalization.CultureInfo.InvariantCulture
 
-            da.Fill(ds)
+            da.Fill(table)
 
 
             ' Bind the table so it appears on the form
-            Rocks.BindingSource1.DataSource = ds
+            Rocks.BindingSource1.DataSource = table
             ' The query result must include a "Rock Name" column for this sort to work.
             CType(Rocks.BindingSource1.List, DataView).Sort = "[Rock Name]"
             Rocks.Grid1.Refresh()
