@@ -247,11 +247,9 @@ Module Module1
 
         Rocks.Grid1.Column(1).Width = 300
 
-        Dim ColsCount As Integer
-        ColsCount = Rocks.Grid1.Cols
         ' The loop starts at 1, which leaves column 0 untouched. Column 1 is shown again
         ' afterwards, so only the rock name stays visible.
-        For z As Integer = 1 To ColsCount - 1
+        For z As Integer = 1 To Rocks.Grid1.Cols - 1
             Rocks.Grid1.Column(z).Visible = False
             Rocks.Grid1.Cell(0, z).Alignment = FlexCell.AlignmentEnum.CenterCenter
         Next z
