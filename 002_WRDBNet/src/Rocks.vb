@@ -1,7 +1,6 @@
 Public Class Rocks
 
     Private Sub Rocks_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ErrMessage As String
         ' Any error from here on, whether in the connection, the fill or the grid setup, shows its
         ' message and closes the application.
         On Error GoTo HandleErr
@@ -50,8 +49,7 @@ Public Class Rocks
         Me.TextBox20.Text = Me.BindingSource1.Count & " Records"
         Exit Sub
 HandleErr:
-        ErrMessage = Err.Description
-        MsgBox(ErrMessage, MsgBoxStyle.OkOnly, "Error")
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error")
         Application.Exit()
 
     End Sub
