@@ -185,7 +185,7 @@ Module Module1
 
         'Setting OleDBCommand and SQL string variables
         Dim thisCommand As New OleDbCommand
-        Dim strSQL As String = New [String]("")
+        Dim strSQL As String = ""
         thisCommand.CommandType = CommandType.Text
         thisCommand.Connection = thisConnection
         ' Doubling each apostrophe keeps a typed quote inside its literal. All eleven conditions
