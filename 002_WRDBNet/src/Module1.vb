@@ -101,16 +101,16 @@ Module Module1
             da = New OleDb.OleDbDataAdapter(selectCommand, connectionString)
 
             Dim cb As New OleDbCommandBuilder(da)
-            Dim ds As DataTable = New DataTable()
+            Dim table As DataTable = New DataTable()
             ' The invariant culture keeps sorting and filtering of the table the same whatever the
             ' user's regional settings.
-            ds.Locale = System.Globalization.CultureInfo.InvariantCulture
+            table.Locale = System.Globalization.CultureInfo.InvariantCulture
 
-            da.Fill(ds)
+            da.Fill(table)
 
 
             ' Bind the table so it appears on the form
-            Rocks.BindingSource1.DataSource = ds
+            Rocks.BindingSource1.DataSource = table
             ' The query result must include a "Rock Name" column for this sort to work.
             CType(Rocks.BindingSource1.List, DataView).Sort = "[Rock Name]"
             Rocks.Grid1.Refresh()
@@ -185,7 +185,7 @@ Module Module1
 
         'Setting OleDBCommand and SQL string variables
         Dim thisCommand As New OleDbCommand
-        Dim strSQL As String = New [String]("")
+        Dim strSQL As String = ""
         thisCommand.CommandType = CommandType.Text
         thisCommand.Connection = thisConnection
         ' Doubling each apostrophe keeps a typed quote inside its literal. All eleven conditions
@@ -247,11 +247,9 @@ Module Module1
 
         Rocks.Grid1.Column(1).Width = 300
 
-        Dim ColsCount As Integer
-        ColsCount = Rocks.Grid1.Cols
         ' The loop starts at 1, which leaves column 0 untouched. Column 1 is shown again
         ' afterwards, so only the rock name stays visible.
-        For z As Integer = 1 To ColsCount - 1
+        For z As Integer = 1 To Rocks.Grid1.Cols - 1
             Rocks.Grid1.Column(z).Visible = False
             Rocks.Grid1.Cell(0, z).Alignment = FlexCell.AlignmentEnum.CenterCenter
         Next z

@@ -1,7 +1,6 @@
 Public Class Rocks
 
     Private Sub Rocks_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ErrMessage As String
         ' Any error from here on, whether in the connection, the fill or the grid setup, shows its
         ' message and closes the application.
         On Error GoTo HandleErr
@@ -50,8 +49,7 @@ Public Class Rocks
         Me.TextBox20.Text = Me.BindingSource1.Count & " Records"
         Exit Sub
 HandleErr:
-        ErrMessage = Err.Description
-        MsgBox(ErrMessage, MsgBoxStyle.OkOnly, "Error")
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error")
         Application.Exit()
 
     End Sub
@@ -95,10 +93,10 @@ HandleErr:
         Dim LinkText As String = "Link: " & TextBox11.Text & " "
         Dim Text1 As String
         Dim Font1 As New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Point)
-        Dim fontht As Single = e.Graphics.MeasureString("Petrographic Description", Font1).Width
+        Dim titleWidth As Single = e.Graphics.MeasureString("Petrographic Description", Font1).Width
         ' The title is centred as half the paper width minus half its measured width. For example,
         ' a paper width of 850 and a title width of 250 give x = 300.
-        e.Graphics.DrawString("Petrographic Description", Font1, Brushes.Black, Me.PrintDocument1.DefaultPageSettings.PaperSize.Width / 2 - fontht / 2, 100)
+        e.Graphics.DrawString("Petrographic Description", Font1, Brushes.Black, Me.PrintDocument1.DefaultPageSettings.PaperSize.Width / 2 - titleWidth / 2, 100)
 
         Dim Font2 As New Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Point)
 
