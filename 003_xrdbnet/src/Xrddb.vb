@@ -18,7 +18,7 @@ Public Class Xrddb
         On Error GoTo errhand
         ' Button1 and connectDbA repeat this connection string, so a change to the file name or
         ' provider must be made in all three.
-        Dim ConnectionString As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\xrddb.accdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD")
+        Dim connection As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\xrddb.accdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD")
 
 
         Dim cmd As New OleDb.OleDbCommand
@@ -26,7 +26,7 @@ Public Class Xrddb
         Dim query4 As String
 
 
-        cmd.Connection = ConnectionString
+        cmd.Connection = connection
 
         cmd.Connection.Open()
         ' The closing bracket ends the table name, so no space is needed before Order By; without
@@ -36,7 +36,7 @@ Public Class Xrddb
         cmd.CommandText = query4
 
         ' dataad must exist before any search, because Button1 sets its SelectCommand.
-        dataad = New OleDbDataAdapter(query4, ConnectionString)
+        dataad = New OleDbDataAdapter(query4, connection)
 
 
         XrayTableAdapter.Adapter.SelectCommand = cmd
@@ -203,7 +203,7 @@ errhand: MsgBox(Err.Description, _
         d = rangeA.ToString(System.Globalization.CultureInfo.InvariantCulture)
         b = rangeB.ToString(System.Globalization.CultureInfo.InvariantCulture)
 
-        Dim ConnectionString As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\xrddb.accdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD")
+        Dim connection As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\xrddb.accdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD")
 
 
         Dim cmd As New OleDb.OleDbCommand
@@ -212,7 +212,7 @@ errhand: MsgBox(Err.Description, _
 
 
         cmd.CommandType = CommandType.Text
-        cmd.Connection = ConnectionString
+        cmd.Connection = connection
         Dim selct As String
 
         If ComboBox2.Text = "d1" Then
@@ -251,7 +251,7 @@ errhand: MsgBox(Err.Description, _
             BindingSource1.EndEdit()
             query4 = "SELECT * FROM [XRAY]Order By [Mineral Name] ASC"  ' change name if u want to
             cmd.CommandText = query4
-            dataad = New OleDbDataAdapter(query4, ConnectionString)
+            dataad = New OleDbDataAdapter(query4, connection)
 
             XrayTableAdapter.Adapter.SelectCommand = cmd
             XrayTableAdapter.Fill(XrddbDataSet.xray)
@@ -455,11 +455,11 @@ errhand:
     Private Sub GetUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetUpdateToolStripMenuItem.Click
         WebUpdate.Show()
     End Sub
-    Private Sub connectDbA(ByVal connect As String)
+    Private Sub connectDbA(ByVal query As String)
         Try
-            Dim connection As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\xrddb.accdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD"
+            Dim connectionString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\xrddb.accdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD"
             Dim da As New System.Data.OleDb.OleDbDataAdapter()
-            da = New OleDbDataAdapter(connect, connection)
+            da = New OleDbDataAdapter(query, connectionString)
             Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(da)
             Dim dt As New DataTable()
             dt.Locale = System.Globalization.CultureInfo.InvariantCulture
