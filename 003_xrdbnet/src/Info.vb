@@ -49,7 +49,7 @@ Public Class Info
                 End If
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -70,7 +70,7 @@ Public Class Info
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -80,7 +80,7 @@ Public Class Info
                 Grid1.ShowPageSetupDialog()
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
