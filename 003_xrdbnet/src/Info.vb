@@ -27,7 +27,7 @@ Public Class Info
             BindingSource1.EndEdit()
             ' With no match, the filter falls back to Like '%' so the grid lists all records
             ' instead of staying empty.
-            BindingSource1.Filter = ("[Mineral Name] Like '" + ("%" + "'"))
+            BindingSource1.Filter = "[Mineral Name] Like '%'"
             BindingSource1.EndEdit()
             Label4.Text = BindingSource1.Count & " Records"
         Else
@@ -91,7 +91,7 @@ Public Class Info
 
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         BindingSource1.EndEdit()
-        BindingSource1.Filter = ("[Mineral Name] Like '" + ("%" + "'"))
+        BindingSource1.Filter = "[Mineral Name] Like '%'"
         BindingSource1.EndEdit()
         Label4.Text = BindingSource1.Count & " Records"
     End Sub
