@@ -124,11 +124,11 @@ Public Class Info
 
     Private Sub EditDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditDatabaseToolStripMenuItem.Click
         On Error GoTo 1
-        Dim datafile As String = My.Application.Info.DirectoryPath
+        Dim executablePath As String = My.Application.Info.DirectoryPath
         Dim proc As New Process
         proc.StartInfo.UseShellExecute = True
         ' The database file is looked for in the application folder.
-        proc.StartInfo.FileName = System.IO.Path.Combine(datafile, "xrddb.accdb")
+        proc.StartInfo.FileName = System.IO.Path.Combine(executablePath, "xrddb.accdb")
         OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 1:
