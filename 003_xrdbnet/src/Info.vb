@@ -4,7 +4,7 @@ Public Class Info
         Me.MineralsTableAdapter.Fill(Me.XrayDataSet.Minerals)
         ' The grid shows XrayDataSet through BindingSource1, and Save Changes writes it back;
         ' XrddbDataSet is filled separately.
-        xrayTableAdapter.Fill(XrddbDataSet.xray)
+        XrayTableAdapter.Fill(XrddbDataSet.xray)
         MineralsTableAdapter1.Fill(XrddbDataSet.Minerals)
 
         'Set up the filter
