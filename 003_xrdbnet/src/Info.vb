@@ -4,7 +4,7 @@ Public Class Info
         Me.MineralsTableAdapter.Fill(Me.XrayDataSet.Minerals)
         ' The grid shows XrayDataSet through BindingSource1, and Save Changes writes it back;
         ' XrddbDataSet is filled separately.
-        xrayTableAdapter.Fill(XrddbDataSet.xray)
+        XrayTableAdapter.Fill(XrddbDataSet.xray)
         MineralsTableAdapter1.Fill(XrddbDataSet.Minerals)
 
         'Set up the filter
@@ -27,7 +27,7 @@ Public Class Info
             BindingSource1.EndEdit()
             ' With no match, the filter falls back to Like '%' so the grid lists all records
             ' instead of staying empty.
-            BindingSource1.Filter = ("[Mineral Name] Like '" + ("%" + "'"))
+            BindingSource1.Filter = "[Mineral Name] Like '%'"
             BindingSource1.EndEdit()
             Label4.Text = BindingSource1.Count & " Records"
         Else
@@ -49,7 +49,7 @@ Public Class Info
                 End If
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -70,7 +70,7 @@ Public Class Info
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -80,7 +80,7 @@ Public Class Info
                 Grid1.ShowPageSetupDialog()
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -91,7 +91,7 @@ Public Class Info
 
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         BindingSource1.EndEdit()
-        BindingSource1.Filter = ("[Mineral Name] Like '" + ("%" + "'"))
+        BindingSource1.Filter = "[Mineral Name] Like '%'"
         BindingSource1.EndEdit()
         Label4.Text = BindingSource1.Count & " Records"
     End Sub
@@ -124,11 +124,11 @@ Public Class Info
 
     Private Sub EditDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditDatabaseToolStripMenuItem.Click
         On Error GoTo 1
-        Dim datafile As String = My.Application.Info.DirectoryPath
+        Dim executablePath As String = My.Application.Info.DirectoryPath
         Dim proc As New Process
         proc.StartInfo.UseShellExecute = True
         ' The database file is looked for in the application folder.
-        proc.StartInfo.FileName = System.IO.Path.Combine(datafile, "xrddb.accdb")
+        proc.StartInfo.FileName = System.IO.Path.Combine(executablePath, "xrddb.accdb")
         OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
 1:
