@@ -389,18 +389,18 @@ err_B1:
         If Grid1.ActiveCell.Col <> 5 Then Exit Sub
         'make sure people see the url click here has been entered
         'first parse reference column so user can double click on cell
-        Dim strArville As String
-        Dim strVilles() As String
-        strArville = Grid1.ActiveCell.Text
+        Dim strReference As String
+        Dim strParts() As String
+        strReference = Grid1.ActiveCell.Text
 
-        strVilles = Split(strArville, "(")
+        strParts = Split(strReference, "(")
         'now go to first part of find rruff web address
-        strArville = strVilles(0)
-        strVilles = Split(strArville, "-")
+        strReference = strParts(0)
+        strParts = Split(strReference, "-")
         'open new process internet
         proc.StartInfo.UseShellExecute = True
         'incase there are many lower is needed
-        proc.StartInfo.FileName = LCase(strVilles(0))
+        proc.StartInfo.FileName = LCase(strParts(0))
 
         OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
