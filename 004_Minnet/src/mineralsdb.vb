@@ -68,7 +68,7 @@ err_I1:
         MsgBox(Err.Description, , "Error")
         Application.Exit()
     End Sub
-    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
+    Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
         On Error GoTo err_B1
         Dim dDir As String = My.Application.Info.DirectoryPath
         Help.ShowHelp(Me, dDir & "\geolbases.chm")
@@ -78,10 +78,10 @@ err_B1:
         Cursor.Current = Cursors.Default
 
     End Sub
-    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetWebUpdateToolStripMenuItem.Click
+    Private Sub GetWebUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetWebUpdateToolStripMenuItem.Click
         WebUpdate.Show()
     End Sub
-    Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         AboutBox1.Show()
     End Sub
 
@@ -329,10 +329,10 @@ err_B2:
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         GetLicenseInfo()
     End Sub
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
         'updated for mindat.org changes in their website
         On Error GoTo err_010
         Dim proc As New System.Diagnostics.Process()
@@ -345,7 +345,7 @@ err_010:
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
         On Error GoTo err_B1
         Dim proc As New System.Diagnostics.Process()
         proc.StartInfo.UseShellExecute = True
