@@ -92,8 +92,7 @@ err_B1:
                 Grid1.ShowPageSetupDialog()
             End If
         Catch ex As Exception
-            Dim s As String = ex.Message
-            MsgBox(s, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
         End Try
     End Sub
     Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
@@ -116,8 +115,7 @@ err_B1:
                 'Page Setup Enhancement End
             End If
         Catch ex As Exception
-            Dim s As String = ex.Message
-            MsgBox(s, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
         End Try
 
     End Sub
@@ -134,8 +132,7 @@ err_B1:
             End If
             'Page Setup Enhancement End
         Catch ex As Exception
-            Dim s As String = ex.Message
-            MsgBox(s, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
         End Try
 
     End Sub
