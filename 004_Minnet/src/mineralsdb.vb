@@ -163,7 +163,7 @@ err_B1:
     End Sub
     Private Sub SaveChangesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveChangesToolStripMenuItem.Click
         On Error GoTo err_I
-        'I73 Save Changes
+        'Save Changes
         If TrueToolStripMenuItem.Checked Then
             ' Updates are written only while editing is switched on. Any error is shown by the
             ' handler below.
