@@ -68,7 +68,7 @@ err_I1:
         MsgBox(Err.Description, , "Error")
         Application.Exit()
     End Sub
-    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
+    Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
         On Error GoTo err_B1
         Dim dDir As String = My.Application.Info.DirectoryPath
         Help.ShowHelp(Me, dDir & "\geolbases.chm")
@@ -78,10 +78,10 @@ err_B1:
         Cursor.Current = Cursors.Default
 
     End Sub
-    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetWebUpdateToolStripMenuItem.Click
+    Private Sub GetWebUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetWebUpdateToolStripMenuItem.Click
         WebUpdate.Show()
     End Sub
-    Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         AboutBox1.Show()
     End Sub
 
@@ -92,8 +92,7 @@ err_B1:
                 Grid1.ShowPageSetupDialog()
             End If
         Catch ex As Exception
-            Dim s As String = ex.Message
-            MsgBox(s, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
         End Try
     End Sub
     Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
@@ -116,8 +115,7 @@ err_B1:
                 'Page Setup Enhancement End
             End If
         Catch ex As Exception
-            Dim s As String = ex.Message
-            MsgBox(s, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
         End Try
 
     End Sub
@@ -134,8 +132,7 @@ err_B1:
             End If
             'Page Setup Enhancement End
         Catch ex As Exception
-            Dim s As String = ex.Message
-            MsgBox(s, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
         End Try
 
     End Sub
@@ -166,7 +163,7 @@ err_B1:
     End Sub
     Private Sub SaveChangesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveChangesToolStripMenuItem.Click
         On Error GoTo err_I
-        'I73 Save Changes
+        'Save Changes
         If TrueToolStripMenuItem.Checked Then
             ' Updates are written only while editing is switched on. Any error is shown by the
             ' handler below.
@@ -329,10 +326,10 @@ err_B2:
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         GetLicenseInfo()
     End Sub
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
         'updated for mindat.org changes in their website
         On Error GoTo err_010
         Dim proc As New System.Diagnostics.Process()
@@ -345,7 +342,7 @@ err_010:
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
         On Error GoTo err_B1
         Dim proc As New System.Diagnostics.Process()
         proc.StartInfo.UseShellExecute = True
@@ -389,18 +386,18 @@ err_B1:
         If Grid1.ActiveCell.Col <> 5 Then Exit Sub
         'make sure people see the url click here has been entered
         'first parse reference column so user can double click on cell
-        Dim strArville As String
-        Dim strVilles() As String
-        strArville = Grid1.ActiveCell.Text
+        Dim strReference As String
+        Dim strParts() As String
+        strReference = Grid1.ActiveCell.Text
 
-        strVilles = Split(strArville, "(")
+        strParts = Split(strReference, "(")
         'now go to first part of find rruff web address
-        strArville = strVilles(0)
-        strVilles = Split(strArville, "-")
+        strReference = strParts(0)
+        strParts = Split(strReference, "-")
         'open new process internet
         proc.StartInfo.UseShellExecute = True
         'incase there are many lower is needed
-        proc.StartInfo.FileName = LCase(strVilles(0))
+        proc.StartInfo.FileName = LCase(strParts(0))
 
         OpenWithShell(proc.StartInfo.FileName)
         Exit Sub
