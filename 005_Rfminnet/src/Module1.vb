@@ -265,7 +265,7 @@ Module Module1
         ' is shown, so the grid lists names only.
         For i = 1 To Minerals.Grid1.Cols - 1
             Minerals.Grid1.Column(i).Visible = False
-            Minerals.Grid1.Cell(0, i).Alignment = 6
+            Minerals.Grid1.Cell(0, i).Alignment = FlexCell.AlignmentEnum.LeftMiddle
         Next i
         Minerals.Grid1.Column(1).Visible = True
 
@@ -315,7 +315,7 @@ Module Module1
 
         For i = 1 To Minerals.Grid1.Cols - 1
             Minerals.Grid1.Column(i).Visible = False
-            Minerals.Grid1.Cell(0, i).Alignment = 6
+            Minerals.Grid1.Cell(0, i).Alignment = FlexCell.AlignmentEnum.LeftMiddle
 
         Next i
         Minerals.Grid1.Column(1).Visible = True
@@ -372,7 +372,7 @@ Module Module1
 
         For i = 1 To Minerals.Grid2.Cols - 1
             Minerals.Grid2.Column(i).Visible = False
-            Minerals.Grid2.Cell(0, i).Alignment = 6
+            Minerals.Grid2.Cell(0, i).Alignment = FlexCell.AlignmentEnum.LeftMiddle
         Next i
         Minerals.Grid2.Column(1).Visible = True
 
