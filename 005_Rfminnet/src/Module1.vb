@@ -220,7 +220,7 @@ Module Module1
         Dim Connection As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\rfminerals.accdb;Persist Security Info=True;Jet OLEDB:Database Password=<<database password>>")
         Dim MyCommand As New OleDb.OleDbCommand
 
-        Dim strQuery As New String(CType("", Char()))
+        Dim strQuery As New String("")
 
         MyCommand.CommandType = CommandType.Text
         MyCommand.Connection = Connection
@@ -278,7 +278,7 @@ Module Module1
         Dim Connection As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\rfminerals.accdb;Persist Security Info=True;Jet OLEDB:Database Password=<<database password>>")
         Dim MyCommand As New OleDb.OleDbCommand
 
-        Dim strQuery As New String(CType("", Char()))
+        Dim strQuery As New String("")
 
         MyCommand.CommandType = CommandType.Text
         MyCommand.Connection = Connection
@@ -334,7 +334,7 @@ Module Module1
         Dim Connection As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\rfminerals.accdb;Persist Security Info=True;Jet OLEDB:Database Password=<<database password>>")
         Dim MyCommand As New OleDb.OleDbCommand
 
-        Dim strQuery As New String(CType("", Char()))
+        Dim strQuery As New String("")
 
         MyCommand.CommandType = CommandType.Text
         MyCommand.Connection = Connection
