@@ -23,7 +23,7 @@ Partial Public Class rfmineralsDataSet
         
         Private columnBirefringence As Global.System.Data.DataColumn
         
-        Private column_2V As Global.System.Data.DataColumn
+        Private column2V As Global.System.Data.DataColumn
         
         Private columnNalpha As Global.System.Data.DataColumn
         
@@ -129,7 +129,7 @@ Partial Public Class rfmineralsDataSet
             Me.columnForm = MyBase.Columns("Form")
             Me.columnRelief = MyBase.Columns("Relief")
             Me.columnBirefringence = MyBase.Columns("Birefringence")
-            Me.column_2V = MyBase.Columns("2V")
+            Me.column2V = MyBase.Columns("2V")
             Me.columnNalpha = MyBase.Columns("Nalpha")
             Me.columnNbeta = MyBase.Columns("Nbeta")
             Me.columnNgamma = MyBase.Columns("Ngamma")
@@ -166,10 +166,10 @@ Partial Public Class rfmineralsDataSet
             MyBase.Columns.Add(Me.columnRelief)
             Me.columnBirefringence = New Global.System.Data.DataColumn("Birefringence", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBirefringence)
-            Me.column_2V = New Global.System.Data.DataColumn("2V", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.column_2V.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "column2V")
-            Me.column_2V.ExtendedProperties.Add("Generator_UserColumnName", "2V")
-            MyBase.Columns.Add(Me.column_2V)
+            Me.column2V = New Global.System.Data.DataColumn("2V", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.column2V.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "column2V")
+            Me.column2V.ExtendedProperties.Add("Generator_UserColumnName", "2V")
+            MyBase.Columns.Add(Me.column2V)
             Me.columnNalpha = New Global.System.Data.DataColumn("Nalpha", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNalpha)
             Me.columnNbeta = New Global.System.Data.DataColumn("Nbeta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -208,7 +208,7 @@ Partial Public Class rfmineralsDataSet
             Me.columnForm.MaxLength = 255
             Me.columnRelief.MaxLength = 255
             Me.columnBirefringence.MaxLength = 255
-            Me.column_2V.MaxLength = 50
+            Me.column2V.MaxLength = 50
             Me.columnNalpha.MaxLength = 50
             Me.columnNbeta.MaxLength = 50
             Me.columnNgamma.MaxLength = 50

@@ -378,7 +378,7 @@ Partial Public Class rfmineralsDataSet
 
         Public ReadOnly Property _2VColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.column_2V
+                Return Me.column2V
             End Get
         End Property
 
