@@ -1,7 +1,7 @@
 Public Class QueryOptical
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Any error here or inside Query2 jumps straight to the end with no message.
-        On Error GoTo L0
+        On Error GoTo FindEnd
 
         ' The Search fields are shared state read by Query2, so all of them must be set before the
         ' call below.
@@ -55,7 +55,7 @@ Public Class QueryOptical
 
         ' Query2 takes no arguments and reads the Search fields set above.
         Call Query2()
-L0:
+FindEnd:
     End Sub
 
     ''' <summary>

@@ -1,7 +1,7 @@
 Public Class QueryPhysical
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Any error here or inside Query1 jumps straight to the end with no message.
-        On Error GoTo L0
+        On Error GoTo FindEnd
 
         ' The Search fields are shared state read by Query1, so all of them must be set before the
         ' call below.
@@ -30,7 +30,7 @@ Public Class QueryPhysical
 
         ' Query1 takes no arguments and reads the Search fields set above.
         Call Query1()
-L0:
+FindEnd:
     End Sub
 
     ''' <summary>
@@ -80,7 +80,7 @@ L0:
     ''' Update1 lists every record again.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        On Error GoTo L0
+        On Error GoTo UpdateError
 
         ' Column 1 is the Mineral Name. Update1 matches it with Like, so a name holding % or _
         ' would also pick other records.
@@ -88,7 +88,7 @@ L0:
         Call ReadFields()
         Call Update1()
         Exit Sub
-L0:
+UpdateError:
         MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error updating data")
     End Sub
 End Class
