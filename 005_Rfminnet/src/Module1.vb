@@ -11,10 +11,6 @@ Module Module1
     ''' </summary>
     Public dataad As New OleDb.OleDbDataAdapter
     Public dataad3 As New OleDb.OleDbDataAdapter
-    ''' <summary>
-    ''' These Search* strings are the shared inputs to Query1, Query2 and Update1. Each one is a
-    ''' Like pattern, not a literal value.
-    ''' </summary>
     Public TexttoPrint, NameText, GroupText, FamilyText, TextureText As String
     Public StructureText, CompText, OccurText, DescText As String
     Public FindFirst, FindAll As Integer
@@ -29,6 +25,10 @@ Module Module1
     Public TextMin3 As String
     Public TextOccur As String
     Public TextComments As String
+    ''' <summary>
+    ''' These Search* strings are the shared inputs to Query1, Query2 and Update1. For a search
+    ''' each one is a Like pattern; Update1 writes them as typed.
+    ''' </summary>
     Public SearchOre As String
     Public SearchUse As String
     Public SearchMineral As String
