@@ -261,7 +261,7 @@ Module Module1
         Minerals.Grid1.Column(1).Width = 300
         Dim i As Integer
 
-        ' Column 0 is the header column. Columns from 1 on are all hidden and then only column 1
+        ' Column 0 is the row-number column. Columns from 1 on are all hidden and then only column 1
         ' is shown, so the grid lists names only.
         For i = 1 To Minerals.Grid1.Cols - 1
             Minerals.Grid1.Column(i).Visible = False
