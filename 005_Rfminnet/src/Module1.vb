@@ -11,10 +11,6 @@ Module Module1
     ''' </summary>
     Public dataad As New OleDb.OleDbDataAdapter
     Public dataad3 As New OleDb.OleDbDataAdapter
-    ''' <summary>
-    ''' These Search* strings are the shared inputs to Query1, Query2 and Update1. Each one is a
-    ''' Like pattern, not a literal value.
-    ''' </summary>
     Public TexttoPrint, NameText, GroupText, FamilyText, TextureText As String
     Public StructureText, CompText, OccurText, DescText As String
     Public FindFirst, FindAll As Integer
@@ -29,6 +25,10 @@ Module Module1
     Public TextMin3 As String
     Public TextOccur As String
     Public TextComments As String
+    ''' <summary>
+    ''' These Search* strings are the shared inputs to Query1, Query2 and Update1. For a search
+    ''' each one is a Like pattern; Update1 writes them as typed.
+    ''' </summary>
     Public SearchOre As String
     Public SearchUse As String
     Public SearchMineral As String
@@ -220,7 +220,7 @@ Module Module1
         Dim Connection As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\rfminerals.accdb;Persist Security Info=True;Jet OLEDB:Database Password=<<database password>>")
         Dim MyCommand As New OleDb.OleDbCommand
 
-        Dim strQuery As New String(CType("", Char()))
+        Dim strQuery As New String("")
 
         MyCommand.CommandType = CommandType.Text
         MyCommand.Connection = Connection
@@ -261,11 +261,11 @@ Module Module1
         Minerals.Grid1.Column(1).Width = 300
         Dim i As Integer
 
-        ' Column 0 is the header column. Columns from 1 on are all hidden and then only column 1
+        ' Column 0 is the row-number column. Columns from 1 on are all hidden and then only column 1
         ' is shown, so the grid lists names only.
         For i = 1 To Minerals.Grid1.Cols - 1
             Minerals.Grid1.Column(i).Visible = False
-            Minerals.Grid1.Cell(0, i).Alignment = 6
+            Minerals.Grid1.Cell(0, i).Alignment = FlexCell.AlignmentEnum.LeftMiddle
         Next i
         Minerals.Grid1.Column(1).Visible = True
 
@@ -278,7 +278,7 @@ Module Module1
         Dim Connection As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\rfminerals.accdb;Persist Security Info=True;Jet OLEDB:Database Password=<<database password>>")
         Dim MyCommand As New OleDb.OleDbCommand
 
-        Dim strQuery As New String(CType("", Char()))
+        Dim strQuery As New String("")
 
         MyCommand.CommandType = CommandType.Text
         MyCommand.Connection = Connection
@@ -315,7 +315,7 @@ Module Module1
 
         For i = 1 To Minerals.Grid1.Cols - 1
             Minerals.Grid1.Column(i).Visible = False
-            Minerals.Grid1.Cell(0, i).Alignment = 6
+            Minerals.Grid1.Cell(0, i).Alignment = FlexCell.AlignmentEnum.LeftMiddle
 
         Next i
         Minerals.Grid1.Column(1).Visible = True
@@ -334,7 +334,7 @@ Module Module1
         Dim Connection As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\rfminerals.accdb;Persist Security Info=True;Jet OLEDB:Database Password=<<database password>>")
         Dim MyCommand As New OleDb.OleDbCommand
 
-        Dim strQuery As New String(CType("", Char()))
+        Dim strQuery As New String("")
 
         MyCommand.CommandType = CommandType.Text
         MyCommand.Connection = Connection
@@ -372,7 +372,7 @@ Module Module1
 
         For i = 1 To Minerals.Grid2.Cols - 1
             Minerals.Grid2.Column(i).Visible = False
-            Minerals.Grid2.Cell(0, i).Alignment = 6
+            Minerals.Grid2.Cell(0, i).Alignment = FlexCell.AlignmentEnum.LeftMiddle
         Next i
         Minerals.Grid2.Column(1).Visible = True
 
