@@ -694,7 +694,7 @@ Partial Class Minerals
         Me.Grid1.CheckedImage = CType(resources.GetObject("Grid1.CheckedImage"), System.Drawing.Bitmap)
         Me.Grid1.DisplayRowNumber = True
         Me.Grid1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Grid1.GridColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Grid1.GridColor = System.Drawing.Color.Silver
         Me.Grid1.Location = New System.Drawing.Point(6, 220)
         Me.Grid1.Name = "Grid1"
         Me.Grid1.ScrollBars = FlexCell.ScrollBarsEnum.Vertical
@@ -1213,7 +1213,7 @@ Partial Class Minerals
         Me.Grid2.CheckedImage = CType(resources.GetObject("Grid2.CheckedImage"), System.Drawing.Bitmap)
         Me.Grid2.DisplayRowNumber = True
         Me.Grid2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Grid2.GridColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Grid2.GridColor = System.Drawing.Color.Silver
         Me.Grid2.Location = New System.Drawing.Point(6, 223)
         Me.Grid2.Name = "Grid2"
         Me.Grid2.ScrollBars = FlexCell.ScrollBarsEnum.Vertical

@@ -86,7 +86,7 @@ Partial Class mineralsdb
         Me.Grid1.CheckedImage = CType(resources.GetObject("Grid1.CheckedImage"), System.Drawing.Bitmap)
         Me.Grid1.DisplayRowNumber = True
         Me.Grid1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Grid1.GridColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Grid1.GridColor = System.Drawing.Color.Silver
         Me.Grid1.Location = New System.Drawing.Point(7, 55)
         Me.Grid1.Name = "Grid1"
         Me.Grid1.Size = New System.Drawing.Size(756, 417)
