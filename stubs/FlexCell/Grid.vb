@@ -9,14 +9,12 @@ Imports System.Drawing.Printing
 
 Public Enum AlignmentEnum
     CenterCenter = 1
-    ' 6 is fixed: callers assign the integer 6 for left-aligned header cells.
     LeftMiddle = 6
 End Enum
 
 Public Enum MaskEnum
     None = 0
     Numeric = 1
-    ' 3 is fixed: 001 assigns the integer 3 to its text columns.
     TextMixedCase = 3
 End Enum
 
