@@ -92,7 +92,7 @@ err_B1:
                 Grid1.ShowPageSetupDialog()
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
@@ -115,7 +115,7 @@ err_B1:
                 'Page Setup Enhancement End
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -132,7 +132,7 @@ err_B1:
             End If
             'Page Setup Enhancement End
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
