@@ -34,7 +34,7 @@ Public Class Minerals
         Grid1.Refresh()
 
         ' Record count
-        TextBox20.Text = CType(BindingSource1.Count, String) & " Records"
+        TextBox20.Text = BindingSource1.Count & " Records"
 
         ' *****  Optical Minerals Grid *******
         ' The Optical adapter gets a command of its own, so the RFMinerals adapter keeps its text.
@@ -57,7 +57,7 @@ Public Class Minerals
 
         Grid2.Refresh()
         ' Record count
-        TextBox21.Text = CType(BindingSource2.Count, String) & " Records"
+        TextBox21.Text = BindingSource2.Count & " Records"
 
         ' Grid features
         Grid1.DisplayFocusRect = False
