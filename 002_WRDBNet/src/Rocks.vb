@@ -405,7 +405,7 @@ HandleErr:
         Dim MyProcess2 As New System.Diagnostics.Process
         MyProcess2.StartInfo.UseShellExecute = True
         ' Because TextBox11 is editable, this launches whatever it currently holds. An empty value
-        ' makes Start raise an error, which is caught below.
+        ' is handed on too, and the opener then fails without a message.
         MyProcess2.StartInfo.FileName = TextBox11.Text
         OpenWithShell(MyProcess2.StartInfo.FileName)
         Exit Sub
