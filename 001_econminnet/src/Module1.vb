@@ -169,7 +169,7 @@ Module Module1
     Private Function EscapeSql(ByVal value As Object) As String
         ' Concatenating first lets a Nothing search value convert without raising. Doubling quotes
         ' keeps the term inside its literal, while Like wildcards typed by the user still apply.
-        Return Replace(CStr("" & value), "'", "''")
+        Return Replace("" & value, "'", "''")
     End Function
 
     Public Sub Query1()
