@@ -251,10 +251,10 @@ Module Module1
 
             Minerals.BindingSource1.DataSource = Minerals.RfmineralsDataSet1.RFMinerals
             Minerals.Grid1.DataSource = Minerals.BindingSource1
-            Minerals.TextBox20.Text = CStr(Minerals.BindingSource1.Count) & " Records"
+            Minerals.TextBox20.Text = Minerals.BindingSource1.Count & " Records"
         Else
 
-            Minerals.TextBox20.Text = CStr(Minerals.BindingSource1.Count) & " Matches"
+            Minerals.TextBox20.Text = Minerals.BindingSource1.Count & " Matches"
 
 
         End If
@@ -308,7 +308,7 @@ Module Module1
 
         Minerals.BindingSource1.DataSource = Minerals.RfmineralsDataSet1.RFMinerals
         Minerals.Grid1.DataSource = Minerals.BindingSource1
-        Minerals.TextBox20.Text = CStr(Minerals.BindingSource1.Count) & " Records"
+        Minerals.TextBox20.Text = Minerals.BindingSource1.Count & " Records"
         Minerals.Grid1.Column(1).Width = 300
 
         Dim i As Integer
@@ -321,7 +321,7 @@ Module Module1
         Minerals.Grid1.Column(1).Visible = True
         CType(Minerals.BindingSource1.List, DataView).Sort = "[Mineral Name]"
         Minerals.Grid1.Refresh()
-        Minerals.TextBox20.Text = CStr(Minerals.BindingSource1.Count) & " Records"
+        Minerals.TextBox20.Text = Minerals.BindingSource1.Count & " Records"
         Minerals.Grid1.Refresh()
 
     End Sub
@@ -363,9 +363,9 @@ Module Module1
 
             Minerals.BindingSource2.DataSource = Minerals.RfmineralsDataSet1.Optical
             Minerals.Grid2.DataSource = Minerals.BindingSource2
-            Minerals.TextBox21.Text = CStr(Minerals.BindingSource2.Count) & " Records"
+            Minerals.TextBox21.Text = Minerals.BindingSource2.Count & " Records"
         Else
-            Minerals.TextBox21.Text = CStr(Minerals.BindingSource2.Count) & " Matches"
+            Minerals.TextBox21.Text = Minerals.BindingSource2.Count & " Matches"
         End If
         Minerals.Grid2.Column(1).Width = 300
         Dim i As Integer
