@@ -235,25 +235,13 @@ Public Class P001_MineralsTests
     <Fact>
     Public Sub WrapCutsEachLongLineAtItsLastSpaceAndLosesNothing()
         Dim text As String = New String("a"c, 85) & " Zinc ore" & vbCrLf & "b " & New String("c"c, 40) & " " & New String("d"c, 50) & vbCrLf
-        Using box As New RichTextBox()
-            box.Text = text
-            Dim file As String = Path.GetTempFileName()
-            econminnet.Module1.SetupForPrint(box, file)
-            Dim lines = IO.File.ReadAllText(file).Split({vbCrLf, vbLf}, StringSplitOptions.None)
-            Assert.Equal({New String("a"c, 85) & " ", "Zinc ore", "b " & New String("c"c, 40) & " ", New String("d"c, 50), ""}, lines)
-        End Using
+        Assert.Equal({New String("a"c, 85) & " ", "Zinc ore", "b " & New String("c"c, 40) & " ", New String("d"c, 50), ""}, WrappedLines(AddressOf econminnet.Module1.SetupForPrint, text))
     End Sub
 
     <Fact>
     Public Sub WrapCutsAWordWiderThanTheLineAndWrapsTheLastParagraph()
         Dim text As String = New String("x"c, 90) & vbCrLf & "Uses: " & New String("y"c, 90) & vbCrLf & "b " & New String("c"c, 40) & " " & New String("d"c, 50)
-        Using box As New RichTextBox()
-            box.Text = text
-            Dim file As String = Path.GetTempFileName()
-            econminnet.Module1.SetupForPrint(box, file)
-            Dim lines = IO.File.ReadAllText(file).Split({vbCrLf, vbLf}, StringSplitOptions.None)
-            Assert.Equal({New String("x"c, 86), "xxxx", "Uses: ", New String("y"c, 86), "yyyy", "b " & New String("c"c, 40) & " ", New String("d"c, 50)}, lines)
-        End Using
+        Assert.Equal({New String("x"c, 86), "xxxx", "Uses: ", New String("y"c, 86), "yyyy", "b " & New String("c"c, 40) & " ", New String("d"c, 50)}, WrappedLines(AddressOf econminnet.Module1.SetupForPrint, text))
     End Sub
 
 End Class

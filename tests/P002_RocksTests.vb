@@ -118,13 +118,8 @@ Public Class P002_RocksTests
     ''' no line break after it is wrapped too.</summary>
     <Fact>
     Public Sub WrapCutsAWordLongerThanALineAndTheLastParagraph()
-        Using box As New RichTextBox()
-            box.Text = New String("x"c, 90) & " Zebra" & vbCrLf & String.Join(" ", Enumerable.Repeat("basalt", 20))
-            Dim file As String = Path.GetTempFileName()
-            SetupForPrint(box, file)
-            Dim lines As String() = IO.File.ReadAllText(file).Split({vbCrLf, vbLf}, StringSplitOptions.None)
-            Assert.Equal({New String("x"c, 86), "xxxx Zebra", String.Concat(Enumerable.Repeat("basalt ", 12)), String.Join(" ", Enumerable.Repeat("basalt", 8))}, lines)
-        End Using
+        Dim text As String = New String("x"c, 90) & " Zebra" & vbCrLf & String.Join(" ", Enumerable.Repeat("basalt", 20))
+        Assert.Equal({New String("x"c, 86), "xxxx Zebra", String.Concat(Enumerable.Repeat("basalt ", 12)), String.Join(" ", Enumerable.Repeat("basalt", 8))}, WrappedLines(AddressOf SetupForPrint, text))
     End Sub
 
     ''' <summary>Save Changes writes an edit made in a search's results, and says so when the

@@ -186,12 +186,6 @@ Public Class P005_MineralsTests
     <Fact>
     Public Sub WrapCutsAWordLongerThanALineAndLosesNothing()
         Dim text As String = New String("h"c, 90) & " end" & vbCrLf & New String("a"c, 84) & " Zinc ore" & vbCrLf & "b " & New String("c"c, 40) & " " & New String("d"c, 50)
-        Using box As New RichTextBox()
-            box.Text = text
-            Dim file As String = System.IO.Path.GetTempFileName()
-            Rfminnet.Module1.SetupForPrint(box, file)
-            Assert.Equal({New String("h"c, 86), "hhhh end", New String("a"c, 84) & " ", "Zinc ore", "b " & New String("c"c, 40) & " ", New String("d"c, 50)},
-                         System.IO.File.ReadAllText(file).Split({vbCrLf, vbLf}, StringSplitOptions.None))
-        End Using
+        Assert.Equal({New String("h"c, 86), "hhhh end", New String("a"c, 84) & " ", "Zinc ore", "b " & New String("c"c, 40) & " ", New String("d"c, 50)}, WrappedLines(AddressOf Rfminnet.Module1.SetupForPrint, text))
     End Sub
 End Class

@@ -90,6 +90,15 @@ Friend Module TestSupport
         view.EndEdit()
     End Sub
 
+    ''' <summary>The lines that a part's SetupForPrint writes to its file for this text.</summary>
+    Function WrappedLines(ByVal setupForPrint As Action(Of RichTextBox, String), ByVal text As String) As String()
+        Using box As New RichTextBox With {.Text = text}
+            Dim file As String = Path.GetTempFileName()
+            setupForPrint(box, file)
+            Return IO.File.ReadAllText(file).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+        End Using
+    End Function
+
     ''' <summary>Lets pending window messages run.</summary>
     Sub Pump()
         For i As Integer = 1 To 5
